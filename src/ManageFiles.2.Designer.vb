@@ -1,0 +1,67 @@
+Partial Class ManageFiles
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EvvofenDbDataSet As Evvofen.EvvofenDbDataSet
+    Friend WithEvents allBtn As System.Windows.Forms.Button
+    Friend WithEvents PanelAlbum As System.Windows.Forms.Panel
+    Friend WithEvents QCatsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QCatsTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qCatsTableAdapter
+    Friend WithEvents Cat_shortTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cat_titleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents QFilesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QFilesTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qFilesTableAdapter
+    Friend WithEvents QTypesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QTypesTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qTypesTableAdapter
+    Friend WithEvents QCatListBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QCatListTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qCatListTableAdapter
+    Friend WithEvents albPanel As System.Windows.Forms.Panel
+    Friend WithEvents searchBox As System.Windows.Forms.TextBox
+    Friend WithEvents critVideo As System.Windows.Forms.Button
+    Friend WithEvents critAudio As System.Windows.Forms.Button
+    Friend WithEvents critImage As System.Windows.Forms.Button
+    Friend WithEvents critOffice As System.Windows.Forms.Button
+    Friend WithEvents Label1 As System.Windows.Forms.Label
+    Friend WithEvents checkTitle As System.Windows.Forms.CheckBox
+    Friend WithEvents checkShort As System.Windows.Forms.CheckBox
+    Friend WithEvents checkTag As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_tagsTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PanelFile As System.Windows.Forms.Panel
+    Friend WithEvents fileTitle As System.Windows.Forms.TextBox
+    Friend WithEvents fileTags As System.Windows.Forms.TextBox
+    Friend WithEvents fileShort As System.Windows.Forms.TextBox
+    Friend WithEvents fileIsstream As System.Windows.Forms.CheckBox
+    Friend WithEvents fileDuration As System.Windows.Forms.TextBox
+    Friend WithEvents fileDownload As System.Windows.Forms.CheckBox
+    Friend WithEvents fileSize As System.Windows.Forms.TextBox
+    Friend WithEvents fileHeight As System.Windows.Forms.TextBox
+    Friend WithEvents fileWidth As System.Windows.Forms.TextBox
+    Friend WithEvents fileUpDate As System.Windows.Forms.TextBox
+    Friend WithEvents fileCrDate As System.Windows.Forms.TextBox
+    Friend WithEvents fileId As System.Windows.Forms.TextBox
+    Friend WithEvents fileColumn As System.Windows.Forms.TextBox
+    Friend WithEvents fileRow As System.Windows.Forms.TextBox
+    Friend WithEvents fileGrid As System.Windows.Forms.TextBox
+    Friend WithEvents Panel2 As System.Windows.Forms.Panel
+    Friend WithEvents appBtn As System.Windows.Forms.Button
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents alb_critVideo As System.Windows.Forms.Button
+    Friend WithEvents alb_allBtn As System.Windows.Forms.Button
+    Friend WithEvents alb_critAudio As System.Windows.Forms.Button
+    Friend WithEvents alb_critImage As System.Windows.Forms.Button
+    Friend WithEvents alb_critOffice As System.Windows.Forms.Button
+    Friend WithEvents albBtnPanel As System.Windows.Forms.Panel
+    Friend WithEvents allBtnPanel As System.Windows.Forms.Panel
+    Friend WithEvents fileTarget As System.Windows.Forms.TextBox
+    Friend WithEvents fileType As System.Windows.Forms.TextBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents searchBtn As System.Windows.Forms.Button
+    Friend WithEvents clearBtn As System.Windows.Forms.Button
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Cat_upDatedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_crDateDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents Cat_upDateDateTimePicker As System.Windows.Forms.DateTimePicker
+    Friend WithEvents exitBtn As System.Windows.Forms.Button
+    Friend WithEvents albumsTab As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage1 As System.Windows.Forms.TabPage
+
+End Class

@@ -1,0 +1,52 @@
+Partial Class ManageFiles
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents QCatsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents newAlbumBtn As System.Windows.Forms.Button
+    Friend WithEvents addBtn As System.Windows.Forms.Button
+    Friend WithEvents prevBtn As System.Windows.Forms.Button
+    Friend WithEvents DataGridViewTextBoxColumn4 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn3 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn2 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn1 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents TabControl2 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage2 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage3 As System.Windows.Forms.TabPage
+    Friend WithEvents delFileAlbum As System.Windows.Forms.Button
+    Private WithEvents QFilesDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents addFileAll As System.Windows.Forms.Button
+    Friend WithEvents delFileAll As System.Windows.Forms.Button
+    Friend WithEvents TabProperties As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage4 As System.Windows.Forms.TabPage
+    Friend WithEvents updateFile As System.Windows.Forms.Button
+    Friend WithEvents delFile As System.Windows.Forms.Button
+    Friend WithEvents updateAlbum As System.Windows.Forms.Button
+    Friend WithEvents delAlbum As System.Windows.Forms.Button
+    Friend WithEvents Type As System.Windows.Forms.DataGridViewComboBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn5 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn9 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents DataGridViewTextBoxColumn7 As System.Windows.Forms.DataGridViewTextBoxColumn
+    Friend WithEvents QCatListDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Panel3 As System.Windows.Forms.Panel
+    Friend WithEvents Label16 As System.Windows.Forms.Label
+    Friend WithEvents Panel4 As System.Windows.Forms.Panel
+    Friend WithEvents Label17 As System.Windows.Forms.Label
+    Friend WithEvents TabControl1 As System.Windows.Forms.TabControl
+    Friend WithEvents TabPage7 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage8 As System.Windows.Forms.TabPage
+    Friend WithEvents TabPage9 As System.Windows.Forms.TabPage
+    Friend WithEvents CheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_autoPlayViewerCheckBox1 As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_IsOnLineCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_autoPlayViewerCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_audioInImageCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Cat_answerTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cat_questionTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Cat_protectedCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents popupTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents iframeTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents urlTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents PictureBox2 As System.Windows.Forms.PictureBox
+    Friend WithEvents ToolTip1 As System.Windows.Forms.ToolTip
+    Friend WithEvents BWupdateXML As System.ComponentModel.BackgroundWorker
+End Class

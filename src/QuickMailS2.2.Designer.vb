@@ -1,0 +1,56 @@
+Partial Class QuickMailS2
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents EvvofenDbDataSet As Evvofen.EvvofenDbDataSet
+    Friend WithEvents QSkinsBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QSkinsTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qSkinsTableAdapter
+    Friend WithEvents QSkinsBindingNavigator As System.Windows.Forms.BindingNavigator
+    Friend WithEvents BindingNavigatorAddNewItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorCountItem As System.Windows.Forms.ToolStripLabel
+    Friend WithEvents BindingNavigatorDeleteItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveFirstItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMovePreviousItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorPositionItem As System.Windows.Forms.ToolStripTextBox
+    Friend WithEvents BindingNavigatorSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents BindingNavigatorMoveNextItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorMoveLastItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents BindingNavigatorSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents QSkinsBindingNavigatorSaveItem As System.Windows.Forms.ToolStripButton
+    Friend WithEvents QSkinsDataGridView As System.Windows.Forms.DataGridView
+    Friend WithEvents Skin_spBodyBackGroundColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spContentBackGroundColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spAlbumBackGroundColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spBodyTextFontColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spTextFontColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spTitleFontColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spLinkFontColorTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spTopLogoCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Skin_spTopLogoFileTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_spBottomPhotoCheckBox As System.Windows.Forms.CheckBox
+    Friend WithEvents Skin_spBottomPhotoFileTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_styleTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Skin_orderTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents Panel1 As System.Windows.Forms.Panel
+    Friend WithEvents Skiin_textTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents ColorDialog1 As System.Windows.Forms.ColorDialog
+    Friend WithEvents BBGcol As System.Windows.Forms.Button
+    Friend WithEvents LinkFCol As System.Windows.Forms.Button
+    Friend WithEvents TitleFCol As System.Windows.Forms.Button
+    Friend WithEvents TextFCol As System.Windows.Forms.Button
+    Friend WithEvents BTFcol As System.Windows.Forms.Button
+    Friend WithEvents ABGcol As System.Windows.Forms.Button
+    Friend WithEvents CBGcol As System.Windows.Forms.Button
+    Friend WithEvents Skin_idTextBox As System.Windows.Forms.TextBox
+    Friend WithEvents closeSkinBtn As System.Windows.Forms.Button
+    Friend WithEvents ToolStripButton1 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripButton2 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents ToolStripSeparator1 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents ToolStripSeparator2 As System.Windows.Forms.ToolStripSeparator
+    Friend WithEvents skinEditBtn As System.Windows.Forms.Button
+    Friend WithEvents QFilesBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QFilesTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qFilesTableAdapter
+    Friend WithEvents QFilesSelectedBindingSource As System.Windows.Forms.BindingSource
+    Friend WithEvents QFilesSelectedTableAdapter As Evvofen.EvvofenDbDataSetTableAdapters.qFilesSelectedTableAdapter
+    Friend WithEvents topFile As System.Windows.Forms.Button
+End Class
