@@ -1,0 +1,121 @@
+Option Strict Off
+Option Explicit On
+
+Namespace EvvofenDbDataSetTableAdapters
+    
+    Partial Public Class qCatListTableAdapter
+        Inherits Global.System.ComponentModel.Component
+        
+        Private _adapter As Global.System.Data.OleDb.OleDbDataAdapter
+        
+        Private _connection As Global.System.Data.OleDb.OleDbConnection
+        
+        Private _commandCollection() As Global.System.Data.OleDb.OleDbCommand
+        
+        Private _clearBeforeFill As Boolean
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.ClearBeforeFill = true
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private ReadOnly Property Adapter() As Global.System.Data.OleDb.OleDbDataAdapter
+            Get
+                If (Me._adapter Is Nothing) Then
+                    Me.InitAdapter
+                End If
+                Return Me._adapter
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend ReadOnly Property Connection() As Global.System.Data.OleDb.OleDbConnection
+            Get
+                If (Me._connection Is Nothing) Then
+                    Me.InitConnection
+                End If
+                Return Me._connection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected ReadOnly Property CommandCollection() As Global.System.Data.OleDb.OleDbCommand()
+            Get
+                If (Me._commandCollection Is Nothing) Then
+                    Me.InitCommandCollection
+                End If
+                Return Me._commandCollection
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ClearBeforeFill() As Boolean
+            Get
+                Return Me._clearBeforeFill
+            End Get
+            Set
+                Me._clearBeforeFill = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitAdapter()
+            Me._adapter = New Global.System.Data.OleDb.OleDbDataAdapter
+            Dim tableMapping As Global.System.Data.Common.DataTableMapping = New Global.System.Data.Common.DataTableMapping
+            tableMapping.SourceTable = "Table"
+            tableMapping.DataSetTable = "qCatList"
+            tableMapping.ColumnMappings.Add("cfiles_id", "cfiles_id")
+            tableMapping.ColumnMappings.Add("cat_id", "cat_id")
+            tableMapping.ColumnMappings.Add("file_id", "file_id")
+            tableMapping.ColumnMappings.Add("file_title", "file_title")
+            tableMapping.ColumnMappings.Add("type_id", "type_id")
+            tableMapping.ColumnMappings.Add("file_short", "file_short")
+            tableMapping.ColumnMappings.Add("file_tags", "file_tags")
+            tableMapping.ColumnMappings.Add("file_selected", "file_selected")
+            tableMapping.ColumnMappings.Add("file_name", "file_name")
+            tableMapping.ColumnMappings.Add("file_target", "file_target")
+            tableMapping.ColumnMappings.Add("type_text", "type_text")
+            tableMapping.ColumnMappings.Add("file_download", "file_download")
+            tableMapping.ColumnMappings.Add("file_width", "file_width")
+            tableMapping.ColumnMappings.Add("file_height", "file_height")
+            tableMapping.ColumnMappings.Add("file_size", "file_size")
+            tableMapping.ColumnMappings.Add("file_isstream", "file_isstream")
+            tableMapping.ColumnMappings.Add("file_duration", "file_duration")
+            tableMapping.ColumnMappings.Add("cfiles_order", "cfiles_order")
+            tableMapping.ColumnMappings.Add("file_tn", "file_tn")
+            Me._adapter.TableMappings.Add(tableMapping)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitConnection()
+            Me._connection = New Global.System.Data.OleDb.OleDbConnection
+            Me._connection.ConnectionString = Global.Evvofen.My.MySettings.Default.EvvofenDbConnectionString
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitCommandCollection()
+            Me._commandCollection = New Global.System.Data.OleDb.OleDbCommand(0) {}
+            Me._commandCollection(0) = New Global.System.Data.OleDb.OleDbCommand
+            Me._commandCollection(0).Connection = Me.Connection
+            Me._commandCollection(0).CommandText = "SELECT cfiles_id, cat_id, file_id, file_title, type_id, file_short, file_tags, f"& _ 
+                "ile_selected, file_name, file_target, type_text, file_download, file_width, file"& _ 
+                "_height, file_size, file_isstream, file_duration, cfiles_order, file_tn FROM qCa"& _ 
+                "tList"
+            Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
+         Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, true)>  _
+        Public Overloads Overridable Function Fill(ByVal dataTable As EvvofenDbDataSet.qCatListDataTable) As Integer
+            Me.Adapter.SelectCommand = Me.CommandCollection(0)
+            If (Me.ClearBeforeFill = true) Then
+                dataTable.Clear
+            End If
+            Dim returnValue As Integer = Me.Adapter.Fill(dataTable)
+            Return returnValue
+        End Function
+    End Class
+End Namespace

@@ -1,0 +1,23 @@
+#!/usr/bin/env bash
+# Builds the program and its tests, lays out /Evvofen, runs the tests under Xvfb and Mono,
+# and closes with the line "N passed, N failed".
+set -u
+cd "$(dirname "$0")/.."
+root=$(pwd)
+dotnet build tests/Evvofen.Tests.vbproj -c Release -o "$root/tests/bin/out" -nologo -v q || exit 1
+bash install/install.sh || exit 1
+export EVVOFEN_INSTALL="$root/install"
+runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
+xml="$root/tests/bin/results.xml"
+rm -f "$xml"
+xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -xml "$xml" "$@"
+python3 - "$xml" <<'PY'
+import sys, xml.etree.ElementTree as ET
+try:
+    a = ET.parse(sys.argv[1]).getroot().find("assembly")
+    p, f = int(a.get("passed")), int(a.get("failed")) + int(a.get("errors", "0"))
+except Exception:
+    p, f = 0, 1
+print(f"{p} passed, {f} failed")
+sys.exit(1 if f or not p else 0)
+PY
