@@ -5,9 +5,16 @@ set -eu
 src="$(cd "$(dirname "$0")" && pwd)"
 dest="${1:-/Evvofen}"
 mkdir -p "$dest"
+for t in Video Audio Image Other; do
+  mkdir -p "$dest/htdocs/$t/flv" "$dest/htdocs/$t/thumbnail/mini" "$dest/htdocs/$t/thumbnail/large"
+done
+mkdir -p "$dest/htdocs/Viewer" "$dest/lib" "$dest/messages" "$dest/sbin"
 (cd "$src" && find . -type d ! -name . -exec mkdir -p "$dest/{}" \;)
 (cd "$src" && find . -type f ! -name install.sh -exec cp -n {} "$dest/{}" \;)
-mkdir -p "$dest/sbin" && install -m 755 "$src/../stubs/sbin/ffmpeg.exe" "$src/../stubs/sbin/QWM.exe" "$src/../stubs/sbin/flvtool2.exe" "$dest/sbin/"
+install -m 755 "$src/../stubs/sbin/ffmpeg.exe" "$src/../stubs/sbin/QWM.exe" "$src/../stubs/sbin/flvtool2.exe" "$dest/sbin/"
 if [ ! -f "$dest/etc/EvvofenDb.mdb" ]; then
   sqlite3 "$dest/etc/EvvofenDb.mdb" < "$src/etc/EvvofenDb.sql"
 fi
+# The local web server EvvofenServer.exe is Debian's lighttpd under that name, its modules in lib/.
+install -m 755 /usr/sbin/lighttpd "$dest/sbin/EvvofenServer.exe"
+cp -n /usr/lib/lighttpd/*.so "$dest/lib/"

@@ -16,7 +16,7 @@ Partial Public Class AddFilesS2
         Me.QCatsTableAdapter.Fill(Me.EvvofenDbDataSet.qCats)
         Me.QTypesTableAdapter.Fill(Me.EvvofenDbDataSet.qTypes)
         '' clean files table
-        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         Conn.Open()
         ' Unsaved entries (file_status=0) are purged before qFiles is filled at the Fill below, so
         ' the grid only ever shows saved files. Keep this delete ahead of that Fill.
@@ -124,7 +124,7 @@ Partial Public Class AddFilesS2
 
             ' The name includes the current time, so each set-up targets a new file.
             myMovieName = titleFormat("myCapture" & Now & ".avi")
-            myMoviePath = "c:\Evvofen\tmp\" & myMovieName
+            myMoviePath = "/Evvofen/tmp/" & myMovieName
             CaptureInformation.CaptureInfo.Filename = myMoviePath
 
             ' This replaces the Panel1 preview set above, so the preview shows in PanelCam.
@@ -198,6 +198,80 @@ Partial Public Class AddFilesS2
         panelDevices.BringToFront()
         PanelCapture.Visible = True
     End Sub
+    ''' <summary>
+    ''' Fills the device lists and the codec lists (index 0 is no compression, as Valider expects)
+    ''' and selects the saved choices. The indices are stored before SelectedIndex is set, so the
+    ''' SelectedIndexChanged handlers see no change. A first set-up lets the next TimerCap tick
+    ''' build the capture; a retry (camera already initialised) leaves that to its caller.
+    ''' </summary>
+    Private Sub initializeCam()
+        Dim i As Integer
+        Dim videoIndex As Integer = 0
+        Dim audioIndex As Integer = 0
+        Dim theConnection As New OleDbConnection
+        Dim myReader As OleDbDataReader
+
+        ComboVideo.Items.Clear()
+        ComboAudio.Items.Clear()
+        ComboVideoCodecs.Items.Clear()
+        ComboAudioCodecs.Items.Clear()
+        For i = 0 To Dispositivos.VideoInputDevices.Count - 1
+            ComboVideo.Items.Add(Dispositivos.VideoInputDevices(i).Name)
+        Next
+        For i = 0 To Dispositivos.AudioInputDevices.Count - 1
+            ComboAudio.Items.Add(Dispositivos.AudioInputDevices(i).Name)
+        Next
+        ComboVideoCodecs.Items.Add("none")
+        For i = 0 To Dispositivos.VideoCompressors.Count - 1
+            ComboVideoCodecs.Items.Add(Dispositivos.VideoCompressors(i).Name)
+        Next
+        ComboAudioCodecs.Items.Add("none")
+        For i = 0 To Dispositivos.AudioCompressors.Count - 1
+            ComboAudioCodecs.Items.Add(Dispositivos.AudioCompressors(i).Name)
+        Next
+        If ComboVideo.Items.Count = 0 Or ComboAudio.Items.Count = 0 Then
+            MsgBox("No capture device found !")
+            capBtn.Enabled = True
+            Exit Sub
+        End If
+
+        Try
+            theConnection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
+            theConnection.Open()
+            myReader = New OleDbCommand("SELECT admin_captureVideoIndex, admin_captureAudioIndex FROM qAdmin WHERE admin_id=0;", theConnection).ExecuteReader()
+            If myReader.Read() Then
+                videoIndex = myReader.GetValue(0)
+                audioIndex = myReader.GetValue(1)
+            End If
+            myReader.Close()
+        Catch ex As Exception
+        End Try
+        theConnection.Close()
+        If videoIndex < 0 Or videoIndex >= ComboVideo.Items.Count Then videoIndex = 0
+        If audioIndex < 0 Or audioIndex >= ComboAudio.Items.Count Then audioIndex = 0
+        CaptureInformation.InputVideoIndex = videoIndex
+        CaptureInformation.InputAudioIndex = audioIndex
+        CaptureInformation.VideoCompressIndex = If(mySettings.vCodec < ComboVideoCodecs.Items.Count, mySettings.vCodec, 0)
+        CaptureInformation.AudioCompressIndex = If(mySettings.aCodec < ComboAudioCodecs.Items.Count, mySettings.aCodec, 0)
+        ComboVideo.SelectedIndex = videoIndex
+        ComboAudio.SelectedIndex = audioIndex
+        ComboVideoCodecs.SelectedIndex = CaptureInformation.VideoCompressIndex
+        ComboAudioCodecs.SelectedIndex = CaptureInformation.AudioCompressIndex
+
+        If Not camInitialized Then
+            CaptureInformation.CapState = 0
+            TimerCap.Enabled = True
+        End If
+        camInitialized = True
+    End Sub
+
+    ''' <summary>
+    ''' The microphone uses the same device lists; microBtn has set onlyAudio.
+    ''' </summary>
+    Private Sub initializeMicro()
+        initializeCam()
+    End Sub
+
     Private Sub Buttonstart_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Buttonstart.Click
         ' BackgroundImageLayout records the capture state: Tile means idle and Center means
         ' recording. Clicks while recording are ignored here.

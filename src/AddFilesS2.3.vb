@@ -195,16 +195,16 @@ Partial Public Class AddFilesS2
                             Dim file_timeOut = True
                             ' A stale ready file from an earlier run would end the wait below at
                             ' once, so it is removed before QWM.exe starts.
-                            If System.IO.File.Exists("C:\Evvofen\sbin\ready") Then
-                                System.IO.File.Delete("C:\Evvofen\sbin\ready")
+                            If System.IO.File.Exists("/Evvofen/sbin/ready") Then
+                                System.IO.File.Delete("/Evvofen/sbin/ready")
                             End If
 
-                            startDosResult = Microsoft.VisualBasic.Shell("C:\Evvofen\sbin\QWM.exe """ & file_selected & "" & """ C:\Evvofen\sbin\ready -o SIZE", AppWinStyle.MinimizedFocus, False, -1)
+                            startDosResult = Microsoft.VisualBasic.Shell("/Evvofen/sbin/QWM.exe """ & file_selected & "" & """ /Evvofen/sbin/ready -o SIZE", AppWinStyle.MinimizedFocus, False, -1)
 
                             ' Busy-wait polling; DateDiff counts whole seconds, so the limit is
                             ' reached after about 6 seconds. file_timeOut stays True only when the
                             ' file showed up in time.
-                            While (Not System.IO.File.Exists("C:\Evvofen\sbin\ready"))
+                            While (Not System.IO.File.Exists("/Evvofen/sbin/ready"))
                                 If DateDiff(DateInterval.Second, file_time, Now) > 5 Then
                                     file_timeOut = False
                                     Exit While
@@ -212,13 +212,13 @@ Partial Public Class AddFilesS2
                             End While
                             If file_timeOut Then
                                 Try
-                                    myMovieInfos = My.Computer.FileSystem.ReadAllText("C:\Evvofen\sbin\ready")
+                                    myMovieInfos = My.Computer.FileSystem.ReadAllText("/Evvofen/sbin/ready")
                                 Catch ex As Exception
                                     myMovieInfos = ""
                                 End Try
                                 ' If the first line cannot be read, myMovieInfos is cleared, so
                                 ' the parse below is skipped and width and height stay 0.
-                                FileOpen(1, "C:\Evvofen\sbin\ready", OpenMode.Input)
+                                FileOpen(1, "/Evvofen/sbin/ready", OpenMode.Input)
                                 Try
                                     myMoviePosstate = LineInput(1)
                                 Catch ex As Exception
@@ -247,12 +247,12 @@ Partial Public Class AddFilesS2
                             Try
                                 ' Deleting the old frame keeps a failed ffmpeg run from leaving
                                 ' the previous file's image to be measured for this one.
-                                If System.IO.File.Exists("C:\Evvofen\tmp\movieImage.jpg") Then
-                                    System.IO.File.Delete("C:\Evvofen\tmp\movieImage.jpg")
+                                If System.IO.File.Exists("/Evvofen/tmp/movieImage.jpg") Then
+                                    System.IO.File.Delete("/Evvofen/tmp/movieImage.jpg")
                                 End If
                                 ' Wait is True, so this blocks until ffmpeg exits; the frame is
                                 ' taken at about 2 seconds in.
-                                startDosResult = Microsoft.VisualBasic.Shell("C:\Evvofen\sbin\ffmpeg.exe -i """ & file_selected & """ -y -f singlejpeg -ss 2.001 -vframes 1 -an C:\Evvofen\tmp\movieImage.jpg" & " >c:\output.txt" _
+                                startDosResult = Microsoft.VisualBasic.Shell("/Evvofen/sbin/ffmpeg.exe -i """ & file_selected & """ -y -f singlejpeg -ss 2.001 -vframes 1 -an /Evvofen/tmp/movieImage.jpg" & " >/output.txt" _
                                 , AppWinStyle.Hide, True)
                             Catch ex As Exception
                             End Try
@@ -262,7 +262,7 @@ Partial Public Class AddFilesS2
 
                                 ' Image.FromFile keeps the file locked until Dispose, which must
                                 ' happen before the next video deletes this file.
-                                myMovieFirstImage = Image.FromFile("C:\Evvofen\tmp\movieImage.jpg")
+                                myMovieFirstImage = Image.FromFile("/Evvofen/tmp/movieImage.jpg")
 
                                 file_height = myMovieFirstImage.Height
                                 file_width = myMovieFirstImage.Width
@@ -307,9 +307,9 @@ Partial Public Class AddFilesS2
                     ' Updating  qFiles table
                     If (Not file_is_current) Then
                         Try
-                            ' Example: "C:\v\My clip.avi" gives file_title "My clip.avi" and
+                            ' Example: "/v/My clip.avi" gives file_title "My clip.avi" and
                             ' file_name "My clip".
-                            mySlashPosition = file_selected.LastIndexOf("\") ' file path ?
+                            mySlashPosition = file_selected.LastIndexOf("/") ' file path ?
                             file_title = file_selected.Substring(mySlashPosition + 1)
                             mySlashPosition = file_title.LastIndexOf(".") ' file name without ext ?
                             file_name = Mid(file_title, 1, mySlashPosition)
@@ -368,7 +368,7 @@ Partial Public Class AddFilesS2
                                 Sql = Sql & ",true"
                                 ' An unknown extension leaves typeId at 0, so typeFolder(0) names
                                 ' the folder.
-                                file_tags = "C:\Evvofen\htdocs\" & typeFolder(typeId) & "\thumbnail\mini\" & fileBaseName & ".jpg"
+                                file_tags = "/Evvofen/htdocs/" & typeFolder(typeId) & "/thumbnail/mini/" & fileBaseName & ".jpg"
                                 Sql = Sql & ",?"
                                 Sql = Sql & ");"
 
@@ -394,7 +394,7 @@ Partial Public Class AddFilesS2
                         Catch ex As Exception
                             ' This can occur if the file is read-only, 
                             ' etc.
-                            MessageBox.Show("Cannot get the file: " & file_selected.Substring(file_selected.LastIndexOf("\"c)) & ". You may not have permission to " & "read the file, or it may be corrupt." & ControlChars.Lf & ControlChars.Lf & "Reported error: " & ex.Message)
+                            MessageBox.Show("Cannot get the file: " & file_selected.Substring(file_selected.LastIndexOf("/"c)) & ". You may not have permission to " & "read the file, or it may be corrupt." & ControlChars.Lf & ControlChars.Lf & "Reported error: " & ex.Message)
                         End Try
                     Else
                         Try

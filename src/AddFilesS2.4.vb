@@ -22,7 +22,7 @@ Partial Public Class AddFilesS2
         Dim mTime
         Dim fle
         Dim fi As System.IO.FileInfo
-        posPoint = workSourceFile.LastIndexOf("\")
+        posPoint = workSourceFile.LastIndexOf("/")
         thumbName = titleFormat(workSourceFile.Substring(posPoint + 1))
 
         posVirgule = thumbName.LastIndexOf(".")
@@ -40,12 +40,12 @@ Partial Public Class AddFilesS2
 
                 ' The old ready file is removed so the wait below only ends on output from this
                 ' run.
-                If File.Exists("C:\Evvofen\sbin\ready") Then File.Delete("C:\Evvofen\sbin\ready")
-                pidFFM = Shell("C:\Evvofen\sbin\QWM.exe " & """" & workSourceFile & """" & " C:\Evvofen\sbin\ready -o THUMB", AppWinStyle.MinimizedFocus)
+                If File.Exists("/Evvofen/sbin/ready") Then File.Delete("/Evvofen/sbin/ready")
+                pidFFM = Shell("/Evvofen/sbin/QWM.exe " & """" & workSourceFile & """" & " /Evvofen/sbin/ready -o THUMB", AppWinStyle.MinimizedFocus)
 
                 ' Waits about five seconds at most; on timeout no thumbnail is made and the icon
                 ' fallback applies.
-                Do Until File.Exists("C:\Evvofen\sbin\ready") = True
+                Do Until File.Exists("/Evvofen/sbin/ready") = True
                     If DateDiff(DateInterval.Second, mTime, Now) > 5 Then
                         over = False
                         Exit Do
@@ -55,7 +55,7 @@ Partial Public Class AddFilesS2
                 If over Then
 
                     Try
-                        fle = My.Computer.FileSystem.ReadAllText("C:\Evvofen\sbin\ready")
+                        fle = My.Computer.FileSystem.ReadAllText("/Evvofen/sbin/ready")
                     Catch ex As Exception
                         fle = ""
 
@@ -64,7 +64,7 @@ Partial Public Class AddFilesS2
 
                     ' The first line of the ready file holds the ffmpeg arguments, the second goes
                     ' to extFrom.
-                    FileOpen(1, "C:\Evvofen\sbin\ready", OpenMode.Input)
+                    FileOpen(1, "/Evvofen/sbin/ready", OpenMode.Input)
 
                     Try
                         fle = LineInput(1)
@@ -78,7 +78,7 @@ Partial Public Class AddFilesS2
                     FileClose(1)
 
                     If fle <> "" Then
-                        pidFFM = Shell("C:\Evvofen\sbin\ffmpeg.exe " & fle & " C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & fileExt, AppWinStyle.Hide, True)
+                        pidFFM = Shell("/Evvofen/sbin/ffmpeg.exe " & fle & " /Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & fileExt, AppWinStyle.Hide, True)
                     End If
 
                 End If
@@ -86,11 +86,11 @@ Partial Public Class AddFilesS2
             Else
                 ' Wait is True, so this blocks until ffmpeg exits; it grabs one frame at 2.001 s
                 ' and overwrites any existing thumbnail.
-                pidFFM = Shell("C:\Evvofen\sbin\ffmpeg.exe -i " & """" & workSourceFile & """" & " -y -f singlejpeg -ss 2.001 -vframes 1 -an C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\Large" & fileExt, AppWinStyle.Hide, True)
+                pidFFM = Shell("/Evvofen/sbin/ffmpeg.exe -i " & """" & workSourceFile & """" & " -y -f singlejpeg -ss 2.001 -vframes 1 -an /Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/Large" & fileExt, AppWinStyle.Hide, True)
 
                 Dim image As System.Drawing.Image
                 Try
-                    image = System.Drawing.Image.FromFile("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\Large" & fileExt)
+                    image = System.Drawing.Image.FromFile("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/Large" & fileExt)
                     wf = image.Height
                     w = image.Width
                     image.Dispose()
@@ -103,7 +103,7 @@ Partial Public Class AddFilesS2
 
             End If
             ' From here on the size check below tests the generated Large jpg, not the video.
-            workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\Large" & fileExt
+            workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/Large" & fileExt
         End If
 
 
@@ -116,8 +116,8 @@ Partial Public Class AddFilesS2
 
                 f = GetIcon(thumbName, qFileType)
 
-                fi = New System.IO.FileInfo("C:\Evvofen\etc\icon\" & f)
-                workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & fileExt
+                fi = New System.IO.FileInfo("/Evvofen/etc/icon/" & f)
+                workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & fileExt
                 fi.CopyTo(workSourceFile, True)
                 fi = Nothing
 
@@ -126,20 +126,20 @@ Partial Public Class AddFilesS2
                 If qFileType = 1 Then
 
 
-                    wf = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & fileExt
-                    imgResize(wf, "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & fileExt, 30, 30)
+                    wf = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & fileExt
+                    imgResize(wf, "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & fileExt, 30, 30)
 
                 ElseIf qFileType = 2 Then
                     Dim fiC As System.IO.FileInfo
-                    fiC = New System.IO.FileInfo("C:\Evvofen\etc\icon\icon_unknown_audio.gif")
-                    workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & fileExt
+                    fiC = New System.IO.FileInfo("/Evvofen/etc/icon/icon_unknown_audio.gif")
+                    workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & fileExt
                     fiC.CopyTo(workSourceFile, True)
                     fiC = Nothing
 
                 Else
 
-                    imgResize(wf, "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & fileExt, 30, 30)
-                    imgResize(wf, "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\large\" & fileExt, 500, 375)
+                    imgResize(wf, "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & fileExt, 30, 30)
+                    imgResize(wf, "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/large/" & fileExt, 500, 375)
                 End If
 
             End If
@@ -148,8 +148,8 @@ Partial Public Class AddFilesS2
 
                 f = GetIcon(thumbName, qFileType)
 
-                fi = New System.IO.FileInfo("C:\Evvofen\etc\icon\" & f)
-                workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & fileExt
+                fi = New System.IO.FileInfo("/Evvofen/etc/icon/" & f)
+                workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & fileExt
                 fi.CopyTo(workSourceFile, True)
                 fi = Nothing
             Catch x As Exception
@@ -207,7 +207,7 @@ Partial Public Class AddFilesS2
         FileName = ""
         FolderName = ""
 
-        Dim j = chemin.LastIndexOf("\")
+        Dim j = chemin.LastIndexOf("/")
         FileName = chemin.Substring(j + 1)
 
         Try

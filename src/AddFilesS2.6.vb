@@ -94,9 +94,9 @@ Partial Public Class AddFilesS2
             Cmd.Parameters.AddWithValue("@file_title", fileName)
             Cmd.Parameters.AddWithValue("@file_duration", fileDuration & "")
             Cmd.Parameters.AddWithValue("@file_path", fileFolder & "")
-            ' With fileWidth 1 and fileIcon "clip", this gives C:\Evvofen\htdocs\ & typeFolder(1)
-            ' & \thumbnail\mini\clip.jpg.
-            Cmd.Parameters.AddWithValue("@file_tn", "C:\Evvofen\htdocs\" & typeFolder(fileWidth) & "\thumbnail\mini\" & fileIcon & ".jpg")
+            ' With fileWidth 1 and fileIcon "clip", this gives /Evvofen/htdocs/ & typeFolder(1)
+            ' & /thumbnail/mini/clip.jpg.
+            Cmd.Parameters.AddWithValue("@file_tn", "/Evvofen/htdocs/" & typeFolder(fileWidth) & "/thumbnail/mini/" & fileIcon & ".jpg")
             Cmd.ExecuteNonQuery()
 
         Catch ex As Exception
@@ -135,9 +135,9 @@ Partial Public Class AddFilesS2
 
             ' On any failure, the fallback is the generic icon named after column 0 in lower case.
             ' An error here is not caught.
-            Dim fsDefault As New System.IO.FileStream("C:\Evvofen\etc\icon\icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif", IO.FileMode.Open)
+            Dim fsDefault As New System.IO.FileStream("/Evvofen/etc/icon/icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif", IO.FileMode.Open)
 
-            QFilesDataGridView.Item(8, e.RowIndex).Value = System.Drawing.Image.FromFile("C:\Evvofen\etc\icon\icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif")
+            QFilesDataGridView.Item(8, e.RowIndex).Value = System.Drawing.Image.FromFile("/Evvofen/etc/icon/icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif")
             fsDefault.Close()
 
           End Try

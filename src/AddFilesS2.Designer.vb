@@ -453,7 +453,7 @@ Partial Class AddFilesS2
         '
         'File_isstreamCheckBox
         '
-        Me.File_isstreamCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QFilesBindingSource, "file_isstream", True))
+        Me.File_isstreamCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QFilesBindingSource, "file_isstream", True))
         Me.File_isstreamCheckBox.Enabled = False
         Me.File_isstreamCheckBox.Location = New System.Drawing.Point(280, 304)
         Me.File_isstreamCheckBox.Name = "File_isstreamCheckBox"
@@ -524,7 +524,7 @@ Partial Class AddFilesS2
         '
         'File_downloadCheckBox
         '
-        Me.File_downloadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QFilesBindingSource, "file_download", True))
+        Me.File_downloadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QFilesBindingSource, "file_download", True))
         Me.File_downloadCheckBox.Enabled = False
         Me.File_downloadCheckBox.Location = New System.Drawing.Point(137, 301)
         Me.File_downloadCheckBox.Name = "File_downloadCheckBox"
@@ -1119,7 +1119,6 @@ Partial Class AddFilesS2
         '
         Me.QCatsBindingSource.DataMember = "qCats"
         Me.QCatsBindingSource.DataSource = Me.EvvofenDbDataSet
-        Me.QCatsBindingSource.Sort = "cat_title"
         '
         'EvvofenDbDataSet
         '
@@ -1136,7 +1135,6 @@ Partial Class AddFilesS2
         Me.QFilesBindingSource.DataMember = "qFiles"
         Me.QFilesBindingSource.DataSource = Me.EvvofenDbDataSet
         Me.QFilesBindingSource.Filter = "file_status=0"
-        Me.QFilesBindingSource.Sort = "file_id DESC"
         '
         'QFilesTableAdapter
         '
@@ -1282,8 +1280,10 @@ Partial Class AddFilesS2
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QCatsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EvvofenDbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.QCatsBindingSource.Sort = "cat_title"
         CType(Me.QTypesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QFilesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.QFilesBindingSource.Sort = "file_id DESC"
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

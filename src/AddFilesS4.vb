@@ -30,7 +30,7 @@ Public Class AddFilesS4
     Private Sub AddFilesS4_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         EncodingProcess = True
         ' Create and open the connection
-        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDB.mdb;"
+        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         Conn.Open()
         ' Start timers
         Timer1.Enabled = True
@@ -121,7 +121,7 @@ Public Class AddFilesS4
         workTN = Mid(targetFile, 1, workExt) & ".jpg"
         ' Detect encoded pictures size
         Try
-            Dim tmpImg As Image = Bitmap.FromFile("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & workTN)
+            Dim tmpImg As Image = Bitmap.FromFile("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & workTN)
             qFileHeight = tmpImg.Height
             qFileWidth = tmpImg.Width
             tmpImg.Dispose()
@@ -136,11 +136,11 @@ Public Class AddFilesS4
             Dim startTime
             startTime = Now
             processState = True
-            If System.IO.File.Exists("C:\Evvofen\sbin\ready") Then
-                System.IO.File.Delete("C:\Evvofen\sbin\ready")
+            If System.IO.File.Exists("/Evvofen/sbin/ready") Then
+                System.IO.File.Delete("/Evvofen/sbin/ready")
             End If
-            evvofenMediaSize = Shell(("C:\Evvofen\sbin\QWM.exe """ & workSourceFile & """ C:\Evvofen\sbin\ready" & " -o THUMB"), AppWinStyle.MinimizedFocus, False)
-            Do While System.IO.File.Exists("C:\Evvofen\sbin\ready") = False
+            evvofenMediaSize = Shell(("/Evvofen/sbin/QWM.exe """ & workSourceFile & """ /Evvofen/sbin/ready" & " -o THUMB"), AppWinStyle.MinimizedFocus, False)
+            Do While System.IO.File.Exists("/Evvofen/sbin/ready") = False
                 If DateDiff(DateInterval.Second, startTime, Now) > 5 Then
                     processState = False
                     Exit Do
@@ -149,12 +149,12 @@ Public Class AddFilesS4
             ' get a value if time out is false
             If processState Then
                 Try
-                    workUnknown = My.Computer.FileSystem.ReadAllText("C:\Evvofen\sbin\ready")
+                    workUnknown = My.Computer.FileSystem.ReadAllText("/Evvofen/sbin/ready")
                 Catch ex As Exception
                     workUnknown = ""
                 End Try
                 ' Read from qwm file
-                FileOpen(1, "C:\Evvofen\sbin\ready", OpenMode.Input)
+                FileOpen(1, "/Evvofen/sbin/ready", OpenMode.Input)
                 Try
                     workUnknown = LineInput(1)
                     workDimension = LineInput(1)
@@ -165,17 +165,17 @@ Public Class AddFilesS4
                 FileClose(1)
                 ' Use QWM value to create the thumbnail
                 If workUnknown <> "" Then
-                    evvofenMediaSize = Shell("C:\Evvofen\sbin\ffmpeg.exe " & workUnknown & " ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & workTN & """", AppWinStyle.Hide, True)
+                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe " & workUnknown & " ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & workTN & """", AppWinStyle.Hide, True)
                 End If
             End If
 
-            If System.IO.File.Exists("C:\Evvofen\sbin\ready") Then
-                System.IO.File.Delete("C:\Evvofen\sbin\ready")
+            If System.IO.File.Exists("/Evvofen/sbin/ready") Then
+                System.IO.File.Delete("/Evvofen/sbin/ready")
             End If
             ' Query for the encoding arguments
-            evvofenMediaSize = Shell(("C:\Evvofen\sbin\QWM.exe """ & workSourceFile & """ C:\Evvofen\sbin\ready"), AppWinStyle.MinimizedFocus, False)
+            evvofenMediaSize = Shell(("/Evvofen/sbin/QWM.exe """ & workSourceFile & """ /Evvofen/sbin/ready"), AppWinStyle.MinimizedFocus, False)
             startTime = Now
-            Do While System.IO.File.Exists("C:\Evvofen\sbin\ready") = False
+            Do While System.IO.File.Exists("/Evvofen/sbin/ready") = False
                 If DateDiff(DateInterval.Second, startTime, Now) > 5 Then
                     isStream = False
                     Exit Do
@@ -184,11 +184,11 @@ Public Class AddFilesS4
             ' get a value if time out is false
             If isStream Then
                 Try
-                    workUnknown = My.Computer.FileSystem.ReadAllText("C:\Evvofen\sbin\ready")
+                    workUnknown = My.Computer.FileSystem.ReadAllText("/Evvofen/sbin/ready")
                 Catch ex As Exception
                     workUnknown = ""
                 End Try
-                FileOpen(1, "C:\Evvofen\sbin\ready", OpenMode.Input)
+                FileOpen(1, "/Evvofen/sbin/ready", OpenMode.Input)
                 Try
                     workUnknown = LineInput(1)
                     workDimension = LineInput(1)
@@ -202,16 +202,16 @@ Public Class AddFilesS4
                 If workUnknown <> "" Then
                     workExt = workDimension.LastIndexOf("x")
                     workDimension = videoResize(Mid(workDimension, 1, workExt), Mid(workDimension, workExt + 2))
-                    evvofenMediaSize = Shell("C:\Evvofen\sbin\ffmpeg.exe " & workUnknown & " -s " & workDimension & " ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workFLV & """", AppWinStyle.Hide, True)
+                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe " & workUnknown & " -s " & workDimension & " ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
                 End If
             End If
         Else
             ' Flash video encoding for other formats
             ' Creating the thumbnail
-            evvofenMediaSize = Shell("C:\Evvofen\sbin\ffmpeg.exe -i """ & workSourceFile & """ -y -f singlejpeg -ss 2.001 -vframes 1 -an ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & workTN & """", AppWinStyle.Hide, True)
+            evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -y -f singlejpeg -ss 2.001 -vframes 1 -an ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & workTN & """", AppWinStyle.Hide, True)
             ' Detect encoded pictures size
             Try
-                Dim tmpImg As Image = Bitmap.FromFile("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & workTN)
+                Dim tmpImg As Image = Bitmap.FromFile("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & workTN)
                 qFileHeight = tmpImg.Height
                 qFileWidth = tmpImg.Width
                 tmpImg.Dispose()
@@ -224,49 +224,49 @@ Public Class AddFilesS4
             If workFLV = targetFile Then
                 ' no resize for a flash video file, just copy it
                 Dim filePath As New IO.FileInfo(workSourceFile)
-                filePath.CopyTo("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workFLV, True)
+                filePath.CopyTo("/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV, True)
             Else
                 workDimension = videoResize(qFileWidth, qFileHeight)
                 If Mid(workFLV, 1, 9) = "mycapture" Then
                     ' flash video resize for webcam captures
-                    evvofenMediaSize = Shell("C:\Evvofen\sbin\ffmpeg.exe -i """ & workSourceFile & """ -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -vol 1000 -ab 56 -ar 22050 -ac 2 ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workFLV & """", AppWinStyle.Hide, True)
+                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -vol 1000 -ab 56 -ar 22050 -ac 2 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
                 Else
                     ' flash video resize
-                    evvofenMediaSize = Shell("C:\Evvofen\sbin\ffmpeg.exe -i """ & workSourceFile & """ -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -ab 56 -ar 22050 -ac 2 ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workFLV & """", AppWinStyle.Hide, True)
+                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -ab 56 -ar 22050 -ac 2 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
                 End If
             End If
 
         End If
 
         ' Final test NO-STREAMING 
-        If FileLen("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workFLV) = 0 Then
+        If FileLen("/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV) = 0 Then
             isStream = False
             qFileDownload = True
         Else
             ' allow flash streaming on the file
-            evvofenMediaSize = Shell("C:\Evvofen\sbin\flvtool2.exe -U ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workFLV & """", AppWinStyle.Hide, True)
+            evvofenMediaSize = Shell("/Evvofen/sbin/flvtool2.exe -U ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
         End If
         ' Thumbnail management
-        workLargeTN = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & workTN
+        workLargeTN = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & workTN
         Try
             If FileLen(workLargeTN) = 0 Then
                 ' Pb in thumbnail creation, so we use the default picture
-                Dim filePath As String = "C:\Evvofen\etc\play_video.gif"
+                Dim filePath As String = "/Evvofen/etc/play_video.gif"
                 Dim source_File As New IO.FileInfo(filePath)
-                workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & workTN
+                workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & workTN
                 source_File.CopyTo(workSourceFile, True)
             Else
                 Try
-                    imgResize("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & workTN, "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & workTN, 120, 90)
+                    imgResize("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & workTN, "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & workTN, 120, 90)
                 Catch ex As Exception
 
                 End Try
             End If
         Catch ex As Exception
             ' Pb in thumbnail creation, so we use the default picture
-            Dim filePath As String = "C:\Evvofen\etc\play_video.gif"
+            Dim filePath As String = "/Evvofen/etc/play_video.gif"
             Dim source_File As New IO.FileInfo(filePath)
-            workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & workTN
+            workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & workTN
             source_File.CopyTo(workSourceFile, True)
         End Try
 
@@ -282,24 +282,24 @@ Public Class AddFilesS4
         workExt = targetFile.LastIndexOf(".")
         workDir = Mid(targetFile, 1, workExt) & ".flv"
         If LCase(Mid(targetFile, workExt + 2, Len(targetFile))) <> "wmX" Then
-            audioResult = Shell("C:\Evvofen\sbin\ffmpeg.exe -i """ & workSourceFile & """ -ab 56 -ar 44100 ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workDir & """", AppWinStyle.Hide, True)
+            audioResult = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -ab 56 -ar 44100 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workDir & """", AppWinStyle.Hide, True)
         Else
             ' remove the previous answer file
-            If System.IO.File.Exists("C:\Evvofen\sbin\ready") Then
-                System.IO.File.Delete("C:\Evvofen\sbin\ready")
+            If System.IO.File.Exists("/Evvofen/sbin/ready") Then
+                System.IO.File.Delete("/Evvofen/sbin/ready")
             End If
-            audioResult = Shell(("C:\Evvofen\sbin\QWM.exe """ & workSourceFile & """ C:\Evvofen\sbin\ready"), AppWinStyle.MinimizedFocus, False)
-            Do While System.IO.File.Exists("C:\Evvofen\sbin\ready") = False
+            audioResult = Shell(("/Evvofen/sbin/QWM.exe """ & workSourceFile & """ /Evvofen/sbin/ready"), AppWinStyle.MinimizedFocus, False)
+            Do While System.IO.File.Exists("/Evvofen/sbin/ready") = False
                 ' Do nothing
             Loop
             ' File may or may not be streamed, depends of ID3 tag
             Try
-                pictureOrMini = My.Computer.FileSystem.ReadAllText("C:\Evvofen\sbin\ready")
+                pictureOrMini = My.Computer.FileSystem.ReadAllText("/Evvofen/sbin/ready")
             Catch ex As Exception
                 pictureOrMini = ""
             End Try
 
-            FileOpen(1, "C:\Evvofen\sbin\ready", OpenMode.Input)
+            FileOpen(1, "/Evvofen/sbin/ready", OpenMode.Input)
             Try
                 pictureOrMini = LineInput(1)
             Catch ex As Exception
@@ -309,7 +309,7 @@ Public Class AddFilesS4
             End Try
             FileClose(1)
             If pictureOrMini <> "" Then
-                audioResult = Shell("C:\Evvofen\sbin\ffmpeg.exe " & pictureOrMini & " ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workDir & """", AppWinStyle.Hide, True)
+                audioResult = Shell("/Evvofen/sbin/ffmpeg.exe " & pictureOrMini & " ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workDir & """", AppWinStyle.Hide, True)
             End If
         End If
         ' Test for no streaming
@@ -318,15 +318,15 @@ Public Class AddFilesS4
             qFileDownload = True
         Else
             ' allow flash streaming on the file
-            audioResult = Shell("C:\Evvofen\sbin\flvtool2.exe -U ""C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & workDir & """", AppWinStyle.Hide, True)
+            audioResult = Shell("/Evvofen/sbin/flvtool2.exe -U ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workDir & """", AppWinStyle.Hide, True)
         End If
         ' mini thumbnail management
         workThumb = ""
         workExt = targetFile.LastIndexOf(".")
         workThumb = Mid(targetFile, 1, workExt) & ".jpg"
-        iconFile = "C:\Evvofen\etc\icon\icon_unknown_audio.gif"
+        iconFile = "/Evvofen/etc/icon/icon_unknown_audio.gif"
         Dim source_file2 As New IO.FileInfo(iconFile)
-        workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & workThumb
+        workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & workThumb
         Try
             source_file2.CopyTo(workSourceFile, True)
         Catch ex As Exception
@@ -345,12 +345,12 @@ Public Class AddFilesS4
         Try
             workExt = targetFile.LastIndexOf(".")
             workDir = Mid(targetFile, 1, workExt) & ".jpg"
-            imgResize("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile, "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & workDir, 120, 90)
+            imgResize("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile, "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & workDir, 120, 90)
         Catch ex As Exception
             ' the encoding process failed, so we use an error picture
-            errImgDir = "C:\Evvofen\etc\play_image.gif"
+            errImgDir = "/Evvofen/etc/play_image.gif"
             Dim source_File As New IO.FileInfo(errImgDir)
-            workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & workDir
+            workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & workDir
             source_File.CopyTo(workSourceFile, True)
             source_File = Nothing
         End Try
@@ -367,7 +367,7 @@ Public Class AddFilesS4
         targetFile = titleFormat(qFileName)
         Try
             If Not qFLV Then
-                workSourceFile = ("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile)
+                workSourceFile = ("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile)
                 If qFileMove Then
                     source_File.MoveTo(workSourceFile)
                 Else
@@ -376,17 +376,17 @@ Public Class AddFilesS4
 
             Else
                 If qFileMove Then
-                    workSourceFile = ("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile)
+                    workSourceFile = ("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile)
                     source_File.CopyTo(workSourceFile, True)
                 End If
                 ' No move but download
                 If Not qFileMove And qFileDownload Then
-                    workSourceFile = ("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile)
+                    workSourceFile = ("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile)
                     source_File.CopyTo(workSourceFile, True)
                 End If
                 ' Neither move nor download
                 If Not qFileMove And Not qFileDownload Then
-                    workSourceFile = ("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile)
+                    workSourceFile = ("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile)
                     source_File.CopyTo(workSourceFile, True)
                 End If
 
@@ -549,10 +549,10 @@ Public Class AddFilesS4
             Loop
             thumbReader.Close()
             thumbReader = Nothing
-            sourceImg = New IO.FileInfo("c:\Evvofen\etc\NotReady.jpg")
-            sourcePlay = New IO.FileInfo("c:\Evvofen\etc\icon\icon_unknown_video.gif")
-            sourceIcon = New IO.FileInfo("c:\Evvofen\etc\icon\icon_unknown_image.gif")
-            sourceFlash = New IO.FileInfo("c:\Evvofen\etc\NotReady.flv")
+            sourceImg = New IO.FileInfo("/Evvofen/etc/NotReady.jpg")
+            sourcePlay = New IO.FileInfo("/Evvofen/etc/icon/icon_unknown_video.gif")
+            sourceIcon = New IO.FileInfo("/Evvofen/etc/icon/icon_unknown_image.gif")
+            sourceFlash = New IO.FileInfo("/Evvofen/etc/NotReady.flv")
             qFileSourceFlash = ""
             qFileSourceImg = ""
             Sql = "SELECT type_id, file_name, file_size FROM qFiles WHERE file_status=2 ;"
@@ -575,18 +575,18 @@ Public Class AddFilesS4
 
                 ' Placeholder flash video while encoding
                 If qFileType = 1 Or qFileType = 2 Then
-                    workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & qFileSourceFlash
+                    workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & qFileSourceFlash
                     sourceFlash.CopyTo(workSourceFile, True)
                 End If
 
                 ' Placeholder thumbnail for videos
                 If qFileType = 1 Then
-                    workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & qFileSourceImg
+                    workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & qFileSourceImg
                     sourceImg.CopyTo(workSourceFile, True)
                 End If
                 ' Placeholder thumbnail for images
                 If qFileType = 3 Then
-                    workSourceFile = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & qFileSourceImg
+                    workSourceFile = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & qFileSourceImg
                     sourceImg.CopyTo(workSourceFile, True)
                 End If
                 ' Numbering files by type for evaluating global Sync Size
@@ -680,40 +680,40 @@ Public Class AddFilesS4
                             If Not isStream Then
                                 Try
                                     ' If the file exists, delete it
-                                    If System.IO.File.Exists("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile) Then
-                                        System.IO.File.Delete("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile)
+                                    If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile) Then
+                                        System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile)
                                     End If
                                 Catch ex As Exception
 
                                 End Try
                                 Try
                                     ' If the flash file exists, delete it
-                                    If System.IO.File.Exists("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & qFileSourceFlash) Then
-                                        System.IO.File.Delete("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\flv\" & qFileSourceFlash)
+                                    If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & qFileSourceFlash) Then
+                                        System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & qFileSourceFlash)
                                     End If
                                 Catch ex As Exception
 
                                 End Try
                                 ' Delete the large thumb file
                                 Try
-                                    If System.IO.File.Exists("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\Large" & qFileSourceImg) Then
-                                        System.IO.File.Delete("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\Large" & qFileSourceImg)
+                                    If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/Large" & qFileSourceImg) Then
+                                        System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/Large" & qFileSourceImg)
                                     End If
                                 Catch ex As Exception
 
                                 End Try
                                 Try
                                     ' delete the thumbnail
-                                    If System.IO.File.Exists("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & qFileSourceImg) Then
-                                        System.IO.File.Delete("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & qFileSourceImg)
+                                    If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & qFileSourceImg) Then
+                                        System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & qFileSourceImg)
                                     End If
                                 Catch ex As Exception
 
                                 End Try
                                 Try
                                     ' delete the mini thumbnail
-                                    If System.IO.File.Exists("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & qFileSourceImg) Then
-                                        System.IO.File.Delete("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\mini\" & qFileSourceImg)
+                                    If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & qFileSourceImg) Then
+                                        System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/mini/" & qFileSourceImg)
                                     End If
                                 Catch ex As Exception
 
@@ -724,8 +724,8 @@ Public Class AddFilesS4
                             If Not qFileMove And Not qFileDownload Then
                                 Try
                                     ' If the file exists, delete it
-                                    If System.IO.File.Exists("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile) Then
-                                        System.IO.File.Delete("c:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile)
+                                    If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile) Then
+                                        System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile)
                                     End If
                                 Catch ex As Exception
                                     ' Do nothing
@@ -740,8 +740,8 @@ Public Class AddFilesS4
                         If EvvofenState > 0 Then
                             ' Store file to synchronize
                             uploadExists = False
-                            If System.IO.File.Exists("C:\Evvofen\tmp\upload.tmp") Then uploadExists = True
-                            My.Computer.FileSystem.WriteAllText("C:\Evvofen\tmp\upload.tmp", (qFileID & vbCrLf), True, System.Text.Encoding.ASCII)
+                            If System.IO.File.Exists("/Evvofen/tmp/upload.tmp") Then uploadExists = True
+                            My.Computer.FileSystem.WriteAllText("/Evvofen/tmp/upload.tmp", (qFileID & vbCrLf), True, System.Text.Encoding.ASCII)
                         End If
                         ' Mark the file as processed
                         Sql = "UPDATE qFiles SET file_status=1, file_selected=true, file_target=?, file_isstream=?, file_height=?, file_width=?, file_download=? WHERE file_id=?;"
@@ -782,7 +782,7 @@ Public Class AddFilesS4
                     If qFileType = 1 Or qFileType = 2 Then
 
                         Try
-                            targetWork = "C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\" & targetFile
+                            targetWork = "/Evvofen/htdocs/" & typeFolder(qFileType) & "/" & targetFile
                             ' only if file exists
                             If System.IO.File.Exists(targetWork) Then
                                 System.IO.File.Delete(targetWork)
@@ -795,7 +795,7 @@ Public Class AddFilesS4
                     If qFileType = 1 Then
 
                         Try
-                            tmpWork = "C:\Evvofen\tmp\" & targetFile
+                            tmpWork = "/Evvofen/tmp/" & targetFile
                             ' only if file exists
                             If System.IO.File.Exists(tmpWork) Then
                                 System.IO.File.Delete(tmpWork)
@@ -806,8 +806,8 @@ Public Class AddFilesS4
                     End If
                     ' Delete the large thumb file
                     Try
-                        If System.IO.File.Exists("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & qFileSourceImg) Then
-                            System.IO.File.Delete("C:\Evvofen\htdocs\" & typeFolder(qFileType) & "\thumbnail\" & "Large" & qFileSourceImg)
+                        If System.IO.File.Exists("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & qFileSourceImg) Then
+                            System.IO.File.Delete("/Evvofen/htdocs/" & typeFolder(qFileType) & "/thumbnail/" & "Large" & qFileSourceImg)
                         End If
                     Catch ex As Exception
 
@@ -833,8 +833,8 @@ Public Class AddFilesS4
     End Function
     Public Sub synchroTmp(ByVal eWorker, ByVal ePar)
         Dim line As String
-        If System.IO.File.Exists("C:\Evvofen\tmp\upload.tmp") Then
-            FileOpen(1, "C:\Evvofen\tmp\upload.tmp", OpenMode.Input)
+        If System.IO.File.Exists("/Evvofen/tmp/upload.tmp") Then
+            FileOpen(1, "/Evvofen/tmp/upload.tmp", OpenMode.Input)
             ' Working size update for total files + sub files size
             totalSize = subTotalSize
             actualSize = 0
@@ -851,8 +851,8 @@ Public Class AddFilesS4
                 MsgBox("Synchronize error !")
             End Try
             Try
-                If System.IO.File.Exists("C:\Evvofen\tmp\upload.tmp") Then
-                    System.IO.File.Delete("C:\Evvofen\tmp\upload.tmp")
+                If System.IO.File.Exists("/Evvofen/tmp/upload.tmp") Then
+                    System.IO.File.Delete("/Evvofen/tmp/upload.tmp")
                 End If
             Catch ex As Exception
                 ' Do Nothing

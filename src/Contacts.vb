@@ -43,7 +43,7 @@ Public Class Contacts
     End Sub
 
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
-        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         Conn.Open()
         SQL = "DELETE FROM qContacts WHERE con_id=?;"
         Cmd = New OleDbCommand(SQL, Conn)

@@ -22,7 +22,7 @@ Partial Public Class ManageFiles
         Me.QCatsTableAdapter.Fill(Me.EvvofenDbDataSet.qCats)
         ' The Jet 4.0 OLE DB provider is only available to 32-bit processes. This connection stays
         ' open and is used here only for the type lookup.
-        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         Conn.Open()
         loadHelp()
         Sql = "SELECT type_id, type_text FROM qTypes;"

@@ -72,7 +72,7 @@ Partial Public Class ManageFiles
                 If typeId = 1 Then
                     Dim pos As Integer = filePath.LastIndexOf(".")
                     If fileDownload.Checked = True Then
-                        filePath = "c:\Evvofen\htdocs\video\" & fileTarget.Text
+                        filePath = "/Evvofen/htdocs/Video/" & fileTarget.Text
                     End If
 
 
@@ -141,7 +141,7 @@ Partial Public Class ManageFiles
                     Panel2.BringToFront()
                     fileDuration.Visible = False
 
-                    filePath = "c:\Evvofen\htdocs\image\" & fileTarget.Text
+                    filePath = "/Evvofen/htdocs/Image/" & fileTarget.Text
 
                     Try
                         PictureBox1.ImageLocation = filePath
@@ -153,7 +153,7 @@ Partial Public Class ManageFiles
                 End If
                 If typeId = 4 Then
                     If isBlank = False Then
-                        filePath = "c:\Evvofen\htdocs\Other\" & fileTarget.Text
+                        filePath = "/Evvofen/htdocs/Other/" & fileTarget.Text
                     End If
                     ' The tag carries the full path that appBtn_Click starts.
                     appBtn.Tag = filePath
@@ -183,7 +183,7 @@ Partial Public Class ManageFiles
         fla = New AxShockwaveFlash
         Controls.Add(fla)
         fla.Show()
-        fla.LoadMovie(0, "c:\Evvofen\sbin\evvofenPlayer.swf")
+        fla.LoadMovie(0, "/Evvofen/sbin/evvofenPlayer.swf")
 
         fla.FlashVars = fileLink
         fla.Parent = PanelSwf

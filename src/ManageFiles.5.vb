@@ -138,7 +138,7 @@ Partial Public Class ManageFiles
             Dim file_name = Mid(file_target, 1, sLastChar)
             'delete files from htdocs
             If type_id = 4 Then 'album
-                Dim urlToDel = "c:\Evvofen\htdocs\Other\" & file_target
+                Dim urlToDel = "/Evvofen/htdocs/Other/" & file_target
                 ' Each file has its own Try, so a missing or locked copy does not stop the
                 ' remaining deletes or the database delete.
                 Try
@@ -147,7 +147,7 @@ Partial Public Class ManageFiles
                     End If
                 Catch ex As Exception
                 End Try
-                urlToDel = "c:\Evvofen\htdocs\Other\thumbnail\" & file_name & ".jpg"
+                urlToDel = "/Evvofen/htdocs/Other/thumbnail/" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel) Then
                         File.Delete(urlToDel)
@@ -156,33 +156,33 @@ Partial Public Class ManageFiles
                 End Try
             ElseIf type_id = 1 Then 'video
                 If file_download Then
-                    Dim urlToDel = "c:\Evvofen\htdocs\Video\" & file_target
+                    Dim urlToDel = "/Evvofen/htdocs/Video/" & file_target
                     If File.Exists(urlToDel) Then
                         File.Delete(urlToDel)
                     End If
                 End If
-                Dim urlToDel1 = "c:\Evvofen\htdocs\Video\flv\" & file_name & ".flv"
+                Dim urlToDel1 = "/Evvofen/htdocs/Video/flv/" & file_name & ".flv"
                 Try
                     If File.Exists(urlToDel1) Then
                         File.Delete(urlToDel1)
                     End If
                 Catch
                 End Try
-                Dim urlToDel2 = "c:\Evvofen\htdocs\Video\thumbnail\mini\" & file_name & ".jpg"
+                Dim urlToDel2 = "/Evvofen/htdocs/Video/thumbnail/mini/" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel2) Then
                         File.Delete(urlToDel2)
                     End If
                 Catch
                 End Try
-                Dim urlToDel3 = "c:\Evvofen\htdocs\Video\thumbnail\Large" & file_name & ".jpg"
+                Dim urlToDel3 = "/Evvofen/htdocs/Video/thumbnail/Large" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel3) Then
                         File.Delete(urlToDel3)
                     End If
                 Catch
                 End Try
-                Dim urlToDel4 = "c:\Evvofen\htdocs\Video\thumbnail\" & file_name & ".jpg"
+                Dim urlToDel4 = "/Evvofen/htdocs/Video/thumbnail/" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel4) Then
                         File.Delete(urlToDel4)
@@ -191,7 +191,7 @@ Partial Public Class ManageFiles
                 End Try
             ElseIf type_id = 2 Then 'audio
                 If file_download Then
-                    Dim urlToDel = "c:\Evvofen\htdocs\Audio\" & file_target
+                    Dim urlToDel = "/Evvofen/htdocs/Audio/" & file_target
                     Try
                         If File.Exists(urlToDel) Then
                             File.Delete(urlToDel)
@@ -201,7 +201,7 @@ Partial Public Class ManageFiles
                 End If
                 sLastChar = file_target.LastIndexOf(".")
                 file_name = Mid(file_target, 1, sLastChar)
-                Dim urlToDel1 = "c:\Evvofen\htdocs\Video\flv\" & file_target & ".flv"
+                Dim urlToDel1 = "/Evvofen/htdocs/Video/flv/" & file_target & ".flv"
                 Try
                     If File.Exists(urlToDel1) Then
                         File.Delete(urlToDel1)
@@ -209,28 +209,28 @@ Partial Public Class ManageFiles
                 Catch
                 End Try
             ElseIf type_id = 3 Then     'image
-                Dim urlToDel = "c:\Evvofen\htdocs\Image\" & file_target
+                Dim urlToDel = "/Evvofen/htdocs/Image/" & file_target
                 Try
                     If File.Exists(urlToDel) Then
                         File.Delete(urlToDel)
                     End If
                 Catch
                 End Try
-                Dim urlToDel1 = "c:\Evvofen\htdocs\Image\thumbnail\" & file_name & ".jpg"
+                Dim urlToDel1 = "/Evvofen/htdocs/Image/thumbnail/" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel1) Then
                         File.Delete(urlToDel1)
                     End If
                 Catch
                 End Try
-                Dim urlToDel2 = "c:\Evvofen\htdocs\Image\thumbnail\large\" & file_name & ".jpg"
+                Dim urlToDel2 = "/Evvofen/htdocs/Image/thumbnail/large/" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel2) Then
                         File.Delete(urlToDel2)
                     End If
                 Catch
                 End Try
-                Dim urlToDel3 = "c:\Evvofen\htdocs\Image\thumbnail\mini\" & file_name & ".jpg"
+                Dim urlToDel3 = "/Evvofen/htdocs/Image/thumbnail/mini/" & file_name & ".jpg"
                 Try
                     If File.Exists(urlToDel3) Then
                         File.Delete(urlToDel3)

@@ -578,7 +578,7 @@ Partial Class ManageFiles
         '
         'Cat_upDatedCheckBox
         '
-        Me.Cat_upDatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_upDated", True))
+        Me.Cat_upDatedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_upDated", True))
         Me.Cat_upDatedCheckBox.Location = New System.Drawing.Point(147, 456)
         Me.Cat_upDatedCheckBox.Name = "Cat_upDatedCheckBox"
         Me.Cat_upDatedCheckBox.Size = New System.Drawing.Size(10, 24)
@@ -624,7 +624,7 @@ Partial Class ManageFiles
         '
         'CheckBox1
         '
-        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_IsOnLine", True))
+        Me.CheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_IsOnLine", True))
         Me.CheckBox1.Enabled = False
         Me.CheckBox1.Location = New System.Drawing.Point(6, 106)
         Me.CheckBox1.Name = "CheckBox1"
@@ -633,7 +633,7 @@ Partial Class ManageFiles
         '
         'Cat_autoPlayViewerCheckBox1
         '
-        Me.Cat_autoPlayViewerCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_autoPlayViewer", True))
+        Me.Cat_autoPlayViewerCheckBox1.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_autoPlayViewer", True))
         Me.Cat_autoPlayViewerCheckBox1.Location = New System.Drawing.Point(6, 10)
         Me.Cat_autoPlayViewerCheckBox1.Name = "Cat_autoPlayViewerCheckBox1"
         Me.Cat_autoPlayViewerCheckBox1.Size = New System.Drawing.Size(38, 24)
@@ -641,7 +641,7 @@ Partial Class ManageFiles
         '
         'Cat_IsOnLineCheckBox
         '
-        Me.Cat_IsOnLineCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_IsOnLine", True))
+        Me.Cat_IsOnLineCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_IsOnLine", True))
         Me.Cat_IsOnLineCheckBox.Location = New System.Drawing.Point(6, 84)
         Me.Cat_IsOnLineCheckBox.Name = "Cat_IsOnLineCheckBox"
         Me.Cat_IsOnLineCheckBox.Size = New System.Drawing.Size(30, 24)
@@ -649,7 +649,7 @@ Partial Class ManageFiles
         '
         'Cat_autoPlayViewerCheckBox
         '
-        Me.Cat_autoPlayViewerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_autoPlayViewer", True))
+        Me.Cat_autoPlayViewerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_autoPlayViewer", True))
         Me.Cat_autoPlayViewerCheckBox.Location = New System.Drawing.Point(6, 51)
         Me.Cat_autoPlayViewerCheckBox.Name = "Cat_autoPlayViewerCheckBox"
         Me.Cat_autoPlayViewerCheckBox.Size = New System.Drawing.Size(27, 24)
@@ -657,7 +657,7 @@ Partial Class ManageFiles
         '
         'Cat_audioInImageCheckBox
         '
-        Me.Cat_audioInImageCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_audioInImage", True))
+        Me.Cat_audioInImageCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_audioInImage", True))
         Me.Cat_audioInImageCheckBox.Location = New System.Drawing.Point(6, 31)
         Me.Cat_audioInImageCheckBox.Name = "Cat_audioInImageCheckBox"
         Me.Cat_audioInImageCheckBox.Size = New System.Drawing.Size(36, 24)
@@ -688,7 +688,7 @@ Partial Class ManageFiles
         '
         'Cat_protectedCheckBox
         '
-        Me.Cat_protectedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QCatsBindingSource, "cat_protected", True))
+        Me.Cat_protectedCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_protected", True))
         Me.Cat_protectedCheckBox.Enabled = False
         Me.Cat_protectedCheckBox.Location = New System.Drawing.Point(6, 129)
         Me.Cat_protectedCheckBox.Name = "Cat_protectedCheckBox"
@@ -1890,7 +1890,6 @@ Partial Class ManageFiles
         '
         Me.QCatsBindingSource.DataMember = "qCats"
         Me.QCatsBindingSource.DataSource = Me.EvvofenDbDataSet
-        Me.QCatsBindingSource.Sort = "cat_title"
         '
         'EvvofenDbDataSet
         '
@@ -2087,6 +2086,7 @@ Partial Class ManageFiles
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QCatsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EvvofenDbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.QCatsBindingSource.Sort = "cat_title"
         CType(Me.QTypesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QCatListBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QFilesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()

@@ -2,7 +2,6 @@ Imports System
 Imports System.Data.OleDb
 Imports System.Runtime.InteropServices
 Imports System.IO
-Imports System.IO.File
 Imports System.Net
 Imports System.Web
 Imports System.Xml
@@ -65,10 +64,10 @@ Module PublicModule
 
     Public Sub Save_qSettings()
         Dim x As New XmlSerializer(GetType(qSettings))
-        Dim path = "c:\Evvofen\param.xml"
+        Dim path = "/Evvofen/param.xml"
         ' FileMode.Create truncates an existing file, so the settings are fully rewritten on every
         ' save.
-        Dim wstream As Stream = File.Open("c:\Evvofen\etc\qSettings.xml", FileMode.Create, FileAccess.Write)
+        Dim wstream As Stream = File.Open("/Evvofen/etc/qSettings.xml", FileMode.Create, FileAccess.Write)
         x.Serialize(wstream, mySettings)
         wstream.Close()
     End Sub
@@ -76,11 +75,11 @@ Module PublicModule
 
     ''' <summary>
     ''' A missing file is created from the current mySettings values instead of being read. The
-    ''' folder c:\Evvofen\etc must already exist.
+    ''' folder /Evvofen/etc must already exist.
     ''' </summary>
     Public Sub Load_qSettings()
         Dim x As New XmlSerializer(GetType(qSettings))
-        Dim sFile = "c:\Evvofen\etc\qSettings.xml"
+        Dim sFile = "/Evvofen/etc/qSettings.xml"
         If Not File.Exists(sFile) Then
             Save_qSettings()
         Else
@@ -98,9 +97,9 @@ Module PublicModule
     Public Function startQserver()
         Dim proc() As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessesByName("EvvofenServer")
         If proc.Length = 0 Then
-            startQserver = Shell("C:\Evvofen\sbin\EvvofenServer.exe -f C:\Evvofen\etc\evvofen.conf -m C:\Evvofen\lib", vbHide)
+            startQserver = Shell("/Evvofen/sbin/EvvofenServer.exe -f /Evvofen/etc/evvofen.conf -m /Evvofen/lib", vbHide)
             QuickMailS2.NotifyIcon1.Text = "Evvofen is ON " & myIP & ":" & myPort & " (" & myLocalIP & ")"
-            Dim iconOn As New Icon("c:\Evvofen\evvofen.ico")
+            Dim iconOn As New Icon("/Evvofen/evvofen.ico")
             QuickMailS2.NotifyIcon1.Icon = iconOn
             startQserver = Nothing
 
@@ -135,7 +134,7 @@ Module PublicModule
             End If
         Next
         QuickMailS2.NotifyIcon1.Text = "Evvofen is OFF"
-        Dim iconOff As New Icon("c:\Evvofen\stop-evvofen.ico")
+        Dim iconOff As New Icon("/Evvofen/stop-evvofen.ico")
         QuickMailS2.NotifyIcon1.Icon = iconOff
         QuickMailS2.sendBtn.Enabled = False
         QuickMailS2.QSkinsDataGridView.Enabled = False
@@ -259,7 +258,7 @@ Module PublicModule
                     Dim dbConn As New OleDbConnection
                     Dim dbCmd As OleDbCommand
                     Dim sqlQuery As String
-                    dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDB.mdb;"
+                    dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
                     dbConn.Open()
                     sqlQuery = "UPDATE qAdmin" & _
                         " SET admin_ip=?" & _
@@ -439,7 +438,7 @@ Module PublicModule
         ' whole name is looked up.
         idx = fileName.LastIndexOf(".")
         fileExt = fileName.Substring(idx + 1)
-        theConnection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        theConnection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         theConnection.Open()
         theQuery = "SELECT ext_icon FROM qFileExt WHERE ext_ext=?;"
         cmdTest = New OleDbCommand(theQuery, theConnection)
@@ -542,7 +541,7 @@ Module PublicModule
         hasImage = "False"
         hasOther = "False"
         conn = New OleDbConnection
-        conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         conn.Open()
 
         ' With onlyQVF the feed files are left untouched. The four queries then only decide the
@@ -554,7 +553,7 @@ Module PublicModule
             cmd = New OleDbCommand(SQL, conn)
             cmd.Parameters.AddWithValue("@cat_id", catId)
             datareader = cmd.ExecuteReader()
-            filegenXML = "C:\Evvofen\htdocs\Viewer\v" & catId & ".xml"
+            filegenXML = "/Evvofen/htdocs/Viewer/v" & catId & ".xml"
             If datareader.HasRows Then
                 xmlResult = "<?xml version='1.0' encoding='UTF-8'?>" & vbNewLine
                 xmlResult = xmlResult & "  <trackList>" & vbNewLine
@@ -599,7 +598,7 @@ Module PublicModule
                 ' remotely so the viewer never lists stale items. File.Delete does nothing if the
                 ' file is already gone. In state 2 the "D" action deletes the cloud object built
                 ' from the same path.
-                filegenXML = "C:\Evvofen\htdocs\Viewer\v" & catId & ".xml"
+                filegenXML = "/Evvofen/htdocs/Viewer/v" & catId & ".xml"
                 System.IO.File.Delete(filegenXML)
                 If EvvofenState = 1 Then
                     ftpHost.Delete("v" & catId & ".xml")
@@ -616,7 +615,7 @@ Module PublicModule
             cmd = New OleDbCommand(SQL, conn)
             cmd.Parameters.AddWithValue("@cat_id", catId)
             dataReader2 = cmd.ExecuteReader()
-            filegenXML = "C:\Evvofen\htdocs\Viewer\a" & catId & ".xml"
+            filegenXML = "/Evvofen/htdocs/Viewer/a" & catId & ".xml"
             If dataReader2.HasRows Then
                 xmlResult = "<?xml version='1.0' encoding='UTF-8'?>" & vbNewLine
                 xmlResult = xmlResult & "  <trackList>" & vbNewLine
@@ -643,7 +642,7 @@ Module PublicModule
                 End If
                 hasAudio = "true"
             Else
-                System.IO.File.Delete("C:\Evvofen\htdocs\Viewer\a" & catId & ".xml")
+                System.IO.File.Delete("/Evvofen/htdocs/Viewer/a" & catId & ".xml")
                 If EvvofenState = 1 Then
                     ftpHost.Delete("a" & catId & ".xml")
                 ElseIf EvvofenState = 2 Then
@@ -659,7 +658,7 @@ Module PublicModule
             cmd = New OleDbCommand(SQL, conn)
             cmd.Parameters.AddWithValue("@cat_id", catId)
             dataReader3 = cmd.ExecuteReader()
-            filegenXML = "C:\Evvofen\htdocs\Viewer\i" & catId & ".xml"
+            filegenXML = "/Evvofen/htdocs/Viewer/i" & catId & ".xml"
             If dataReader3.HasRows Then
                 xmlResult = "<?xml version='1.0' encoding='UTF-8'?>" & vbNewLine
                 xmlResult = xmlResult & " <gallery>" & vbNewLine
@@ -689,7 +688,7 @@ Module PublicModule
                 End If
                 hasImage = "true"
             Else
-                System.IO.File.Delete("C:\Evvofen\htdocs\Viewer\i" & catId & ".xml")
+                System.IO.File.Delete("/Evvofen/htdocs/Viewer/i" & catId & ".xml")
                 If EvvofenState = 1 Then
                     ftpHost.Delete("i" & catId & ".xml")
                 ElseIf EvvofenState = 2 Then
@@ -704,7 +703,7 @@ Module PublicModule
             cmd = New OleDbCommand(SQL, conn)
             cmd.Parameters.AddWithValue("@cat_id", catId)
             dataReader4 = cmd.ExecuteReader()
-            filegenXML = "C:\Evvofen\htdocs\Viewer\o" & catId & ".xml"
+            filegenXML = "/Evvofen/htdocs/Viewer/o" & catId & ".xml"
             If dataReader4.HasRows Then
                 xmlResult = "<?xml version='1.0' encoding='UTF-8'?>" & vbNewLine
                 xmlResult = xmlResult & " <playlist version='1' xmlns='http://xspf.org/ns/0/'>" & vbNewLine
@@ -734,7 +733,7 @@ Module PublicModule
                 End If
                 hasOther = "true"
             Else
-                System.IO.File.Delete("C:\Evvofen\htdocs\Viewer\o" & catId & ".xml")
+                System.IO.File.Delete("/Evvofen/htdocs/Viewer/o" & catId & ".xml")
                 If EvvofenState = 1 Then
                     ftpHost.Delete("o" & catId & ".xml")
                 ElseIf EvvofenState = 2 Then
@@ -864,7 +863,7 @@ Module PublicModule
             xmlResult = xmlResult & EvvofenState & vbNewLine
             xmlResult = xmlResult & EvvofenState & vbNewLine
             xmlResult = Replace(xmlResult, "&", "&amp;")
-            filegenXML = "C:\Evvofen\htdocs\Viewer\qv" & catId & ".qvf"
+            filegenXML = "/Evvofen/htdocs/Viewer/qv" & catId & ".qvf"
             My.Computer.FileSystem.WriteAllText(filegenXML, xmlResult, False, System.Text.Encoding.UTF8)
             If EvvofenState = 1 Then
                 ftpHost.UploadFile(filegenXML, "qv" & catId & ".qvf", FtpConnection.StreamModes.Binary)
@@ -896,7 +895,7 @@ Module PublicModule
         Dim dbConn As New OleDbConnection
         Dim dbCmd As OleDbCommand
         Dim checkR = False
-        dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         dbConn.Open()
         dbCmd = New OleDbCommand(mySQL, dbConn)
         Try
@@ -1035,7 +1034,7 @@ Module PublicModule
         End If
 
         ' Ouvre Ma Connection
-        conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         conn.Open()
 
         ' Récupération des fichiers à synchroniser
@@ -1068,7 +1067,7 @@ Module PublicModule
                         ' ----------------------------
                         ' FLV
                         sourceFile = fileWithoutExt & ".flv"
-                        filename = "c:\Evvofen\htdocs\Video\flv\" & sourceFile
+                        filename = "/Evvofen/htdocs/Video/flv/" & sourceFile
                         If EvvofenState = 1 Then
                             ' The remote name passed to UploadFile carries no folder, so the
                             ' ChangeWorkDir just before each upload is what picks the target
@@ -1089,7 +1088,7 @@ Module PublicModule
                         ' Miniature
                         ' ----------------------------
                         sourceFile = fileWithoutExt & ".jpg"
-                        filename = "c:\Evvofen\htdocs\Video\thumbnail\" & sourceFile
+                        filename = "/Evvofen/htdocs/Video/thumbnail/" & sourceFile
                         If EvvofenState = 1 Then
                             ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Video/thumbnail")
                             ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1101,7 +1100,7 @@ Module PublicModule
                         ' Mini Miniature
                         ' ----------------------------
                         sourceFile = fileWithoutExt & ".jpg"
-                        filename = "c:\Evvofen\htdocs\Video\thumbnail\mini\" & sourceFile
+                        filename = "/Evvofen/htdocs/Video/thumbnail/mini/" & sourceFile
                         If EvvofenState = 1 Then
                             ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Video/thumbnail/mini")
                             ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1116,7 +1115,7 @@ Module PublicModule
                         ' FLV
                         If Not initializeFiles Then
                             sourceFile = fileWithoutExt & ".flv"
-                            filename = "c:\Evvofen\htdocs\Audio\flv\" & sourceFile
+                            filename = "/Evvofen/htdocs/Audio/flv/" & sourceFile
                             If EvvofenState = 1 Then
                                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Audio/flv")
                                 ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1128,7 +1127,7 @@ Module PublicModule
                             ' Miniature
                             ' ----------------------------
                             sourceFile = fileWithoutExt & ".jpg"
-                            filename = "c:\Evvofen\htdocs\Audio\thumbnail\mini\" & sourceFile
+                            filename = "/Evvofen/htdocs/Audio/thumbnail/mini/" & sourceFile
                             If EvvofenState = 1 Then
                                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Audio/thumbnail/mini")
                                 ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1144,7 +1143,7 @@ Module PublicModule
                         ' IMAGE
                         If Not initializeFiles Then
                             sourceFile = filename
-                            filename = "c:\Evvofen\htdocs\Image\" & sourceFile
+                            filename = "/Evvofen/htdocs/Image/" & sourceFile
                             If EvvofenState = 1 Then
                                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Image")
                                 ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1157,7 +1156,7 @@ Module PublicModule
                         ' MIniature
                         ' --------------------------
                         sourceFile = fileWithoutExt & ".jpg"
-                        filename = "c:\Evvofen\htdocs\Image\thumbnail\" & sourceFile
+                        filename = "/Evvofen/htdocs/Image/thumbnail/" & sourceFile
                         If EvvofenState = 1 Then
                             ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Image/thumbnail")
                             ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1170,7 +1169,7 @@ Module PublicModule
                             ' GrandeMiniature
                             ' --------------------------
                             sourceFile = fileWithoutExt & ".jpg"
-                            filename = "c:\Evvofen\htdocs\Image\thumbnail\large\" & sourceFile
+                            filename = "/Evvofen/htdocs/Image/thumbnail/large/" & sourceFile
                             If EvvofenState = 1 Then
                                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Image/thumbnail/large")
                                 ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1183,7 +1182,7 @@ Module PublicModule
                         ' Mini Miniature
                         ' --------------------------
                         sourceFile = fileWithoutExt & ".jpg"
-                        filename = "c:\Evvofen\htdocs\Image\thumbnail\mini\" & sourceFile
+                        filename = "/Evvofen/htdocs/Image/thumbnail/mini/" & sourceFile
                         If EvvofenState = 1 Then
                             ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Image/thumbnail/mini")
                             ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1200,7 +1199,7 @@ Module PublicModule
                             ' Fichier
                             sourceFile = filename
 
-                            filename = "c:\Evvofen\htdocs\Other\" & sourceFile
+                            filename = "/Evvofen/htdocs/Other/" & sourceFile
                             If EvvofenState = 1 Then
                                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Other")
                                 ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1212,7 +1211,7 @@ Module PublicModule
                             ' Miniature
                             ' ----------------------------
                             sourceFile = fileWithoutExt & ".jpg"
-                            filename = "c:\Evvofen\htdocs\Other\thumbnail\mini\" & sourceFile
+                            filename = "/Evvofen/htdocs/Other/thumbnail/mini/" & sourceFile
                             If EvvofenState = 1 Then
                                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Other/thumbnail/mini")
                                 ftpHost.UploadFile(filename, sourceFile, FtpConnection.StreamModes.Binary)
@@ -1244,7 +1243,7 @@ Module PublicModule
         If albumProcess = True Then
 
             ' Get All pcr Files in /Viewer dir
-            Dim dir As New IO.DirectoryInfo("c:\Evvofen\htdocs\Viewer")
+            Dim dir As New IO.DirectoryInfo("/Evvofen/htdocs/Viewer")
             ' This assigns rather than appends, so the per-file log built above is replaced here.
             workLog = "Synchronizing albums..."
             If EvvofenState = 1 Then
@@ -1343,7 +1342,7 @@ Module PublicModule
     ''' Action "C" uploads the local file to the qdrive bucket under myKey, and "D" deletes the
     ''' object with the same name. Any other value does nothing.
     ''' </summary>
-    Public Sub qdUploadFile(ByVal filePath As Object, ByVal action)
+    Public Sub qdUploadFile(ByVal filePath As Object, ByVal action As Object)
 
         Dim objBucket As String
         Dim strMyaccountid As String
@@ -1373,13 +1372,13 @@ Module PublicModule
     Private Function GetObjectName(ByVal bucketname As String, ByVal filename As String, ByVal id_customer As String) As String
         Dim str As String
         str = "/" & bucketname & "/" & id_customer & "/"
-        Dim minpath As String = "c:\evvofen\htdocs\"
-        ' The local root is stripped by length only. "c:\evvofen\htdocs\" is 19 characters, so
-        ' Mid starts at character 20 whatever the prefix actually says. For
-        ' c:\Evvofen\htdocs\Video\flv\a.flv, bucket qdrive and customer K the result is
+        Dim minpath As String = "/Evvofen/htdocs/"
+        ' The local root is stripped by length only. "/Evvofen/htdocs/" is 16 characters, so
+        ' Mid starts at character 17 whatever the prefix actually says. For
+        ' /Evvofen/htdocs/Video/flv/a.flv, bucket qdrive and customer K the result is
         ' /qdrive/K/Video/flv/a.flv. Callers must pass paths under that root.
         str &= Mid(filename, minpath.Length + 1, filename.Length - minpath.Length)
-        str = str.Replace("\", "/")
+        str = str.Replace("/", "/")
         Return str
     End Function
     Private Function CreateEvvofenObject(ByVal bucketname As String, ByVal filename As String, ByVal id_customer As String, ByVal mtype As String) As S3Controller.S3TransactionResult
@@ -1562,7 +1561,7 @@ Module PublicModule
                 ' "Local Settings" nor "All Users" is taken as the base for the Thunderbird
                 ' profiles.
                 If ((profilePath.IndexOf("Application Data") <> -1) And (profilePath.IndexOf("Local Settings") = -1) And (profilePath.IndexOf("All Users") = -1)) Then
-                    profilePath = profilePath & "\Thunderbird\Profiles\"
+                    profilePath = profilePath & "/Thunderbird/Profiles/"
                     Exit For
                 End If
             Next
@@ -1577,7 +1576,7 @@ Module PublicModule
                     If profilePath.IndexOf("default") <> -1 Then
 
                         ' Valid Profile Found
-                        profilePath = profilePath & "\prefs.js"
+                        profilePath = profilePath & "/prefs.js"
                         Try
 
                             ' Search SMTP

@@ -48,6 +48,7 @@ Partial Public Class QuickMailS2
 
     Private Sub QuickMailS2_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
         Try
+            Load_qSettings()
             If mySettings.evvofenOnStart Then
                 Me.Hide()
             Else
@@ -61,7 +62,7 @@ Partial Public Class QuickMailS2
         Me.QCatsTableAdapter.Fill(Me.EvvofenDbDataSet.qCats)
         QCatsBindingSource.Sort = "cat_title"
         ' Connexion a la DB
-        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+        Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         Conn.Open()
         ' If the settings read below fails, qKey stays DBNull. Startup then treats the user as not
         ' signed in and opens SignIn.

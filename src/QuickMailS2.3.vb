@@ -16,22 +16,22 @@ Partial Public Class QuickMailS2
 
         ' Shell returns right after starting regsvr32 without waiting, so registration may still
         ' be running when the next steps execute; /s suppresses its dialogs.
-        regs = Shell("regsvr32 /s  C:\Evvofen\sbin\WABACCESS.dll", AppWinStyle.MinimizedFocus)
+        regs = Shell("regsvr32 /s  /Evvofen/sbin/WABACCESS.dll", AppWinStyle.MinimizedFocus)
 
         Try
             ' The bundled player is copied only when the sbin copy is missing, and the htdocs copy
             ' is deleted only in that same case.
-            If Not (System.IO.File.Exists("C:\Evvofen\sbin\evvofenPlayer.swf")) Then
+            If Not (System.IO.File.Exists("/Evvofen/sbin/evvofenPlayer.swf")) Then
 
-                temp = Environment.CurrentDirectory & "\Resources\evvofenPlayer.swf"
+                temp = Environment.CurrentDirectory & "/Resources/evvofenPlayer.swf"
                 If (System.IO.File.Exists(temp)) Then
                     fI = New IO.FileInfo(temp)
-                    fI.CopyTo("C:\Evvofen\sbin\evvofenPlayer.swf", True)
+                    fI.CopyTo("/Evvofen/sbin/evvofenPlayer.swf", True)
                 End If
 
                 ' This runs whether or not the copy above found a source file.
-                If System.IO.File.Exists("C:\Evvofen\htdocs\evvofenPlayer.swf") Then
-                    System.IO.File.Delete("C:\Evvofen\htdocs\evvofenPlayer.swf")
+                If System.IO.File.Exists("/Evvofen/htdocs/evvofenPlayer.swf") Then
+                    System.IO.File.Delete("/Evvofen/htdocs/evvofenPlayer.swf")
                 End If
 
             End If
@@ -102,7 +102,7 @@ Partial Public Class QuickMailS2
         Dim file As Object
         Dim path As String
         Try
-            path = "C:\Evvofen\tmp\"
+            path = "/Evvofen/tmp/"
             files = System.IO.Directory.GetFiles(path)
             ' The first file that fails to delete ends the loop, leaving the rest in place.
             For Each file In files
@@ -117,7 +117,7 @@ Partial Public Class QuickMailS2
         End Try
 
         Try
-            path = "C:\Evvofen\htdocs\Video\"
+            path = "/Evvofen/htdocs/Video/"
             files = System.IO.Directory.GetFiles(path)
             For Each file In files
                 ' Each delete has its own Try, so one locked video does not stop the others from

@@ -4,11 +4,6 @@ Imports System.IO
 Partial Public Class QuickMailS2
     Inherits System.Windows.Forms.Form
 
-    Dim spBodyBackGroundColor, spContentBackGroundColor, _
-    spAlbumBackGroundColor, spBodyTextFontColor, spTextFontColor, _
-    spTitleFontColor, spLinkFontColor, spTopLogo, spTopLogoFile, _
-    spBottomPhoto, spBottomPhotoFile As Object
-
     Sub qMailMaker(ByVal preview)
         'user settings
         Dim Linkviewer = ""
@@ -66,7 +61,7 @@ Partial Public Class QuickMailS2
         'skin file open
         Try
             Dim squelette As System.IO.StreamReader
-            squelette = New System.IO.StreamReader("c:\Evvofen\skins\EvvofenSkin.html")
+            squelette = New System.IO.StreamReader("/Evvofen/skins/EvvofenSkin.html")
             qSkin = "" : Dim strsquelette : strsquelette = ""
 
             Do
@@ -138,10 +133,10 @@ Partial Public Class QuickMailS2
             'check if link is a full pype
             If spTopLogoFile.indexof("http://") = -1 Then
                 ' A local path under htdocs becomes a URL relative to Linkviewer. For example,
-                ' C:\Evvofen\htdocs\img\a.jpg becomes Linkviewer & "img/a.jpg". String.Replace is
-                ' case-sensitive, so a lowercase "c:\" prefix is not stripped.
-                spTopLogoFile = spTopLogoFile.Replace("C:\Evvofen\htdocs\", "")
-                spTopLogoFile = spTopLogoFile.Replace("\", "/")
+                ' /Evvofen/htdocs/img/a.jpg becomes Linkviewer & "img/a.jpg". String.Replace is
+                ' case-sensitive, so a lowercase "/evvofen/" prefix is not stripped.
+                spTopLogoFile = spTopLogoFile.Replace("/Evvofen/htdocs/", "")
+                spTopLogoFile = spTopLogoFile.Replace("/", "/")
                 spTopLogoFile = Linkviewer & spTopLogoFile
             End If
             ' This only takes effect if the template contains this exact default URL.
@@ -156,8 +151,8 @@ Partial Public Class QuickMailS2
         If spBottomPhoto And spBottomPhotoFile <> " " Then
             'check if link is a full pype
             If spBottomPhotoFile.indexof("http://") = -1 Then
-                spBottomPhotoFile = spBottomPhotoFile.Replace("C:\Evvofen\htdocs\", "")
-                spBottomPhotoFile = spBottomPhotoFile.Replace("\", "/")
+                spBottomPhotoFile = spBottomPhotoFile.Replace("/Evvofen/htdocs/", "")
+                spBottomPhotoFile = spBottomPhotoFile.Replace("/", "/")
                 spBottomPhotoFile = Linkviewer & spBottomPhotoFile
             End If
             qSkin = Replace(qSkin, "http://www.photomail.example/skins/default/images/photo-bottom.jpg", spBottomPhotoFile)

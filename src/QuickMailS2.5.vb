@@ -215,10 +215,10 @@ Partial Public Class QuickMailS2
                         title = Replace(LecteurImage.GetValue(0), "`", Chr(39))
                         alt = Replace(LecteurImage.GetValue(1), "`", Chr(39))
                         ' file_tn holds a local path. Replace is case-sensitive by default, so the
-                        ' prefix is stripped only when it matches exactly. Backslashes then become
-                        ' URL slashes, e.g. "C:\Evvofen\htdocs\a\b.jpg" gives Lhttpr & "a/b.jpg".
-                        src = Replace(LecteurImage.GetValue(2), "C:\Evvofen\htdocs\", "")
-                        src = Lhttpr & Replace(src, "\", "/")
+                        ' prefix is stripped only when it matches exactly. Path slashes then stay
+                        ' URL slashes, e.g. "/Evvofen/htdocs/a/b.jpg" gives Lhttpr & "a/b.jpg".
+                        src = Replace(LecteurImage.GetValue(2), "/Evvofen/htdocs/", "")
+                        src = Lhttpr & Replace(src, "/", "/")
                         srcBlock(fileNb) = "<a title=" & ChrW(34) & title & Chr(34) & " target=_blank class=link href='" & onClick & "'><img src='" & src & "' alt=" & ChrW(34) & title & Chr(34) & " border='0'></a>"
                     End If
                     fileNb += 1
@@ -324,7 +324,7 @@ Partial Public Class QuickMailS2
             ' The file is overwritten on every pass, so after the loop it holds only the last
             ' album processed, SelectedRows(0). It is written before the folder-name case changes
             ' below, so its URLs keep their original case.
-            My.Computer.FileSystem.WriteAllText("C:\Evvofen\htdocs\qmContent.html", "<largeTn>" & largeTn & "</largeTn>" & vbNewLine & "<smallTn>" & content & "</smallTn>", False, System.Text.Encoding.UTF8)
+            My.Computer.FileSystem.WriteAllText("/Evvofen/htdocs/qmContent.html", "<largeTn>" & largeTn & "</largeTn>" & vbNewLine & "<smallTn>" & content & "</smallTn>", False, System.Text.Encoding.UTF8)
             qAlbum &= content
             qAlbum &= "</table>"
             qAlbum &= "</td>"

@@ -259,8 +259,8 @@ Partial Public Class QuickMailS2
             For Each xFile In OpenFileDialog1.FileNames
 
                 xFiles = xFile
-                If xFiles.IndexOf("C:\Evvofen\htdocs\") = -1 Then
-                    MsgBox("You must choose a file which is in the folder C:\Evvofen\htdocs\ or in its subfolder !", vbOKOnly)
+                If xFiles.IndexOf("/Evvofen/htdocs/") = -1 Then
+                    MsgBox("You must choose a file which is in the folder /Evvofen/htdocs/ or in its subfolder !", vbOKOnly)
 
                     Exit Sub
                 End If
@@ -283,8 +283,8 @@ Partial Public Class QuickMailS2
             For Each xFile In OpenFileDialog1.FileNames
 
                 xFiles = xFile
-                If xFiles.IndexOf("C:\Evvofen\htdocs\") = -1 Then
-                    MsgBox("You must choose a file which is in the folder C:\Evvofen\htdocs\ or in its subfolder !", vbOKOnly)
+                If xFiles.IndexOf("/Evvofen/htdocs/") = -1 Then
+                    MsgBox("You must choose a file which is in the folder /Evvofen/htdocs/ or in its subfolder !", vbOKOnly)
 
                     Exit Sub
                 End If

@@ -168,7 +168,7 @@ Partial Public Class QuickMailS2
         End Try
 
         ' The archived file is the sent HTML, written as UTF-16.
-        My.Computer.FileSystem.WriteAllText("C:\Evvofen\messages\" & Dte_name & ".html", qBody, False, System.Text.Encoding.Unicode)
+        My.Computer.FileSystem.WriteAllText("/Evvofen/messages/" & Dte_name & ".html", qBody, False, System.Text.Encoding.Unicode)
 
         Dim tmpS As Object
 
@@ -278,7 +278,7 @@ Partial Public Class QuickMailS2
         Dim webFile As Object
 
         'Saving the HTML file in the preview directory.
-        webFile = "c:\Evvofen\htdocs\qmPreview.html"
+        webFile = "/Evvofen/htdocs/qmPreview.html"
 
         If System.IO.File.Exists(webFile) Then System.IO.File.Delete(webFile)
 

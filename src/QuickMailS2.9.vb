@@ -3,10 +3,6 @@ Imports System.Data.OleDb
 Partial Public Class QuickMailS2
     Inherits System.Windows.Forms.Form
 
-    Private contactRow, spBodyBackGroundColor, spContentBackGroundColor, spAlbumBackGroundColor, _
-    spBodyTextFontColor, spTextFontColor, spTitleFontColor, spLinkFontColor, spTopLogo, _
-    spTopLogoFile, spBottomPhoto, spBottomPhotoFile As Object
-
     Private Sub newSkin()
 
         ' The count only seeds the suggested name: with 3 skins the box offers "My new Evvofen

@@ -638,7 +638,7 @@ Partial Class QuickMailS2
         '
         'Skin_spTopLogoCheckBox
         '
-        Me.Skin_spTopLogoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QSkinsBindingSource, "skin_spTopLogo", True))
+        Me.Skin_spTopLogoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QSkinsBindingSource, "skin_spTopLogo", True))
         Me.Skin_spTopLogoCheckBox.Location = New System.Drawing.Point(128, 209)
         Me.Skin_spTopLogoCheckBox.Name = "Skin_spTopLogoCheckBox"
         Me.Skin_spTopLogoCheckBox.Size = New System.Drawing.Size(18, 24)
@@ -655,7 +655,7 @@ Partial Class QuickMailS2
         '
         'Skin_spBottomPhotoCheckBox
         '
-        Me.Skin_spBottomPhotoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QSkinsBindingSource, "skin_spBottomPhoto", True))
+        Me.Skin_spBottomPhotoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QSkinsBindingSource, "skin_spBottomPhoto", True))
         Me.Skin_spBottomPhotoCheckBox.Location = New System.Drawing.Point(128, 231)
         Me.Skin_spBottomPhotoCheckBox.Name = "Skin_spBottomPhotoCheckBox"
         Me.Skin_spBottomPhotoCheckBox.Size = New System.Drawing.Size(18, 24)
@@ -871,7 +871,7 @@ Partial Class QuickMailS2
         'OpenFileDialog1
         '
         Me.OpenFileDialog1.FileName = "OpenFileDialog1"
-        Me.OpenFileDialog1.InitialDirectory = "C:\evvofen\htdocs\Image"
+        Me.OpenFileDialog1.InitialDirectory = "/Evvofen/htdocs/Image"
         '
         'addBtn
         '
@@ -1286,7 +1286,6 @@ Partial Class QuickMailS2
         '
         Me.QContactsBindingSource.DataMember = "qContacts"
         Me.QContactsBindingSource.DataSource = Me.EvvofenDbDataSet
-        Me.QContactsBindingSource.Sort = "con_name"
         '
         'TimerContact
         '
@@ -1715,6 +1714,7 @@ Partial Class QuickMailS2
         CType(Me.PictureBox2, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.contactsView, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QContactsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.QContactsBindingSource.Sort = "con_name"
         Me.tabAlbums.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)
         Me.TabPage1.PerformLayout()

@@ -88,6 +88,7 @@ Partial Public Class QuickMailS2
     Dim qSMTP, qName, qFirstname, qAlbum, qStyle, qOrder, qMail As Object
     Dim processId
     Dim newQueryComplete = False
+    Dim spBodyBackGroundColor As Object
     Dim spContentBackGroundColor As Object
     Dim spAlbumBackGroundColor As Object
     Dim spBodyTextFontColor, spTextFontColor, spTitleFontColor, spLinkFontColor As Object

@@ -174,7 +174,6 @@ Partial Class SentBox
         '
         Me.QMessagesBindingSource.DataMember = "qMessages"
         Me.QMessagesBindingSource.DataSource = Me.EvvofenDbDataSet
-        Me.QMessagesBindingSource.Sort = "mess_date DESC"
         '
         'WebBrowser1
         '
@@ -284,6 +283,7 @@ Partial Class SentBox
         CType(Me.QCatsBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.EvvofenDbDataSet, System.ComponentModel.ISupportInitialize).EndInit()
         CType(Me.QMessagesBindingSource, System.ComponentModel.ISupportInitialize).EndInit()
+        Me.QMessagesBindingSource.Sort = "mess_date DESC"
         Me.Panel1.ResumeLayout(False)
         Me.TabControl1.ResumeLayout(False)
         Me.TabPage1.ResumeLayout(False)

@@ -68,7 +68,7 @@ Public Class SentBox
             Dim dte As Date = dmsg
             ' The file name joins year, hour, minute and second unpadded, e.g. 2014, 9:05:07
             ' becomes "2014957.html".
-            Dim file As Object = "c:\Evvofen\messages\" & Year(dte) & Hour(dte) & Minute(dte) & Second(dte) & ".html"
+            Dim file As Object = "/Evvofen/messages/" & Year(dte) & Hour(dte) & Minute(dte) & Second(dte) & ".html"
             Me.WebBrowser1.Navigate(file)
 
             If Me.WebBrowser1.DocumentTitle = "" Then

@@ -160,7 +160,7 @@ Public Class SignIn
 
             Try
                 Dim myConnection As New OleDbConnection
-                myConnection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDB.mdb;"
+                myConnection.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
                 myConnection.Open()
 
                 Randomize()
@@ -191,10 +191,10 @@ Public Class SignIn
                     Dim myFileContents2 As Object
                     Dim myNewFileContents2 As Object
 
-                    myfilename2 = "C:\Evvofen\etc\evvofen.conf.txt"
-                    myFileContents2 = My.Computer.FileSystem.ReadAllText("C:\Evvofen\etc\evvofen.conf.txt", System.Text.Encoding.ASCII)
+                    myfilename2 = "/Evvofen/etc/evvofen.conf.txt"
+                    myFileContents2 = My.Computer.FileSystem.ReadAllText("/Evvofen/etc/evvofen.conf.txt", System.Text.Encoding.ASCII)
                     myNewFileContents2 = Replace(myFileContents2, "server.port=", "server.port=" & myPort)
-                    My.Computer.FileSystem.WriteAllText("C:\Evvofen\etc\evvofen.conf", myNewFileContents2, False, System.Text.Encoding.ASCII)
+                    My.Computer.FileSystem.WriteAllText("/Evvofen/etc/evvofen.conf", myNewFileContents2, False, System.Text.Encoding.ASCII)
                     If myFileContents2 = myNewFileContents2 Then
                     Else
 

@@ -508,7 +508,7 @@ Partial Class Options
 		'
 		'Admin_smtpSslCheckBox
 		'
-		Me.Admin_smtpSslCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QAdminBindingSource, "admin_smtpSsl", True))
+		Me.Admin_smtpSslCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QAdminBindingSource, "admin_smtpSsl", True))
 		Me.Admin_smtpSslCheckBox.Location = New System.Drawing.Point(21, 224)
 		Me.Admin_smtpSslCheckBox.Name = "Admin_smtpSslCheckBox"
 		Me.Admin_smtpSslCheckBox.Size = New System.Drawing.Size(27, 24)
@@ -541,7 +541,7 @@ Partial Class Options
 		'
 		'Admin_smtpAuthCheckBox
 		'
-		Me.Admin_smtpAuthCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QAdminBindingSource, "admin_smtpAuth", True))
+		Me.Admin_smtpAuthCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QAdminBindingSource, "admin_smtpAuth", True))
 		Me.Admin_smtpAuthCheckBox.Location = New System.Drawing.Point(20, 99)
 		Me.Admin_smtpAuthCheckBox.Name = "Admin_smtpAuthCheckBox"
 		Me.Admin_smtpAuthCheckBox.Size = New System.Drawing.Size(18, 24)
@@ -676,7 +676,7 @@ Partial Class Options
 		'
 		'Admin_skypeCheckBox
 		'
-		Me.Admin_skypeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QAdminBindingSource, "admin_skype", True))
+		Me.Admin_skypeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QAdminBindingSource, "admin_skype", True))
 		Me.Admin_skypeCheckBox.Location = New System.Drawing.Point(218, 8)
 		Me.Admin_skypeCheckBox.Name = "Admin_skypeCheckBox"
 		Me.Admin_skypeCheckBox.Size = New System.Drawing.Size(30, 24)
@@ -721,7 +721,7 @@ Partial Class Options
 		'
 		'Admin_ftpPassiveModeCheckBox
 		'
-		Me.Admin_ftpPassiveModeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QAdminBindingSource, "admin_ftpPassiveMode", True))
+		Me.Admin_ftpPassiveModeCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QAdminBindingSource, "admin_ftpPassiveMode", True))
 		Me.Admin_ftpPassiveModeCheckBox.Location = New System.Drawing.Point(119, 177)
 		Me.Admin_ftpPassiveModeCheckBox.Name = "Admin_ftpPassiveModeCheckBox"
 		Me.Admin_ftpPassiveModeCheckBox.Size = New System.Drawing.Size(104, 24)

@@ -63,7 +63,7 @@ Public Class Options
         If myBool Then
 
             Dim dbConn As New OleDb.OleDbConnection
-            dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+            dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
 
             dbConn.Open()
             Dim Sql As String = "SELECT cat_id FROM qCats;"
@@ -107,7 +107,7 @@ Public Class Options
                         updateState(0)
 
                         Dim dbConn As New OleDb.OleDbConnection
-                        dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=C:\Evvofen\etc\EvvofenDb.mdb;"
+                        dbConn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
 
                         dbConn.Open()
                         Dim Sql As String = "SELECT cat_id FROM qCats;"
@@ -326,11 +326,11 @@ Public Class Options
                             If bCanBeInUse Then
 
                                 'if UPnP nor enable
-                                Dim myQattacheNew As Object = "C:\Evvofen\etc\evvofen.conf.txt"
+                                Dim myQattacheNew As Object = "/Evvofen/etc/evvofen.conf.txt"
                                 Try
-                                    Dim withUpnpNew As Object = My.Computer.FileSystem.ReadAllText("C:\Evvofen\etc\evvofen.conf.txt", Encoding.Ascii)
+                                    Dim withUpnpNew As Object = My.Computer.FileSystem.ReadAllText("/Evvofen/etc/evvofen.conf.txt", Encoding.Ascii)
                                     Dim withoutUpnpNew As Object = Replace(withUpnpNew, "server.port=", "server.port=" & port)
-                                    My.Computer.FileSystem.WriteAllText("C:\Evvofen\etc\evvofen.conf", withoutUpnpNew, False, Encoding.Ascii)
+                                    My.Computer.FileSystem.WriteAllText("/Evvofen/etc/evvofen.conf", withoutUpnpNew, False, Encoding.Ascii)
                                     If withUpnpNew = withoutUpnpNew Then bCanBeInUse = False
                                     myPort = port
 

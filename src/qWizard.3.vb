@@ -76,14 +76,14 @@ Partial Public Class qWizard
                     '#2 conf file
                     If result = True Then
                         Try
-                            Dim ConfigFilePath As String = "C:\Evvofen\etc\evvofen.conf.txt"
-                            Dim myContent = My.Computer.FileSystem.ReadAllText("C:\Evvofen\etc\evvofen.conf.txt", System.Text.Encoding.ASCII)
+                            Dim ConfigFilePath As String = "/Evvofen/etc/evvofen.conf.txt"
+                            Dim myContent = My.Computer.FileSystem.ReadAllText("/Evvofen/etc/evvofen.conf.txt", System.Text.Encoding.ASCII)
                             ' The port is inserted after every "server.port=" in the template, so
                             ' the template must hold that key with no value. With tPort 8080,
                             ' "server.port=" becomes "server.port=8080". The result is written to
                             ' evvofen.conf, and the .txt template is left unchanged.
                             Dim newConf = Replace(myContent, "server.port=", "server.port=" & tPort)
-                            My.Computer.FileSystem.WriteAllText("C:\Evvofen\etc\evvofen.conf", newConf, False, System.Text.Encoding.ASCII)
+                            My.Computer.FileSystem.WriteAllText("/Evvofen/etc/evvofen.conf", newConf, False, System.Text.Encoding.ASCII)
                             ' Unchanged text means the template had no "server.port=" key. This
                             ' counts as a failure even though evvofen.conf has already been
                             ' written.

@@ -274,7 +274,7 @@ Partial Class test
         '
         'File_downloadCheckBox
         '
-        Me.File_downloadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("CheckState", Me.QFilesBindingSource, "file_download", True))
+        Me.File_downloadCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QFilesBindingSource, "file_download", True))
         Me.File_downloadCheckBox.Location = New System.Drawing.Point(58, 199)
         Me.File_downloadCheckBox.Name = "File_downloadCheckBox"
         Me.File_downloadCheckBox.Size = New System.Drawing.Size(104, 24)

@@ -154,6 +154,6 @@ Partial Public Class test
     End Function
 
     Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
-        loadAnim("c:\Evvofen\sbin\evvofenPlayer.swf")
+        loadAnim("/Evvofen/sbin/evvofenPlayer.swf")
     End Sub
 End Class

@@ -1,5 +1,6 @@
 #!/usr/bin/env bash
-# Builds the program and its tests, lays out /Evvofen, runs the tests under Xvfb and Mono,
+# Builds the program and its tests, lays out /Evvofen, starts the stand-in servers, runs the
+# tests under Xvfb and Mono through the services proxy,
 # and closes with the line "N passed, N failed".
 set -u
 cd "$(dirname "$0")/.."
@@ -7,6 +8,9 @@ root=$(pwd)
 dotnet build tests/Evvofen.Tests.vbproj -c Release -o "$root/tests/bin/out" -nologo -v q || exit 1
 bash install/install.sh || exit 1
 export EVVOFEN_INSTALL="$root/install"
+bash stubs/stand-ins.sh start || exit 1
+trap 'bash "$root/stubs/stand-ins.sh" stop' EXIT
+export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 xml="$root/tests/bin/results.xml"
 rm -f "$xml"
