@@ -97,7 +97,7 @@ Module PublicModule
     Public Function startQserver()
         Dim proc() As System.Diagnostics.Process = System.Diagnostics.Process.GetProcessesByName("EvvofenServer")
         If proc.Length = 0 Then
-            startQserver = Shell("/Evvofen/sbin/EvvofenServer.exe -f /Evvofen/etc/evvofen.conf -m /Evvofen/lib", vbHide)
+            startQserver = Shell("/Evvofen/sbin/EvvofenServer.exe -f /Evvofen/etc/evvofen.conf -m /Evvofen/lib", vbHide, True)
             QuickMailS2.NotifyIcon1.Text = "Evvofen is ON " & myIP & ":" & myPort & " (" & myLocalIP & ")"
             Dim iconOn As New Icon("/Evvofen/evvofen.ico")
             QuickMailS2.NotifyIcon1.Icon = iconOn
