@@ -300,7 +300,7 @@ Module PublicModule
                     ' failed request, starts the server.
                     If Mid(setLocalIp, 1, 2) = "-2" Then
                         If (MsgBox("The term of your PREMIUM annual subscription is over ! Do you want to renew it now ?", MsgBoxStyle.OkCancel)) = MsgBoxResult.Ok Then
-                            Process.Start("http://www.evvofen.example")
+                            Process.Start("xdg-open", "http://www.evvofen.example")
                         End If
                         quitEvvofen = True
                         serverRunning = False
@@ -308,7 +308,7 @@ Module PublicModule
                         Exit For
                     ElseIf Mid(setLocalIp, 1, 2) = "-3" Then
                         If (MsgBox("The term of your PREMIUM PLUS annual subscription is over ! Do you want to renew it now ?", MsgBoxStyle.OkCancel)) = MsgBoxResult.Ok Then
-                            Process.Start("http://www.evvofen.example")
+                            Process.Start("xdg-open", "http://www.evvofen.example")
                         End If
                         quitEvvofen = True
                         serverRunning = False

@@ -244,12 +244,12 @@ Partial Public Class QuickMailS2
         ' failed request, is ignored.
         If dl = "-2" Then
             MsgBox("The term of your PREMIUM annual subscription is over ! Do you want to renew it now ?")
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-site.example")
         End If
 
         If dl = "-3" Then
             MsgBox("The term of your PREMIUM PLUS annual subscription is over ! Do you want to renew it now ?")
-            System.Diagnostics.Process.Start("http://www.vendor-site.example")
+            System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-site.example")
         End If
 
         Me.Cursor = Cursors.Default

@@ -275,7 +275,7 @@ Partial Public Class QuickMailS2
     End Sub
 
     Private Sub UpgradeToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles UpgradeToolStripMenuItem.Click
-        Process.Start("http://www.evvofen.example/upgrade.html")
+        Process.Start("xdg-open", "http://www.evvofen.example/upgrade.html")
     End Sub
 
     Private Sub AboutEvvofenToolStripMenuItem_Click(sender As System.Object, e As System.EventArgs) Handles AboutEvvofenToolStripMenuItem.Click

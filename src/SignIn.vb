@@ -78,13 +78,13 @@ Public Class SignIn
 
         If httpResult2 = "-2" Then
             If (MsgBox("The term of your PREMIUM annual subscription is over ! Do you want to renew it now ?", MsgBoxStyle.OkCancel)) = MsgBoxResult.Ok Then
-                System.Diagnostics.Process.Start("http://www.product-site.example")
+                System.Diagnostics.Process.Start("xdg-open", "http://www.product-site.example")
             End If
             Cursor = Cursors.Default
             CloseEvvofen()
         ElseIf httpResult2 = "-3" Then
             If (MsgBox("The term of your PREMIUM PLUS annual subscription is over ! Do you want to renew it now ?", MsgBoxStyle.OkCancel)) = MsgBoxResult.Ok Then
-                System.Diagnostics.Process.Start("http://www.product-site.example")
+                System.Diagnostics.Process.Start("xdg-open", "http://www.product-site.example")
             End If
             Cursor = Cursors.Default
             CloseEvvofen()
@@ -239,7 +239,7 @@ Public Class SignIn
     Private Sub registerBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles registerBtn.Click
         Dim p As Process
         p = New Process
-        p.StartInfo.FileName = "http://www.product-site.example/component/option,com_facileforms/Itemid,42/"
+        p.StartInfo = New ProcessStartInfo("xdg-open", "http://www.product-site.example/component/option,com_facileforms/Itemid,42/")
         p.Start()
         p.Dispose()
     End Sub
