@@ -357,13 +357,13 @@ Partial Public Class QuickMailS2
 
     Private Sub qmBody_Validated(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles qmBody.Validated
 
-        BWpreview.RunWorkerAsync()
+        If Not BWpreview.IsBusy Then BWpreview.RunWorkerAsync()
 
     End Sub
 
     Private Sub qmSubject_Validated(ByVal sender As Object, ByVal e As System.EventArgs) Handles qmSubject.Validated
 
-        BWpreview.RunWorkerAsync()
+        If Not BWpreview.IsBusy Then BWpreview.RunWorkerAsync()
 
     End Sub
 
