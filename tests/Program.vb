@@ -19,6 +19,8 @@ Public Module Program
 
     Public Sub EndMainWindow()
         PublicModule.quitEvvofen = True
+        ' A main window leaves no local server running behind it.
+        If OpenForm(Of QuickMailS2)() IsNot Nothing Then PublicModule.stopQserver()
         For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
             f.Close()
         Next
