@@ -212,7 +212,7 @@ Partial Class Contacts
         '
         'Con_nameTextBox
         '
-        Me.Con_nameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QContactsBindingSource, "con_name", True))
+        Me.Con_nameTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QContactsBindingSource, "con_name", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Con_nameTextBox.Location = New System.Drawing.Point(62, 48)
         Me.Con_nameTextBox.Name = "Con_nameTextBox"
         Me.Con_nameTextBox.Size = New System.Drawing.Size(206, 20)
@@ -220,7 +220,7 @@ Partial Class Contacts
         '
         'Con_emailTextBox
         '
-        Me.Con_emailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QContactsBindingSource, "con_email", True))
+        Me.Con_emailTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QContactsBindingSource, "con_email", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Con_emailTextBox.Location = New System.Drawing.Point(62, 74)
         Me.Con_emailTextBox.Name = "Con_emailTextBox"
         Me.Con_emailTextBox.Size = New System.Drawing.Size(206, 20)

@@ -9,7 +9,7 @@ Partial Public Class QuickMailS2
         Dim x = 0
         Dim y = 0
         Dim qTitle = ""
-        Dim desc = ""
+        Dim desc As Object = ""
         Dim alt
         Dim title = ""
         Dim fileNb = 0

@@ -238,7 +238,8 @@ Partial Public Class QuickMailS2
         Cmd.Parameters.AddWithValue("@skin_id", skinID)
         Cmd.ExecuteNonQuery()
         Cmd.Dispose()
-        ' After the delete, the selection falls back to qLastSkin.
+        ' The grid is refilled without the deleted skin, and the selection falls back to qLastSkin.
+        QSkinsTableAdapter.Fill(EvvofenDbDataSet.qSkins)
         skinID = qLastSkin
     End Sub
 

@@ -113,10 +113,8 @@ Partial Public Class QuickMailS2
         Dte = Now()
 
         Dim Dte_name As Object
-        ' Year, hour, minute and second are joined without padding or month and day. For example,
-        ' 9:05:07 gives year & "957". The same name can come back on another day, and WriteAllText
-        ' with append False then overwrites that file.
-        Dte_name = Year(CDate(Dte)) & Hour(CDate(Dte)) & Minute(CDate(Dte)) & Second(CDate(Dte))
+        ' Year, month, day, hour, minute and second, each padded, so every second has its own name.
+        Dte_name = Format(CDate(Dte), "yyyyMMddHHmmss")
 
         Dim catId As Object
         Dim catRow As Object

@@ -85,14 +85,15 @@ Partial Public Class QuickMailS2
             fieldsId.Read()
 
             ' Refilling first puts the new skin into the grid before the loop looks for it. Rows
-            ' before the match are deselected, and the match's name cell is selected.
+            ' before the match are deselected, and the match's name cell becomes the current cell,
+            ' so the skin editor shows the new skin.
             QSkinsTableAdapter.Fill(EvvofenDbDataSet.qSkins)
             skinID = fieldsId.GetValue(0)
             Dim skinIdInData As Object = 0
             For i = 0 To QSkinsDataGridView.RowCount + 1
                 skinIdInData = QSkinsDataGridView.Item(0, i).Value
                 If skinIdInData = skinID Then
-                    QSkinsDataGridView.Item(1, i).Selected = True
+                    QSkinsDataGridView.CurrentCell = QSkinsDataGridView.Item(1, i)
                     Exit For
                 Else
                     QSkinsDataGridView.Item(1, i).Selected = False

@@ -348,7 +348,6 @@ Partial Class QuickMailS2
         Me.QSkinsBindingNavigator.AddNewItem = Me.BindingNavigatorAddNewItem
         Me.QSkinsBindingNavigator.BindingSource = Me.QSkinsBindingSource
         Me.QSkinsBindingNavigator.CountItem = Me.BindingNavigatorCountItem
-        Me.QSkinsBindingNavigator.DeleteItem = Me.BindingNavigatorDeleteItem
         Me.QSkinsBindingNavigator.Dock = System.Windows.Forms.DockStyle.None
         Me.QSkinsBindingNavigator.Items.AddRange(New System.Windows.Forms.ToolStripItem() {Me.BindingNavigatorMoveFirstItem, Me.BindingNavigatorMovePreviousItem, Me.BindingNavigatorSeparator, Me.ToolStripSeparator1, Me.QSkinsBindingNavigatorSaveItem, Me.BindingNavigatorCountItem, Me.BindingNavigatorSeparator1, Me.BindingNavigatorMoveNextItem, Me.BindingNavigatorMoveLastItem, Me.BindingNavigatorSeparator2, Me.BindingNavigatorAddNewItem, Me.BindingNavigatorDeleteItem, Me.ToolStripButton1, Me.ToolStripSeparator2, Me.ToolStripButton2, Me.BindingNavigatorPositionItem})
         Me.QSkinsBindingNavigator.Location = New System.Drawing.Point(0, 281)
@@ -590,7 +589,7 @@ Partial Class QuickMailS2
         '
         'Skin_spContentBackGroundColorTextBox
         '
-        Me.Skin_spContentBackGroundColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spContentBackGroundColor", True))
+        Me.Skin_spContentBackGroundColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spContentBackGroundColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spContentBackGroundColorTextBox.Location = New System.Drawing.Point(162, 71)
         Me.Skin_spContentBackGroundColorTextBox.Name = "Skin_spContentBackGroundColorTextBox"
         Me.Skin_spContentBackGroundColorTextBox.Size = New System.Drawing.Size(38, 20)
@@ -598,7 +597,7 @@ Partial Class QuickMailS2
         '
         'Skin_spAlbumBackGroundColorTextBox
         '
-        Me.Skin_spAlbumBackGroundColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spAlbumBackGroundColor", True))
+        Me.Skin_spAlbumBackGroundColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spAlbumBackGroundColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spAlbumBackGroundColorTextBox.Location = New System.Drawing.Point(162, 71)
         Me.Skin_spAlbumBackGroundColorTextBox.Name = "Skin_spAlbumBackGroundColorTextBox"
         Me.Skin_spAlbumBackGroundColorTextBox.Size = New System.Drawing.Size(38, 20)
@@ -606,7 +605,7 @@ Partial Class QuickMailS2
         '
         'Skin_spBodyTextFontColorTextBox
         '
-        Me.Skin_spBodyTextFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spBodyTextFontColor", True))
+        Me.Skin_spBodyTextFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spBodyTextFontColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spBodyTextFontColorTextBox.Location = New System.Drawing.Point(162, 94)
         Me.Skin_spBodyTextFontColorTextBox.Name = "Skin_spBodyTextFontColorTextBox"
         Me.Skin_spBodyTextFontColorTextBox.Size = New System.Drawing.Size(38, 20)
@@ -614,7 +613,7 @@ Partial Class QuickMailS2
         '
         'Skin_spTextFontColorTextBox
         '
-        Me.Skin_spTextFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spTextFontColor", True))
+        Me.Skin_spTextFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spTextFontColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spTextFontColorTextBox.Location = New System.Drawing.Point(162, 117)
         Me.Skin_spTextFontColorTextBox.Name = "Skin_spTextFontColorTextBox"
         Me.Skin_spTextFontColorTextBox.Size = New System.Drawing.Size(38, 20)
@@ -622,7 +621,7 @@ Partial Class QuickMailS2
         '
         'Skin_spTitleFontColorTextBox
         '
-        Me.Skin_spTitleFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spTitleFontColor", True))
+        Me.Skin_spTitleFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spTitleFontColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spTitleFontColorTextBox.Location = New System.Drawing.Point(162, 140)
         Me.Skin_spTitleFontColorTextBox.Name = "Skin_spTitleFontColorTextBox"
         Me.Skin_spTitleFontColorTextBox.Size = New System.Drawing.Size(38, 20)
@@ -630,7 +629,7 @@ Partial Class QuickMailS2
         '
         'Skin_spLinkFontColorTextBox
         '
-        Me.Skin_spLinkFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spLinkFontColor", True))
+        Me.Skin_spLinkFontColorTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spLinkFontColor", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spLinkFontColorTextBox.Location = New System.Drawing.Point(162, 163)
         Me.Skin_spLinkFontColorTextBox.Name = "Skin_spLinkFontColorTextBox"
         Me.Skin_spLinkFontColorTextBox.Size = New System.Drawing.Size(38, 20)
@@ -638,7 +637,7 @@ Partial Class QuickMailS2
         '
         'Skin_spTopLogoCheckBox
         '
-        Me.Skin_spTopLogoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QSkinsBindingSource, "skin_spTopLogo", True))
+        Me.Skin_spTopLogoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QSkinsBindingSource, "skin_spTopLogo", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spTopLogoCheckBox.Location = New System.Drawing.Point(128, 209)
         Me.Skin_spTopLogoCheckBox.Name = "Skin_spTopLogoCheckBox"
         Me.Skin_spTopLogoCheckBox.Size = New System.Drawing.Size(18, 24)
@@ -647,7 +646,7 @@ Partial Class QuickMailS2
         'Skin_spTopLogoFileTextBox
         '
         Me.Skin_spTopLogoFileTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Skin_spTopLogoFileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spTopLogoFile", True))
+        Me.Skin_spTopLogoFileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spTopLogoFile", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spTopLogoFileTextBox.Location = New System.Drawing.Point(149, 209)
         Me.Skin_spTopLogoFileTextBox.Name = "Skin_spTopLogoFileTextBox"
         Me.Skin_spTopLogoFileTextBox.Size = New System.Drawing.Size(117, 20)
@@ -655,7 +654,7 @@ Partial Class QuickMailS2
         '
         'Skin_spBottomPhotoCheckBox
         '
-        Me.Skin_spBottomPhotoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QSkinsBindingSource, "skin_spBottomPhoto", True))
+        Me.Skin_spBottomPhotoCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QSkinsBindingSource, "skin_spBottomPhoto", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spBottomPhotoCheckBox.Location = New System.Drawing.Point(128, 231)
         Me.Skin_spBottomPhotoCheckBox.Name = "Skin_spBottomPhotoCheckBox"
         Me.Skin_spBottomPhotoCheckBox.Size = New System.Drawing.Size(18, 24)
@@ -664,7 +663,7 @@ Partial Class QuickMailS2
         'Skin_spBottomPhotoFileTextBox
         '
         Me.Skin_spBottomPhotoFileTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Skin_spBottomPhotoFileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spBottomPhotoFile", True))
+        Me.Skin_spBottomPhotoFileTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skin_spBottomPhotoFile", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skin_spBottomPhotoFileTextBox.Location = New System.Drawing.Point(149, 232)
         Me.Skin_spBottomPhotoFileTextBox.Name = "Skin_spBottomPhotoFileTextBox"
         Me.Skin_spBottomPhotoFileTextBox.Size = New System.Drawing.Size(117, 20)
@@ -851,7 +850,7 @@ Partial Class QuickMailS2
         'Skiin_textTextBox
         '
         Me.Skiin_textTextBox.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
-        Me.Skiin_textTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skiin_text", True))
+        Me.Skiin_textTextBox.DataBindings.Add(New System.Windows.Forms.Binding("Text", Me.QSkinsBindingSource, "skiin_text", True, System.Windows.Forms.DataSourceUpdateMode.OnPropertyChanged))
         Me.Skiin_textTextBox.Location = New System.Drawing.Point(149, 3)
         Me.Skiin_textTextBox.Name = "Skiin_textTextBox"
         Me.Skiin_textTextBox.Size = New System.Drawing.Size(176, 20)

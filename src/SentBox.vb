@@ -29,7 +29,7 @@ Public Class SentBox
             For f As Integer = 0 To (QuickMailS2.QCatsDataGridView.RowCount() - 1)
                 c = QuickMailS2.QCatsDataGridView(0, f).Value
                 If c = ccId Then
-                    QuickMailS2.QCatsDataGridView(1, f).Selected() = True
+                    QuickMailS2.QCatsDataGridView.Rows(f).Selected() = True
                     Exit For
                 End If
             Next
@@ -66,9 +66,9 @@ Public Class SentBox
 
             Dim dmsg = SentBoxView.Item(4, rowIndex).Value
             Dim dte As Date = dmsg
-            ' The file name joins year, hour, minute and second unpadded, e.g. 2014, 9:05:07
-            ' becomes "2014957.html".
-            Dim file As Object = "/Evvofen/messages/" & Year(dte) & Hour(dte) & Minute(dte) & Second(dte) & ".html"
+            ' The file name is the one the mail was archived under, e.g. 2014-03-02 9:05:07 gives
+            ' "20140302090507.html".
+            Dim file As Object = "/Evvofen/messages/" & Format(dte, "yyyyMMddHHmmss") & ".html"
             Me.WebBrowser1.Navigate(file)
 
             If Me.WebBrowser1.DocumentTitle = "" Then
