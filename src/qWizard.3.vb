@@ -239,7 +239,7 @@ Partial Public Class qWizard
         Cursor = Cursors.WaitCursor
         Panel5_1.Visible = False
         ' Going back restores the mode saved on entry and re-runs testPort; its result is ignored.
-        EvvofenState = saveQState
+        If saveQState <> -1 Then EvvofenState = saveQState
         testPort()
         Panel5.Visible = True
         Panel5.BringToFront()

@@ -543,7 +543,7 @@ Partial Class qWizard
         '
         'Panel3
         '
-        Me.Panel3.Controls.Add(Me.Panel5_1)
+        Me.Controls.Add(Me.Panel5_1)
         Me.Panel3.Controls.Add(Me.PictureBox5)
         Me.Panel3.Controls.Add(Me.Label7)
         Me.Panel3.Controls.Add(Label6)
@@ -1813,7 +1813,7 @@ Partial Class qWizard
         'qWizard
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
         Me.ClientSize = New System.Drawing.Size(574, 306)
         Me.ControlBox = False
