@@ -975,7 +975,7 @@ Module PublicModule
 
             End Try
 
-            ftpCheckValidity = True
+            ftpCheckValidity = (ftpError = "")
             ftpHost.Disconnect()
 
         Else
