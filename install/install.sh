@@ -18,3 +18,5 @@ fi
 # The local web server EvvofenServer.exe is Debian's lighttpd under that name, its modules in lib/.
 install -m 755 /usr/sbin/lighttpd "$dest/sbin/EvvofenServer.exe"
 cp -n /usr/lib/lighttpd/*.so "$dest/lib/"
+# The registry key that Windows always has: Options and the wizard keep "start with the system" there.
+mkdir -p "$HOME/.mono/registry/CurrentUser/software/microsoft/windows/currentversion/run"

@@ -780,7 +780,7 @@ Partial Class Options
 		'admin_state_cb
 		'
 		Me.admin_state_cb.DisplayMember = "admin_state"
-		Me.admin_state_cb.Enabled = False
+		Me.admin_state_cb.Enabled = True
 		Me.admin_state_cb.FormattingEnabled = True
 		Me.admin_state_cb.Location = New System.Drawing.Point(122, 13)
 		Me.admin_state_cb.Name = "admin_state_cb"

@@ -138,7 +138,6 @@ Public Class Options
                     Exit Sub
                 Else
                     'If everything is OK
-                    updateState(1)
                     ftpServer = Admin_ftpUrlTextBox.Text
                     ftpLogin = Admin_ftpLoginTextBox.Text
                     ftpPw = Admin_ftpPwTextBox.Text
@@ -166,6 +165,7 @@ Public Class Options
 
                         If retour = 1 Then
                             'If FTP synch will be OK
+                            updateState(1)
                             EvvofenState = Admin_stateTextBox.Text
                             goSynch = True
 
@@ -394,6 +394,7 @@ Public Class Options
                     End If
 
                     myPort = port
+                    Me.ValidateChildren(ValidationConstraints.None)
                     Me.QAdminTableAdapter.Update(Me.EvvofenDbDataSet.qAdmin)
 
                     Me.Close()
