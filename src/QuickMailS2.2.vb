@@ -237,7 +237,7 @@ Partial Public Class QuickMailS2
                     Text = Text & " - Premium version."
                 End If
             End If
-            BWpreview.RunWorkerAsync()
+            If Not BWpreview.IsBusy Then BWpreview.RunWorkerAsync()
 
             ' The activation wizard is offered only while state is still 0: with licence 3, or
             ' with licence 1 and trial time left.
