@@ -252,7 +252,7 @@ Partial Public Class AddFilesS2
                                 End If
                                 ' Wait is True, so this blocks until ffmpeg exits; the frame is
                                 ' taken at about 2 seconds in.
-                                startDosResult = Microsoft.VisualBasic.Shell("/Evvofen/sbin/ffmpeg.exe -i """ & file_selected & """ -y -f singlejpeg -ss 2.001 -vframes 1 -an /Evvofen/tmp/movieImage.jpg" & " >/output.txt" _
+                                startDosResult = Microsoft.VisualBasic.Shell("/Evvofen/sbin/ffmpeg.exe -i """ & file_selected & """ -y -f singlejpeg -ss 2.001 -vframes 1 -an /Evvofen/tmp/movieImage.jpg" _
                                 , AppWinStyle.Hide, True)
                             Catch ex As Exception
                             End Try
@@ -408,8 +408,6 @@ Partial Public Class AddFilesS2
                         Catch ex As Exception
                             MsgBox("Error 1011 - addFilesS1 : update failure (qFiles)")
                         End Try
-
-                        myMoviePath = file_selected
 
                         filesCounter = filesCounter + 1
                         ' Only files already in qFiles advance the counter here. Example: 3 of 8

@@ -13,7 +13,7 @@ Partial Public Class AddFilesS2
         Dim fileExt
         Dim posVirgule As Integer
         Dim f
-        Dim wf = 0
+        Dim wf As Object = 0
         Dim w = 0
         Dim posPoint As Integer
         Dim pidFFM
@@ -172,7 +172,7 @@ Partial Public Class AddFilesS2
             Dim frag
             If height >= width Then
 
-                frag = height / res_w
+                frag = height / res_h
 
             Else
                 frag = width / res_w

@@ -116,8 +116,9 @@ Partial Public Class AddFilesS2
       Dim iPath As Object
 
       ' A thumbnail is loaded only while column 8 is empty, so each row's file is read once rather
-      ' than on every formatting pass.
-      If QFilesDataGridView.Item(8, e.RowIndex).Value Is Nothing Then
+      ' than on every formatting pass. Only column 8 loads it: the fallback below formats column 0,
+      ' which raises this event again.
+      If e.ColumnIndex = 8 AndAlso QFilesDataGridView.Item(8, e.RowIndex).Value Is Nothing Then
         ' Get value
         iPath = QFilesDataGridView.Rows(e.RowIndex).Cells(7).Value.ToString()
 
