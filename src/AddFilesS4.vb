@@ -53,7 +53,7 @@ Public Class AddFilesS4
         img_h = tmpImg.Height
         If img_h > new_h Or img_w > new_w Then
             If img_h >= img_w Then
-                E = img_h / new_w
+                E = img_h / new_h
             Else
                 E = img_w / new_w
             End If
@@ -61,7 +61,7 @@ Public Class AddFilesS4
             img_h = Int(img_h / E)
         End If
         myTnImg = tmpImg.GetThumbnailImage(img_w, img_h, Nothing, Nothing)
-        myTnImg.Save(tnImgFile)
+        myTnImg.Save(tnImgFile, Imaging.ImageFormat.Jpeg)
         myTnImg.Dispose()
         tmpImg.dispose()
         GC.Collect()
@@ -84,7 +84,7 @@ Public Class AddFilesS4
             End If
             If (img_w > 400) Or (img_h > 300) Then
                 If img_h > img_w Then
-                    E = img_h / 400
+                    E = img_h / 300
                 Else
                     E = img_w / 400
                 End If
@@ -130,6 +130,8 @@ Public Class AddFilesS4
             qFileHeight = 0
             qFileWidth = 0
         End Try
+        ' The encode replaces the placeholder; emptied first, a failed encode leaves it empty
+        IO.File.Create("/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV).Close()
         ' WMV files are analysed by QWM before encoding
         If LCase(Mid(targetFile, workExt + 2, Len(targetFile))) = "wmv" Then
             ' Query for the thumbnail arguments
@@ -229,10 +231,10 @@ Public Class AddFilesS4
                 workDimension = videoResize(qFileWidth, qFileHeight)
                 If Mid(workFLV, 1, 9) = "mycapture" Then
                     ' flash video resize for webcam captures
-                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -vol 1000 -ab 56 -ar 22050 -ac 2 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
+                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -y -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -vol 1000 -ab 56 -ar 22050 -ac 2 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
                 Else
                     ' flash video resize
-                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -ab 56 -ar 22050 -ac 2 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
+                    evvofenMediaSize = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -y -b 200 -r 25 -s " & workDimension & " -hq -deinterlace  -ab 56 -ar 22050 -ac 2 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workFLV & """", AppWinStyle.Hide, True)
                 End If
             End If
 
@@ -282,7 +284,7 @@ Public Class AddFilesS4
         workExt = targetFile.LastIndexOf(".")
         workDir = Mid(targetFile, 1, workExt) & ".flv"
         If LCase(Mid(targetFile, workExt + 2, Len(targetFile))) <> "wmX" Then
-            audioResult = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -ab 56 -ar 44100 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workDir & """", AppWinStyle.Hide, True)
+            audioResult = Shell("/Evvofen/sbin/ffmpeg.exe -i """ & workSourceFile & """ -y -ab 56 -ar 44100 ""/Evvofen/htdocs/" & typeFolder(qFileType) & "/flv/" & workDir & """", AppWinStyle.Hide, True)
         Else
             ' remove the previous answer file
             If System.IO.File.Exists("/Evvofen/sbin/ready") Then
@@ -635,6 +637,9 @@ Public Class AddFilesS4
                     qFilePath = Replace(qSourceReader.GetValue(3), "`", "'")
                     qFileType = qSourceReader.GetValue(4)
                     qFileName = Replace(qSourceReader.GetValue(5), "`", "'")
+                    titleDot = titleFormat(qFileName).LastIndexOf(".")
+                    qFileSourceFlash = Mid(titleFormat(qFileName), 1, titleDot) & ".flv"
+                    qFileSourceImg = Mid(titleFormat(qFileName), 1, titleDot) & ".jpg"
                     qFileHeight = qSourceReader.GetValue(6)
                     qFileWidth = qSourceReader.GetValue(7)
                     qFileTitle = qSourceReader.GetValue(8)
