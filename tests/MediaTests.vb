@@ -15,10 +15,6 @@ Public Class MediaTests
         SetAdmin("admin_key='u1001', admin_state=0")
         Scalar("INSERT INTO qCats (cat_title) VALUES ('Holidays')")
         Directory.CreateDirectory(media)
-        ' The main window's mail preview reads the skin template; without one it stops every form
-        ' behind a message box. (Only until the install tree lays the template out.)
-        Directory.CreateDirectory("/Evvofen/skins")
-        If Not File.Exists("/Evvofen/skins/EvvofenSkin.html") Then File.WriteAllText("/Evvofen/skins/EvvofenSkin.html", "")
     End Sub
 
     ' A file made by ffmpeg from its test sources.
