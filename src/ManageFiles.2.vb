@@ -42,7 +42,7 @@ Partial Public Class ManageFiles
         For r = 0 To QCatsDataGridView.RowCount - 1
             newRow = QCatsDataGridView.Item(0, r).Value
             If newRow = albumID.ToString() Then
-                QCatsDataGridView(1, r).Selected = True
+                QCatsDataGridView.CurrentCell = QCatsDataGridView(1, r)
                 Exit For
             End If
         Next r

@@ -249,7 +249,7 @@ Partial Public Class ManageFiles
             ' DoDragDrop blocks until the drag ends. A drop on the album grid sets dropClickFile
             ' to True, so the details only open when the press ended without a drop there.
             If dropClickFile = False Then
-                fileDetails(QFilesDataGridView.Item(1, rowSel).Value.ToString, 0, 8, rowSel)
+                fileDetails(QFilesDataGridView.Item(1, rowSel).Value.ToString, 0, 2, rowSel)
 
             End If
         Catch ex As Exception

@@ -52,6 +52,7 @@ Partial Public Class ManageFiles
                         Sql = "UPDATE qCats SET cat_updated=true WHERE cat_id=?;"
                         Cmd = New OleDbCommand(Sql, Conn)
                         Cmd.Parameters.AddWithValue("@cat_id", targetCat)
+                        Cmd.ExecuteNonQuery()
                         ' When the drag started above the drop row, the row to reselect moves up
                         ' one for each file moved.
                         If listRow < targetRowList Then currentRowList = currentRowList - 1
@@ -65,16 +66,21 @@ Partial Public Class ManageFiles
             End If
         Else
             Dim targetOrder As Object
+            Dim targetType As Object = 0
             Try
-                ' Reading the order fails for a drop outside the rows, and the new file then gets
-                ' order 0.
+                ' Reading the row fails for a drop outside the rows, and the new files then go to
+                ' the end of the album.
                 targetOrder = QCatListDataGridView.Item(6, targetRowList).Value
+                targetType = QCatListDataGridView.Item(1, targetRowList).Value
+                QCatListDataGridView.Item(2, targetRowList).Style.BackColor = Color.White
+                QCatListDataGridView.Item(0, targetRowList).Style.BackColor = Color.White
             Catch ex As Exception
-                targetOrder = 0
+                targetOrder = -1
             End Try
-            Call addFileCat(targetCat, fileBg, targetOrder, QCatListDataGridView.Item(1, targetRowList).Value)
-            QCatListDataGridView.Item(2, targetRowList).Style.BackColor = Color.White
-            QCatListDataGridView.Item(0, targetRowList).Style.BackColor = Color.White
+            ' "F2" is the count of library rows dragged; their file ids are in multiSel.
+            For i As Integer = 0 To CInt(Replace(CStr(fileBg), "F", "0")) - 1
+                Call addFileCat(targetCat, multiSel(i), targetOrder, targetType)
+            Next
             targetTable = 0
             Timer1.Enabled = True
             ' The Timer1 tick reselects this row after the refill.
@@ -106,7 +112,7 @@ Partial Public Class ManageFiles
             ' than any column sort.
             QCatsBindingSource.Sort = ""
             Dim lastRow As Object = QCatsDataGridView.Rows.GetLastRow(DataGridViewElementStates.Visible)
-            QCatsDataGridView.Item(1, CInt(lastRow)).Selected = True
+            QCatsDataGridView.CurrentCell = QCatsDataGridView.Item(1, CInt(lastRow))
             ' The file list is then limited to that category and ordered by cfiles_order, the
             ' order the drop handler rewrites.
             QCatListBindingSource.Filter = "cat_id=" & QCatsDataGridView.Item(0, CInt(lastRow)).Value.ToString
@@ -201,7 +207,7 @@ Partial Public Class ManageFiles
                 End If
                 sLastChar = file_target.LastIndexOf(".")
                 file_name = Mid(file_target, 1, sLastChar)
-                Dim urlToDel1 = "/Evvofen/htdocs/Video/flv/" & file_target & ".flv"
+                Dim urlToDel1 = "/Evvofen/htdocs/Audio/flv/" & file_name & ".flv"
                 Try
                     If File.Exists(urlToDel1) Then
                         File.Delete(urlToDel1)
@@ -249,6 +255,7 @@ Partial Public Class ManageFiles
                     Sql = "UPDATE qCats SET cat_upDated=true WHERE cat_id=?;"
                     Cmd = New OleDbCommand(Sql, Conn)
                     Cmd.Parameters.AddWithValue("@cat_id", dataReader2.GetValue(0).ToString)
+                    Cmd.ExecuteNonQuery()
                 Catch
                     Exit While
                 End Try
@@ -268,7 +275,7 @@ Partial Public Class ManageFiles
             ' This picks the row after the delIndex-th selected row and shows its details. Past
             ' the last row Item throws and the outer Catch brings PanelAlbum to the front.
             Dim selIndex As Object = QFilesDataGridView.SelectedRows.Item(CInt(delIndex)).Index + 1
-            Call fileDetails(QFilesDataGridView.Item(1, CInt(selIndex)).Value.ToString, 0, 8, selIndex)
+            Call fileDetails(QFilesDataGridView.Item(1, CInt(selIndex)).Value.ToString, 0, 2, selIndex)
         Catch
             PanelAlbum.BringToFront()
         End Try

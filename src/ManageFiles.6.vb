@@ -320,7 +320,7 @@ Partial Public Class ManageFiles
     End Sub
 
     Private Sub QFilesDataGridView_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles QFilesDataGridView.RowEnter
-        fileDetails(QFilesDataGridView(1, e.RowIndex).Value.ToString, 0, 8, e.RowIndex)
+        fileDetails(QFilesDataGridView(1, e.RowIndex).Value.ToString, 0, 2, e.RowIndex)
     End Sub
     ''' <summary>
     ''' Handling DataError keeps the grid from raising its default error dialog for cell values it

@@ -649,7 +649,7 @@ Partial Class ManageFiles
         '
         'Cat_autoPlayViewerCheckBox
         '
-        Me.Cat_autoPlayViewerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_autoPlayViewer", True))
+        Me.Cat_autoPlayViewerCheckBox.DataBindings.Add(New System.Windows.Forms.Binding("Checked", Me.QCatsBindingSource, "cat_audioInOther", True))
         Me.Cat_autoPlayViewerCheckBox.Location = New System.Drawing.Point(6, 51)
         Me.Cat_autoPlayViewerCheckBox.Name = "Cat_autoPlayViewerCheckBox"
         Me.Cat_autoPlayViewerCheckBox.Size = New System.Drawing.Size(27, 24)
