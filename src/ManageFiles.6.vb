@@ -42,7 +42,7 @@ Partial Public Class ManageFiles
             For s = 0 To QCatListDataGridView.RowCount - 1
                 For s2 = 0 To selectedRows - 1
                     If QCatListDataGridView(4, s).Value = lvar(s2) Then
-                        QCatListDataGridView.Rows.RemoveAt(s)
+                        QCatListBindingSource.RemoveAt(s)
                         s = s - 1
                         Exit For
                     End If
@@ -69,7 +69,7 @@ Partial Public Class ManageFiles
         ' Each pass removes SelectedRows(0), because removing a row also drops it from the
         ' selection. The count is read once, so three selected rows give exactly three removals.
         For s = 1 To QFilesDataGridView.SelectedRows.Count
-            QFilesDataGridView.Rows.RemoveAt(QFilesDataGridView.SelectedRows(0).Index)
+            QFilesBindingSource.RemoveAt(QFilesDataGridView.SelectedRows(0).Index)
         Next s
     End Sub
     ''' <summary>
@@ -124,7 +124,7 @@ Partial Public Class ManageFiles
             Cmd.ExecuteNonQuery()
             
             tmp2 = QCatsDataGridView.SelectedRows(0).Index
-            QCatsDataGridView.Rows.RemoveAt(tmp2)
+            QCatsTableAdapter.Fill(Me.EvvofenDbDataSet.qCats)
             QCatsDataGridView.Rows.GetPreviousRow(tmp2, DataGridViewElementStates.Selected)
             ' The row that is current after the removal becomes the shown album. Its files are
             ' listed by filtering on cat_id and sorting by cfiles_order.
@@ -150,7 +150,7 @@ Partial Public Class ManageFiles
         End If
         deleteFiles(fileId.Text, 0)
         Try
-            QFilesDataGridView.Rows.RemoveAt(QFilesDataGridView.SelectedRows(0).Index)
+            QFilesBindingSource.RemoveAt(QFilesDataGridView.SelectedRows(0).Index)
         Catch ex As Exception
         End Try
     End Sub
@@ -211,7 +211,9 @@ Partial Public Class ManageFiles
         Try
             genXmlGallery(albumID, False)
             Dim p As New Process
-            p.StartInfo.FileName = "http://www.qviewer-host.example/qViewer/qViewer.php?key=" & myKey & "&id=" & albumID & "&connect=" & myLastPing
+            ' Mono does not hand a URL to the system's opener, so xdg-open is started with it.
+            p.StartInfo.FileName = "xdg-open"
+            p.StartInfo.Arguments = "http://www.qviewer-host.example/qViewer/qViewer.php?key=" & myKey & "&id=" & albumID & "&connect=" & myLastPing
             Try
                 p.Start()
             Catch ex As Exception
