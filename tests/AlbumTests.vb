@@ -17,9 +17,6 @@ Public Class AlbumTests
         For Each f As String In Directory.GetFiles(Viewer)
             File.Delete(f)
         Next
-        ' The mail preview the main window makes at start needs a skin template.
-        Directory.CreateDirectory("/Evvofen/skins")
-        If Not File.Exists("/Evvofen/skins/EvvofenSkin.html") Then File.WriteAllText("/Evvofen/skins/EvvofenSkin.html", "<html>id_evvofen_main</html>")
         Scalar("INSERT INTO qCats (cat_title) VALUES ('Holidays'), ('Family')")
         Library(1, "beach.avi", "Beach")
         Library(2, "song.mp3", "Song")
