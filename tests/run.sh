@@ -7,7 +7,7 @@ cd "$(dirname "$0")/.."
 root=$(pwd)
 dotnet build tests/Evvofen.Tests.vbproj -c Release -o "$root/tests/bin/out" -nologo -v q || exit 1
 bash install/install.sh || exit 1
-export EVVOFEN_INSTALL="$root/install"
+export EVVOFEN_INSTALL="$root/install" EVVOFEN_STANDINS="${EVVOFEN_STANDINS:-/tmp/evvofen-stand-ins}"
 bash stubs/stand-ins.sh start || exit 1
 trap 'bash "$root/stubs/stand-ins.sh" stop' EXIT
 export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
