@@ -7,7 +7,6 @@ Imports Evvofen
 ' (pyftpdlib) and the S3 stand-in running; the licence server refuses, so Drive mode is tried from
 ' admin_state 2.
 Public Class SharingTests
-    Implements IDisposable
     Private Shared ReadOnly Standins As String = Environment.GetEnvironmentVariable("EVVOFEN_STANDINS")
     Private Shared ReadOnly FtpRoot As String = Path.Combine(Standins, "ftp")
     Private Shared ReadOnly DriveRoot As String = Path.Combine(Standins, "services", "s3", "qdrive", "u1001")
@@ -20,12 +19,6 @@ Public Class SharingTests
     Private Shared answers() As String = {}
     Private Shared ReadOnly Seen As New List(Of String)
     Private Shared answering As Timer
-
-    ' Stops answering message boxes when the test ends, so that later tests answer their own.
-    Public Sub Dispose() Implements IDisposable.Dispose
-        If answering IsNot Nothing Then Ui.Run(Sub() answering.Stop())
-        answering = Nothing
-    End Sub
 
     Public Sub New()
         TestDb.Fresh()
