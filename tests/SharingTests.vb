@@ -7,6 +7,7 @@ Imports Evvofen
 ' (pyftpdlib) and the S3 stand-in running; the licence server refuses, so Drive mode is tried from
 ' admin_state 2.
 Public Class SharingTests
+    Implements IDisposable
     Private Shared ReadOnly Standins As String = Environment.GetEnvironmentVariable("EVVOFEN_STANDINS")
     Private Shared ReadOnly FtpRoot As String = Path.Combine(Standins, "ftp")
     Private Shared ReadOnly DriveRoot As String = Path.Combine(Standins, "services", "s3", "qdrive", "u1001")
@@ -20,7 +21,14 @@ Public Class SharingTests
     Private Shared ReadOnly Seen As New List(Of String)
     Private Shared answering As Timer
 
+    ' Each test answers the message boxes from its start to its end, and no later test's.
+    Public Sub Dispose() Implements IDisposable.Dispose
+        Ui.Run(Sub() answering.Stop())
+        answering = Nothing
+    End Sub
+
     Public Sub New()
+        Ui.Run(AddressOf StartAnswering)
         TestDb.Fresh()
         SetAdmin("admin_key='u1001', admin_state=0")
         For Each d As String In {Path.Combine(FtpRoot, "Evvofen"), Path.Combine(FtpRoot, "www"), DriveRoot}
