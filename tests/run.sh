@@ -12,23 +12,16 @@ bash stubs/stand-ins.sh start || exit 1
 trap 'bash "$root/stubs/stand-ins.sh" stop' EXIT
 export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
-# Each test class runs in its own process, so that no window, timer or dialog of one class
-# outlives it into another.
-rm -f "$root"/tests/bin/results-*.xml
-classes=$(grep -ho "^Public Class [A-Za-z]*Tests" tests/*.vb | awk '{print "Evvofen.Tests." $3}')
-for c in $classes; do
-  xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow \
-    -xml "$root/tests/bin/results-$c.xml" -class "$c"
-done
-python3 - "$root"/tests/bin/results-*.xml <<'PY'
+xml="$root/tests/bin/results.xml"
+rm -f "$xml"
+xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -xml "$xml" "$@"
+python3 - "$xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
-p = f = 0
-for name in sys.argv[1:]:
-    try:
-        a = ET.parse(name).getroot().find("assembly")
-        p += int(a.get("passed")); f += int(a.get("failed")) + int(a.get("errors", "0"))
-    except Exception:
-        f += 1
+try:
+    a = ET.parse(sys.argv[1]).getroot().find("assembly")
+    p, f = int(a.get("passed")), int(a.get("failed")) + int(a.get("errors", "0"))
+except Exception:
+    p, f = 0, 1
 print(f"{p} passed, {f} failed")
 sys.exit(1 if f or not p else 0)
 PY
