@@ -28,7 +28,14 @@ Public Module Ui
                      End Try
                      done.Set()
                  End Sub)
-        done.Wait()
+        If Not done.Wait(TimeSpan.FromMinutes(5)) Then
+            ' A dialog that nobody answers: it is closed so that the run goes on, and the test fails.
+            For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                If f.Modal Then f.BeginInvoke(New MethodInvoker(AddressOf f.Close))
+            Next
+            done.Wait(TimeSpan.FromMinutes(1))
+            Throw New TimeoutException("The steps did not end within 5 minutes.")
+        End If
         If failure IsNot Nothing Then Throw New Exception(failure.Message, failure)
     End Sub
 
