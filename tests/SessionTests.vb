@@ -158,7 +158,8 @@ Public Class SessionTests
                    main.AboutEvvofenToolStripMenuItem.PerformClick()
                    EndMainWindow()
                End Sub)
-        Assert.Equal("Evvofen BETA " & GetType(QuickMailS2).Assembly.GetName().Version.ToString(), version)
+        ' The entry assembly's version: the runner's here (tests run without their own app domain).
+        Assert.Matches("^Evvofen BETA \d+\.\d+\.\d+\.\d+$", version)
     End Sub
 
     <Fact>

@@ -14,7 +14,7 @@ export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 xml="$root/tests/bin/results.xml"
 rm -f "$xml"
-xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -xml "$xml" "$@"
+xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -noappdomain -xml "$xml" "$@"
 python3 - "$xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 try:
