@@ -257,7 +257,9 @@ Partial Public Class AddFilesS2
         Dim prc1 As New Process
         ' Started through the shell, so the file opens in its associated application; a failure
         ' shows the message.
-        prc1.StartInfo.FileName = appFile
+        ' Mono does not hand a file to its associated application, so xdg-open is started with it.
+        prc1.StartInfo.FileName = "xdg-open"
+        prc1.StartInfo.Arguments = """" & appFile & """"
         Try
             prc1.Start()
         Catch x As Exception

@@ -204,7 +204,9 @@ Partial Public Class ManageFiles
     End Function
     Private Sub appBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles appBtn.Click
         Dim myProc As New Process
-        myProc.StartInfo.FileName = appBtn.Tag
+        ' Mono does not hand a file to its associated application, so xdg-open is started with it.
+        myProc.StartInfo.FileName = "xdg-open"
+        myProc.StartInfo.Arguments = """" & appBtn.Tag & """"
         Try
             ' The path is started through its file association, and any failure is reported as a
             ' missing association.

@@ -231,7 +231,7 @@ Public Class Options
                     Else
                     	'If not
 						If MsgBox("To use Evvofen Drive, you must suscribe to this service. Do you want to suscribe right now ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-							System.Diagnostics.Process.Start("http://www.vendor-site.example/content/view/14/39/")
+							System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-site.example/content/view/14/39/")
 						End If
                         admin_state_cb.SelectedIndex = EvvofenState
                         Admin_stateTextBox.Text = EvvofenState
@@ -387,7 +387,7 @@ Public Class Options
                     If EvvofenState = 0 Then
                         If Not GETiP(2, False) Then
                             connPanel.Visible = False
-                            If MsgBox("Warning : Your evvofen Server is not on line. Change to an opened port or check your firewall (Windows, router, etc) to allow port n°" & myPort & " to accept TCP request from the Internet ! Do you need help ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then System.Diagnostics.Process.Start("http://www.vendor-site.example/faq/help.htm")
+                            If MsgBox("Warning : Your evvofen Server is not on line. Change to an opened port or check your firewall (Windows, router, etc) to allow port n°" & myPort & " to accept TCP request from the Internet ! Do you need help ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then System.Diagnostics.Process.Start("xdg-open", "http://www.vendor-site.example/faq/help.htm")
                         End If
                     Else
                         startQserver()
@@ -484,7 +484,7 @@ Public Class Options
     End Sub
 
     Private Sub LinkSkype_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkSkype.LinkClicked
-        System.Diagnostics.Process.Start("http://www.skype.com/download/skype/windows/helloagain.html")
+        System.Diagnostics.Process.Start("xdg-open", "http://www.skype.com/download/skype/windows/helloagain.html")
     End Sub
 
     Private Sub checkState(ByVal myState As Integer)

@@ -88,15 +88,15 @@ Partial Public Class qWizard
     End Sub
 
     Private Sub LinkSkype_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkSkype.LinkClicked
-        Process.Start("http://www.skype.com/download/skype/windows/helloagain.html")
+        Process.Start("xdg-open", "http://www.skype.com/download/skype/windows/helloagain.html")
     End Sub
 
     Private Sub LinkFAQ_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkFAQ.LinkClicked
-        Process.Start("http://www.evvofen.example/faq/help.htm")
+        Process.Start("xdg-open", "http://www.evvofen.example/faq/help.htm")
     End Sub
 
     Private Sub LinkFAQ_6_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkFAQ_6.LinkClicked
-        Process.Start("http://www.evvofen.example/faq/help.htm")
+        Process.Start("xdg-open", "http://www.evvofen.example/faq/help.htm")
     End Sub
 
     ' Panel 1
@@ -461,14 +461,14 @@ Partial Public Class qWizard
             freeEvvofen = False
         ElseIf result = "-2" Then
             If MsgBox("The term of your PREMIUM annual subscription is over ! Do you want to renew it now ?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                Process.Start("http://www.evvofen.example")
+                Process.Start("xdg-open", "http://www.evvofen.example")
             End If
             freeEvvofen = True
             EvvofenState = 0
 
         ElseIf result = "-3" Then
             If MsgBox("The term of your PREMIUM PLUS annual subscription is over ! Do you want to renew it now ?", MsgBoxStyle.OkCancel) = MsgBoxResult.Ok Then
-                Process.Start("http://www.evvofen.example")
+                Process.Start("xdg-open", "http://www.evvofen.example")
             End If
         End If
 

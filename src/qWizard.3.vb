@@ -152,11 +152,11 @@ Partial Public Class qWizard
                     ' is then skipped.
                     If resultConfig = False Then
                         If MsgBox("Warning : Port not ready to be used with your Evvofen Server. Your router is not UPnP enable. Set manually your router to forward port n° " & myPort & " to your IP adress: " & myLocalIP & ", and then try again. Do you need help ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                            Process.Start("http://www.support.example/faq/help.htm")
+                            Process.Start("xdg-open", "http://www.support.example/faq/help.htm")
                         End If
                     Else
                         If MsgBox("Warning : Your evvofen Server is not on line. Change to another available port or check your firewall (Windows, router, UPnP, etc.) to allow port n°" & myPort & " to accept TCP request from the Internet to your local IP: " & myLocalIP & ". Do you need help ?", MsgBoxStyle.YesNo) = MsgBoxResult.Yes Then
-                            Process.Start("http://www.support.example/faq/help.htm")
+                            Process.Start("xdg-open", "http://www.support.example/faq/help.htm")
                         End If
                     End If
                     Return False

@@ -144,7 +144,7 @@ Partial Public Class qWizard
     End Sub
 
     Private Sub LinkLabel1_LinkClicked(ByVal sender As System.Object, ByVal e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
-        Process.Start("http://www.videoservice.example/upgrade.html")
+        Process.Start("xdg-open", "http://www.videoservice.example/upgrade.html")
     End Sub
 
 End Class
