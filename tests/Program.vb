@@ -27,6 +27,9 @@ Public Module Program
         Evvofen.My.MyProject.Forms.QuickMailS2 = Nothing
         Evvofen.My.MyProject.Forms.AddFilesS4 = Nothing
         Application.DoEvents()
+        ' The closed forms' fonts are finalized now, while this thread waits (see tests/run.sh).
+        GC.Collect()
+        GC.WaitForPendingFinalizers()
     End Sub
 
     Public Sub SetAdmin(ByVal assignments As String)

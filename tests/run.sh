@@ -13,8 +13,14 @@ trap 'bash "$root/stubs/stand-ins.sh" stop' EXIT
 export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 xml="$root/tests/bin/results.xml"
-rm -f "$xml"
-xvfb-run -a -s "-screen 0 1024x768x24" mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -noappdomain -xml "$xml" "$@"
+# libgdiplus is not thread-safe: a font finalized while the forms' thread makes fonts can abort Mono
+# (GdipDeleteFont), and its crash report can hang. A run that leaves no results is run once more.
+for attempt in 1 2; do
+  rm -f "$xml"
+  xvfb-run -a -s "-screen 0 1024x768x24" timeout -k 10 1200 mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -noappdomain -xml "$xml" "$@"
+  [ -s "$xml" ] && break
+  echo "The runner ended without results (attempt $attempt)."
+done
 python3 - "$xml" <<'PY'
 import sys, xml.etree.ElementTree as ET
 try:
