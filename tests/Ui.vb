@@ -44,7 +44,8 @@ Public Module Ui
         Dim limit As Date = Now.AddSeconds(seconds)
         While Not condition()
             If Now > limit Then Return False
-            Application.DoEvents()
+            ' Only the forms' thread pumps: Mono's X11 driver is not safe from two threads.
+            If Thread.CurrentThread Is uiThread Then Application.DoEvents()
             Thread.Sleep(20)
         End While
         Return True

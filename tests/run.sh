@@ -14,10 +14,12 @@ export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 xml="$root/tests/bin/results.xml"
 # libgdiplus is not thread-safe: a font finalized while the forms' thread makes fonts can abort Mono
-# (GdipDeleteFont), and its crash report can hang. A run that leaves no results is run once more.
-for attempt in 1 2; do
+# (GdipDeleteFont), and its crash report can hang. A large nursery keeps collections (and the
+# finalizer) mostly to the quiet points between tests; a run that leaves no results is run again (three runs at most).
+export MONO_GC_PARAMS=nursery-size=256m
+for attempt in 1 2 3; do
   rm -f "$xml"
-  xvfb-run -a -s "-screen 0 1024x768x24" timeout -k 10 1200 mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -noappdomain -xml "$xml" "$@"
+  xvfb-run -a -s "-screen 0 1024x768x24" timeout -k 10 600 mono "$runner" "$root/tests/bin/out/Evvofen.Tests.dll" -noshadow -noappdomain -xml "$xml" "$@"
   [ -s "$xml" ] && break
   echo "The runner ended without results (attempt $attempt)."
 done
