@@ -13,9 +13,9 @@ trap 'bash "$root/stubs/stand-ins.sh" stop' EXIT
 export PATH="$root/stubs/bin:$PATH" http_proxy=http://127.0.0.1:8089
 runner=$(ls ~/.nuget/packages/xunit.runner.console/2.9.3/tools/net48/xunit.console.exe)
 xml="$root/tests/bin/results.xml"
-# libgdiplus is not thread-safe: a font finalized while the forms' thread makes fonts can abort Mono
-# (GdipDeleteFont), and its crash report can hang. A large nursery keeps collections (and the
-# finalizer) mostly to the quiet points between tests; a run that leaves no results is run again (three runs at most).
+# libgdiplus and Mono's X11 driver are not thread-safe: now and then Mono aborts (GdipDeleteFont,
+# XFilterEvent) and its crash report can hang. A large nursery keeps collections (and the finalizer)
+# mostly to the quiet points between tests; a run that leaves no results is run again (three runs at most).
 export MONO_GC_PARAMS=nursery-size=256m
 for attempt in 1 2 3; do
   rm -f "$xml"
