@@ -18,6 +18,8 @@ Public Class Contacts
         ' Zero means a new contact; otherwise the filter shows only that contact.
         If QuickMailS2.contactId = 0 Then
             QContactsBindingSource.AddNew()
+            ' Mono's AddNew leaves the position on the first contact: the new row is the last one.
+            QContactsBindingSource.MoveLast()
         Else
             QContactsBindingSource.Filter = "con_id=" & QuickMailS2.contactId
         End If

@@ -86,9 +86,10 @@ Partial Public Class QuickMailS2
         '########################################
         qSkin = Replace(qSkin, "http://127.0.0.1:/", "http://127.0.0.1:" & myPort & "/")
         qSkin = Replace(qSkin, "id_evvofen_title", qObject)
-        ' Line breaks become <br> before the message is inserted, so they show up in the HTML
-        ' body.
+        ' Line breaks (CR LF, or the bare LF of Mono's text box) become <br> before the message
+        ' is inserted, so they show up in the HTML body.
         qMessage = Replace(qMessage, vbCrLf, "<br>")
+        qMessage = Replace(qMessage, vbLf, "<br>")
         qSkin = Replace(qSkin, "id_evvofen_main", qMessage) ' SET big MESSAGE AREA Function !!!
 
         ' ****************************************************************************************

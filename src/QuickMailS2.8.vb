@@ -54,6 +54,11 @@ Partial Public Class QuickMailS2
 
         Me.Cursor = Cursors.WaitCursor
 
+        ' A running preview builds the same qSkin and files: it ends before the mail is built.
+        While BWpreview.IsBusy
+            Application.DoEvents()
+        End While
+
         ' qMailMaker(False) leaves the final HTML in qSkin, and that HTML is what gets sent and
         ' archived.
         qMailMaker(False)
@@ -315,6 +320,7 @@ Partial Public Class QuickMailS2
 
         If EvvofenState = 0 Then MsgBox("Your Evvofen Server is off : your community will not acces to your files anymore !", MsgBoxStyle.Critical)
 
+        NotifyIcon1.Dispose()
         quitEvvofen = True
 
         Exit Sub
@@ -323,8 +329,10 @@ Partial Public Class QuickMailS2
 
     Private Sub QCatsDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles QCatsDataGridView.CellClick
 
-        ' RunWorkerAsync throws InvalidOperationException while a previous preview is still
-        ' running.
+        ' A running preview ends first, so the new one shows the clicked album.
+        While BWpreview.IsBusy
+            Application.DoEvents()
+        End While
         BWpreview.RunWorkerAsync()
 
     End Sub

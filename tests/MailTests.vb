@@ -102,7 +102,10 @@ Public Class MailTests
                    Compose(main, 0, "bob@example.org; carl@example.org", "Our holidays")
                    main.qmCc.Text = "dora@example.org"
                    main.qmBcc.Text = "eve@example.org"
-                   main.qmBody.Text = "Look at" & vbCrLf & "these."
+                   ' A typed Return gives a bare line feed under Mono.
+                   main.qmBody.Text = "Look at" & vbLf & "these." & vbCrLf & "Bye"
+                   ' Leaving the subject starts the preview; Send follows at once.
+                   Raise(main.qmSubject, "OnValidated", EventArgs.Empty)
                    main.sendBtn.PerformClick()
 
                    Dim mail As String = Received(Mails().Except(before).Single())
@@ -111,7 +114,7 @@ Public Class MailTests
                    Assert.Contains("X-RcptTo: bob@example.org, carl@example.org, dora@example.org, eve@example.org", mail)
                    Assert.Contains("Content-Type: text/html", mail)
                    Assert.Contains("<title>Our holidays</title>", mail)
-                   Assert.Contains("Look at<br>these.", mail)
+                   Assert.Contains("Look at<br>these.<br>Bye", mail)
                    Assert.Contains("Holidays", mail)
                    Assert.Contains("Party", mail)
                    Assert.Contains("qViewer.php?key=u1001&id=1'", mail)
@@ -142,6 +145,9 @@ Public Class MailTests
         Ui.Run(Sub()
                    Dim main As QuickMailS2 = Started()
                    main.qmSubject.Text = "Preview subject"
+                   ' The album is clicked while the preview that leaving the subject started still runs.
+                   Raise(main.qmSubject, "OnValidated", EventArgs.Empty)
+                   Assert.True(main.BWpreview.IsBusy)
                    ClickCell(main.QCatsDataGridView, 1, 0)
                    Assert.True(WaitFor(Function() Not main.BWpreview.IsBusy AndAlso Preview().Contains("Preview subject")))
                    Dim page As String = Preview()
@@ -162,7 +168,21 @@ Public Class MailTests
     Public Sub ContactsArePickedEditedAndDeleted()
         Ui.Run(Sub()
                    Dim main As QuickMailS2 = Started()
-                   ' Sorted by name: Ann B, Carl.
+                   ' Edit with a contact selected but none clicked yet adds a new contact.
+                   main.contactsView.Rows(0).Selected = True
+                   Dim shown As String = Nothing
+                   WhenOpen(Of Contacts)(Sub(c)
+                                             shown = c.Con_nameTextBox.Text
+                                             c.Con_nameTextBox.Text = "Dora"
+                                             c.Con_emailTextBox.Text = "dora@example.org"
+                                             c.QContactsBindingNavigatorSaveItem.PerformClick()
+                                         End Sub)
+                   main.contactEditBtn.PerformClick()
+                   Assert.Equal("", shown)
+                   Assert.Equal("Carl|Ann B|Dora", Scalar("SELECT group_concat(con_name, '|') FROM (SELECT con_name FROM qContacts ORDER BY con_id)"))
+                   Assert.True(WaitFor(Function() main.contactsView.RowCount = 3))
+                   ' Sorted by name: Ann B, Carl, Dora.
+                   main.contactsView.ClearSelection()
                    main.contactsView.Rows(1).Selected = True
                    main.selectContactBtn.PerformClick()
                    Raise(main.qmCc, "OnEnter", EventArgs.Empty)
@@ -186,8 +206,8 @@ Public Class MailTests
                    ClickCell(main.contactsView, 2, 0)
                    WhenOpen(Of Contacts)(Sub(c) c.BindingNavigatorDeleteItem.PerformClick())
                    main.contactEditBtn.PerformClick()
-                   Assert.Equal("carl@example.org", Scalar("SELECT group_concat(con_email) FROM qContacts"))
-                   Assert.True(WaitFor(Function() main.contactsView.RowCount = 1))
+                   Assert.Equal("carl@example.org,dora@example.org", Scalar("SELECT group_concat(con_email) FROM qContacts"))
+                   Assert.True(WaitFor(Function() main.contactsView.RowCount = 2))
                    EndMainWindow()
                End Sub)
     End Sub

@@ -50,6 +50,14 @@ Public Class SessionTests
         Return Process.GetProcessesByName("EvvofenServer").Length > 0
     End Function
 
+    ' Acts on the display as the user's mouse does; the exit code tells whether a search found a window.
+    Private Shared Function Xdotool(ByVal args As String) As Integer
+        Using p As Process = Process.Start(New ProcessStartInfo("xdotool", args) With {.UseShellExecute = False, .RedirectStandardOutput = True})
+            p.WaitForExit()
+            Return p.ExitCode
+        End Using
+    End Function
+
     Private Shared Function Mapped(ByVal port As Integer) As Boolean
         For Each m As HNetCfg.StaticPortMapping In New HNetCfg.NATUPnP().StaticPortMappingCollection
             If m.ExternalPort = port Then Return True
@@ -196,5 +204,30 @@ Public Class SessionTests
                End Sub)
         Assert.False(Mapped(port))
         Assert.Contains("<lastAlbumID>7</lastAlbumID>", File.ReadAllText("/Evvofen/etc/qSettings.xml"))
+    End Sub
+
+    <Fact>
+    Public Sub QuitFromTheTrayEndsTheProgram()
+        SignedIn(1)
+        ' A system tray one icon wide at the top left, where the program's icon docks.
+        Dim tray As Process = Process.Start(New ProcessStartInfo("trayer", "--edge top --align left --widthtype pixel --width 24 --heighttype pixel --height 24") With {.UseShellExecute = False})
+        Assert.True(WaitFor(Function() Xdotool("search --name ^panel$") = 0))
+        Dim program As Process = Process.Start(New ProcessStartInfo("mono", """" & GetType(QuickMailS2).Assembly.Location & """") With {.UseShellExecute = False})
+        Try
+            ' Started: the main window bears its full title and the local server runs.
+            Assert.True(WaitFor(Function() Xdotool("search --name ""Just email it! - """) = 0 AndAlso ServerRunning(), 90))
+            ' The tray menu on the icon (the tray raised above the main window), then its second item, "Quit Evvofen".
+            Xdotool("search --name ^panel$ windowraise")
+            Xdotool("mousemove 12 12 click 3")
+            Threading.Thread.Sleep(1000)
+            Xdotool("mousemove 60 46 click 1")
+            ' It ends at once: Mono gives up on a finalizer stuck on the tray only after some 40 s.
+            Assert.True(program.WaitForExit(20000))
+            Assert.Equal(0, program.ExitCode)
+            Assert.False(ServerRunning())
+        Finally
+            If Not program.HasExited Then program.Kill()
+            tray.Kill()
+        End Try
     End Sub
 End Class
