@@ -1234,11 +1234,10 @@ Partial Class AddFilesS2
         'AddFilesS2
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(959, 678)
-        Me.ControlBox = False
         Me.Controls.Add(Me.progressPerc)
         Me.Controls.Add(Me.processPB)
         Me.Controls.Add(Me.PictureBox2)
@@ -1250,6 +1249,7 @@ Partial Class AddFilesS2
         Me.Controls.Add(Me.nextBtn)
         Me.ForeColor = System.Drawing.Color.White
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedSingle
+        Me.ControlBox = False
         Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
         Me.MaximizeBox = False
         Me.MinimizeBox = False

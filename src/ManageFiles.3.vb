@@ -233,6 +233,12 @@ Partial Public Class ManageFiles
             If QFilesDataGridView.Item(3, rowSel).Value = 2 Then alb_critAudio_C(False)
             If QFilesDataGridView.Item(3, rowSel).Value = 3 Then alb_critImage_C(False)
             If QFilesDataGridView.Item(3, rowSel).Value = 4 Then alb_critOffice_C(False)
+            ' The pressed row is selected before the ids are read, as in the album list; a press on
+            ' a row of the selection keeps the selection.
+            If (ModifierKeys <> Keys.Control) And (ModifierKeys <> Keys.Shift) Then
+                If Not QFilesDataGridView.Rows(rowSel).Selected Then QFilesDataGridView.ClearSelection()
+                QFilesDataGridView.Rows(rowSel).Selected = True
+            End If
             Dim r As Integer
             For r = 0 To QFilesDataGridView.SelectedRows.Count - 1
                 ' multiSel receives the ids of the selected rows, indexed from 0 in SelectedRows

@@ -1244,8 +1244,7 @@ Module PublicModule
 
             ' Get All pcr Files in /Viewer dir
             Dim dir As New IO.DirectoryInfo("/Evvofen/htdocs/Viewer")
-            ' This assigns rather than appends, so the per-file log built above is replaced here.
-            workLog = "Synchronizing albums..."
+            workLog = workLog & "Synchronizing albums..."
             If EvvofenState = 1 Then
                 ftpHost.ChangeWorkDir(myFtpFolder & "Evvofen/Viewer")
             ElseIf EvvofenState = 2 Then
@@ -1378,7 +1377,7 @@ Module PublicModule
         ' /Evvofen/htdocs/Video/flv/a.flv, bucket qdrive and customer K the result is
         ' /qdrive/K/Video/flv/a.flv. Callers must pass paths under that root.
         str &= Mid(filename, minpath.Length + 1, filename.Length - minpath.Length)
-        str = str.Replace("/", "/")
+        str = str.Replace("\", "/")
         Return str
     End Function
     Private Function CreateEvvofenObject(ByVal bucketname As String, ByVal filename As String, ByVal id_customer As String, ByVal mtype As String) As S3Controller.S3TransactionResult

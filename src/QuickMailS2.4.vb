@@ -137,7 +137,7 @@ Partial Public Class QuickMailS2
                 ' /Evvofen/htdocs/img/a.jpg becomes Linkviewer & "img/a.jpg". String.Replace is
                 ' case-sensitive, so a lowercase "/evvofen/" prefix is not stripped.
                 spTopLogoFile = spTopLogoFile.Replace("/Evvofen/htdocs/", "")
-                spTopLogoFile = spTopLogoFile.Replace("/", "/")
+                spTopLogoFile = spTopLogoFile.Replace("\", "/")
                 spTopLogoFile = Linkviewer & spTopLogoFile
             End If
             ' This only takes effect if the template contains this exact default URL.
@@ -153,7 +153,7 @@ Partial Public Class QuickMailS2
             'check if link is a full pype
             If spBottomPhotoFile.indexof("http://") = -1 Then
                 spBottomPhotoFile = spBottomPhotoFile.Replace("/Evvofen/htdocs/", "")
-                spBottomPhotoFile = spBottomPhotoFile.Replace("/", "/")
+                spBottomPhotoFile = spBottomPhotoFile.Replace("\", "/")
                 spBottomPhotoFile = Linkviewer & spBottomPhotoFile
             End If
             qSkin = Replace(qSkin, "http://www.photomail.example/skins/default/images/photo-bottom.jpg", spBottomPhotoFile)

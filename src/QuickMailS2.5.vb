@@ -215,10 +215,10 @@ Partial Public Class QuickMailS2
                         title = Replace(LecteurImage.GetValue(0), "`", Chr(39))
                         alt = Replace(LecteurImage.GetValue(1), "`", Chr(39))
                         ' file_tn holds a local path. Replace is case-sensitive by default, so the
-                        ' prefix is stripped only when it matches exactly. Path slashes then stay
-                        ' URL slashes, e.g. "/Evvofen/htdocs/a/b.jpg" gives Lhttpr & "a/b.jpg".
+                        ' prefix is stripped only when it matches exactly. Backslashes then become
+                        ' URL slashes, e.g. "/Evvofen/htdocs/a\b.jpg" gives Lhttpr & "a/b.jpg".
                         src = Replace(LecteurImage.GetValue(2), "/Evvofen/htdocs/", "")
-                        src = Lhttpr & Replace(src, "/", "/")
+                        src = Lhttpr & Replace(src, "\", "/")
                         srcBlock(fileNb) = "<a title=" & ChrW(34) & title & Chr(34) & " target=_blank class=link href='" & onClick & "'><img src='" & src & "' alt=" & ChrW(34) & title & Chr(34) & " border='0'></a>"
                     End If
                     fileNb += 1

@@ -139,6 +139,9 @@ Partial Public Class qWizard
         Cmd.Parameters.AddWithValue("@admin_company", Admin_companyTextBox.Text)
 
         Cmd.ExecuteNonQuery()
+        ' The galleries read the identity from these, as Options sets them.
+        myName = Admin_nameTextBox.Text
+        myFirstName = Admin_firstnameTextBox.Text
 
     End Sub
 
@@ -208,6 +211,7 @@ Partial Public Class qWizard
         Cmd.Parameters.AddWithValue("@admin_smtp", Admin_smtpTextBox.Text)
 
         Cmd.ExecuteNonQuery()
+        myUserEmail = Admin_userEmailTextBox.Text
 
     End Sub
 
@@ -265,6 +269,8 @@ Partial Public Class qWizard
         Cmd.Parameters.AddWithValue("@admin_skypeName", Admin_skypeNameTextBox.Text)
 
         Cmd.ExecuteNonQuery()
+        mySkype = Admin_skypeCheckBox.Checked
+        mySkypeName = Admin_skypeNameTextBox.Text
     End Sub
 
     Private Sub B_Previous_4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles B_Previous_4.Click

@@ -84,7 +84,9 @@ Public Class AlbumTests
         Manage(Sub(main) EditAlbum(main, "Holidays"),
                Sub(m)
                    Dim files As DataGridView = ShowLibrary(m)
-                   files.Rows(1).Selected = True
+                   ' A press on a row that is not selected drags that row, not the one selected before.
+                   files.Rows(0).Selected = True
+                   Drag(m, files, 1, "F1", m.QCatsDataGridView, 1)
                    files.Rows(3).Selected = True
                    Drag(m, files, 3, "F2", m.QCatsDataGridView, 0)
                    m.TabControl2.SelectedIndex = 0
@@ -93,6 +95,7 @@ Public Class AlbumTests
                    Drag(m, m.QCatListDataGridView, 0, "A1", m.QCatsDataGridView, 0)
                End Sub)
         Assert.Equal("4:0,2:1,1:2", Scalar("SELECT group_concat(file_id || ':' || cfiles_order) FROM qCatFiles WHERE cat_id=2"))
+        Assert.Equal("1,3,5,2", Scalar("SELECT group_concat(file_id) FROM (SELECT * FROM qCatFiles WHERE cat_id=1 ORDER BY cfiles_order)"))
         Assert.Contains("<location>Video/flv/beach.flv</location>", File.ReadAllText(Viewer & "v2.xml"))
         Assert.Contains("<location>Audio/flv/song.flv</location>", File.ReadAllText(Viewer & "a2.xml"))
         Assert.Contains("<location>Other/notes.txt</location>", File.ReadAllText(Viewer & "o2.xml"))

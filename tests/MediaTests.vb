@@ -124,6 +124,8 @@ Public Class MediaTests
                    Assert.Equal(3, s2.QFilesDataGridView.RowCount)
                    Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM qFiles WHERE type_id=3"))
 
+                   ' Add lies inside the window (Mono's font scaling pushed it out).
+                   Assert.True(s2.ClientRectangle.Contains(s2.nextBtn.Bounds))
                    s2.nextBtn.PerformClick()
                    Assert.Equal(3L, Scalar("SELECT COUNT(*) FROM qCatFiles WHERE cat_id=1"))
                    Assert.True(s2.IsDisposed)

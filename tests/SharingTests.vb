@@ -53,15 +53,15 @@ Public Class SharingTests
                    InDialog(Of qWizard)(AddressOf StartMainWindow,
                        Sub(w)
                            w.B_Next_1.PerformClick()
-                           w.Admin_firstnameTextBox.Text = "Ann"
-                           w.Admin_nameTextBox.Text = "Tester"
+                           w.Admin_firstnameTextBox.Text = "Wanda"
+                           w.Admin_nameTextBox.Text = "Wizard"
                            w.Admin_companyTextBox.Text = "Example Ltd"
                            w.B_Next_2.PerformClick()
-                           w.Admin_userEmailTextBox.Text = "ann@example.org"
+                           w.Admin_userEmailTextBox.Text = "wanda@wiz.example"
                            w.Admin_smtpTextBox.Text = "127.0.0.1"
                            w.B_Next_3.PerformClick()
                            w.Admin_skypeCheckBox.Checked = True
-                           w.Admin_skypeNameTextBox.Text = "ann.t"
+                           w.Admin_skypeNameTextBox.Text = "wanda.skype"
                            w.B_Next_4.PerformClick()
                            ' Own server: the port step shows and its test sets the server's port.
                            Assert.True(w.Panel5_1.Visible)
@@ -91,10 +91,13 @@ Public Class SharingTests
                End Sub)
         Assert.Contains(Seen, Function(s) s.StartsWith("Test OK"))
         Assert.Contains(Seen, Function(s) s.Contains("synchronized with success"))
-        Assert.Equal("Tester|Ann|Example Ltd|ann@example.org|127.0.0.1|1|ann.t|1|127.0.0.1|evuser|www|2121",
+        Assert.Equal("Wizard|Wanda|Example Ltd|wanda@wiz.example|127.0.0.1|1|wanda.skype|1|127.0.0.1|evuser|www|2121",
                      Scalar("SELECT admin_name||'|'||admin_firstname||'|'||admin_company||'|'||admin_userEmail||'|'||admin_smtp||'|'||admin_skype||'|'||admin_skypeName||'|'||admin_state||'|'||admin_ftpUrl||'|'||admin_ftpLogin||'|'||admin_ftpFolder||'|'||admin_ftpPort FROM qAdmin"))
         Assert.Equal(2L, Scalar("SELECT COUNT(*) FROM qCats"))
         AssertUploaded(Path.Combine(FtpRoot, "www/Evvofen"))
+        ' The uploaded gallery carries the wizard's identity; the window's log lists each file, then the albums.
+        Assert.Equal({"""Wizard""", """Wanda""", """wanda@wiz.example""", "true", """wanda.skype"""}, File.ReadAllLines(Path.Combine(FtpRoot, "www/Evvofen/Viewer/qv1.qvf")).Skip(3).Take(5))
+        Assert.Matches("File \d\.\.\.done\s+Synchronizing albums\.\.\.done", PublicModule.workLog)
     End Sub
 
     <Fact>
