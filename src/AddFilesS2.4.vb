@@ -255,9 +255,8 @@ Partial Public Class AddFilesS2
 
     Private Sub appBtn_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles appBtn.Click
         Dim prc1 As New Process
-        ' Started through the shell, so the file opens in its associated application; a failure
-        ' shows the message.
-        ' Mono does not hand a file to its associated application, so xdg-open is started with it.
+        ' Mono does not hand a file to its associated application, so xdg-open is started with it;
+        ' a failure shows the message.
         prc1.StartInfo.FileName = "xdg-open"
         prc1.StartInfo.Arguments = """" & appFile & """"
         Try

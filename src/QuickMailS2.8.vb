@@ -54,10 +54,7 @@ Partial Public Class QuickMailS2
 
         Me.Cursor = Cursors.WaitCursor
 
-        ' A running preview builds the same qSkin and files: it ends before the mail is built.
-        While BWpreview.IsBusy
-            Application.DoEvents()
-        End While
+        waitPreview()
 
         ' qMailMaker(False) leaves the final HTML in qSkin, and that HTML is what gets sent and
         ' archived.
@@ -329,12 +326,17 @@ Partial Public Class QuickMailS2
 
     Private Sub QCatsDataGridView_CellClick(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles QCatsDataGridView.CellClick
 
-        ' A running preview ends first, so the new one shows the clicked album.
+        waitPreview()
+        BWpreview.RunWorkerAsync()
+
+    End Sub
+
+    ' A running preview builds the same qSkin and files: it ends before a mail or a new preview is
+    ' built (RunWorkerAsync throws while it runs).
+    Private Sub waitPreview()
         While BWpreview.IsBusy
             Application.DoEvents()
         End While
-        BWpreview.RunWorkerAsync()
-
     End Sub
 
     Private Sub BWpreview_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BWpreview.DoWork
