@@ -448,7 +448,8 @@ Public Class AddFilesS4
                     Me.Cursor = Cursors.Default
                     EncodingProcess = False
                     Timer1.Enabled = False
-                    Me.Close()
+                    ' Disposed, as a close does: Mono ignores a Close while a dialog is open
+                    Me.Dispose()
                 Else
                     Try
                         Try

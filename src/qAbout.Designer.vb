@@ -82,18 +82,18 @@ Partial Class qAbout
         'qAbout
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
-        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.None
         Me.BackColor = System.Drawing.Color.White
         Me.BackgroundImage = CType(resources.GetObject("$this.BackgroundImage"), System.Drawing.Image)
         Me.BackgroundImageLayout = System.Windows.Forms.ImageLayout.None
         Me.ClientSize = New System.Drawing.Size(538, 266)
-        Me.ControlBox = False
         Me.Controls.Add(Me.Label1)
         Me.Controls.Add(Me.B_Close)
         Me.Controls.Add(Me.PictureBox1)
         Me.Controls.Add(Me.Copyright)
         Me.Controls.Add(Me.Version)
         Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.FixedDialog
+        Me.ControlBox = False
         Me.MaximizeBox = False
         Me.Name = "qAbout"
         Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen

@@ -40,10 +40,18 @@ Public Class MediaTests
     End Function
 
     ' The main window once its start (and the encoder window it opens then) is done, and its
-    ' 'add files' window with the album picked.
-    Private Function OpenAddFiles() As AddFilesS2
+    ' 'add files' window with the album picked. With a dialog (About) open right after the start,
+    ' the encoder window finds nothing to encode while the dialog is open.
+    Private Function OpenAddFiles(Optional ByVal dialogAtStart As Boolean = False) As AddFilesS2
         Dim main As QuickMailS2 = StartMainWindow()
         Assert.True(StartDone(main))
+        If dialogAtStart Then
+            WhenOpen(Of qAbout)(Sub(a)
+                                    WaitFor(Function() Not EncodingProcess)
+                                    a.B_Close.PerformClick()
+                                End Sub)
+            main.AboutEvvofenToolStripMenuItem.PerformClick()
+        End If
         Assert.True(WaitFor(AddressOf EncoderDone))
         main.addBtn.PerformClick()
         Dim s2 As AddFilesS2 = OpenForm(Of AddFilesS2)()
@@ -175,7 +183,7 @@ Public Class MediaTests
         Dim audio As String = Make("Tune.mp3", "-f lavfi -i sine=duration=2")
         Dim image As String = Make("Tall.jpg", "-f lavfi -i testsrc=size=300x600 -frames:v 1")
         Ui.Run(Sub()
-                   Dim s2 As AddFilesS2 = OpenAddFiles()
+                   Dim s2 As AddFilesS2 = OpenAddFiles(True)
                    Pick(s2, s2.videoBtn, video, audio, image)
                    s2.nextBtn.PerformClick()
                    Assert.NotNull(OpenForm(Of AddFilesS4)())

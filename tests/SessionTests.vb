@@ -68,8 +68,11 @@ Public Class SessionTests
     <Fact>
     Public Sub FirstStartSignsInStoresAccountAndOpensWizard()
         Dim wizard As Boolean = False
+        Dim whole As Boolean = False
         Ui.Run(Sub()
                    WhenOpen(Of SignIn)(Sub(f)
+                                           ' Its buttons lie inside it (Mono's font scaling cut them off).
+                                           whole = {f.registerBtn, f.cancelBtn, f.signInBtn}.All(Function(b) f.ClientRectangle.Contains(b.Bounds))
                                            f.qEmail.Text = "test@evvofen.example"
                                            f.qPw.Text = "EVV-TEST-0001"
                                            f.signInBtn.PerformClick()
@@ -81,6 +84,7 @@ Public Class SessionTests
                    Assert.True(StartDone(StartMainWindow()))
                    EndMainWindow()
                End Sub)
+        Assert.True(whole)
         Assert.True(wizard)
         Assert.Equal("u1001", Scalar("SELECT admin_key FROM qAdmin WHERE admin_id=0"))
         Assert.Equal("Tester Ann Example Ltd", Scalar("SELECT admin_name || ' ' || admin_firstname || ' ' || admin_company FROM qAdmin WHERE admin_id=0"))
@@ -156,11 +160,13 @@ Public Class SessionTests
     Public Sub AboutShowsTheVersion()
         SignedIn(1)
         Dim version As String = Nothing
+        Dim whole As Boolean = False
         Ui.Run(Sub()
                    Dim main As QuickMailS2 = StartMainWindow()
                    Assert.True(Started(main))
                    WhenOpen(Of qAbout)(Sub(f)
                                            version = f.Version.Text
+                                           whole = f.ClientRectangle.Contains(f.B_Close.Bounds)
                                            f.B_Close.PerformClick()
                                        End Sub)
                    main.AboutEvvofenToolStripMenuItem.PerformClick()
@@ -168,6 +174,7 @@ Public Class SessionTests
                End Sub)
         ' The entry assembly's version: the runner's here (tests run without their own app domain).
         Assert.Matches("^Evvofen BETA \d+\.\d+\.\d+\.\d+$", version)
+        Assert.True(whole)
     End Sub
 
     <Fact>
