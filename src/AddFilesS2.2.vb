@@ -32,7 +32,7 @@ Partial Public Class AddFilesS2
         AxWindowsMediaPlayer1.BringToFront()
 
         Try
-            QuickMailS2.QCatsDataGridView.ClearSelection()
+            qCatsDataGridView.ClearSelection()
             Dim i As Integer
             Dim val As Object
             val = 0
@@ -40,7 +40,7 @@ Partial Public Class AddFilesS2
             ' Selects the category cell whose id in column 0 matches albumID, stopping at the
             ' first match. Any exception in the search is swallowed and the selection is left as
             ' it is.
-            For i = 0 To qCatsDataGridView.RowCount + 1
+            For i = 0 To qCatsDataGridView.RowCount - 1
                 val = qCatsDataGridView.Item(0, i).Value
                 If val = (albumID.ToString) Then
                     qCatsDataGridView.Item(1, i).Selected = True
@@ -315,7 +315,6 @@ Partial Public Class AddFilesS2
                         captureCancelled()
                         Exit Sub
                     End Try
-                    Exit Sub
                 End If
             End Try
             Buttonstart.BackgroundImageLayout = ImageLayout.Center
