@@ -69,7 +69,7 @@ Partial Public Class AddFilesS2
                     Dim appLeft, appTop, appFac As Object
                     ' A 520x390 image gives a factor of 520 / 260 = 2 and shrinks to 260x195. A
                     ' 200x150 image is below both limits and keeps its size.
-                    If appHeight > 260 Or appWidth > 320 Then
+                    If appHeight > 260 Or appWidth > 260 Then
                         If appHeight > appWidth Then
                             appFac = appHeight / 260
                         Else
@@ -133,6 +133,7 @@ Partial Public Class AddFilesS2
             Me.QFilesBindingSource.EndEdit()
             Me.QFilesTableAdapter.Update(Me.EvvofenDbDataSet.qFiles)
         Catch ex As Exception
+            MsgBox(ex.Message())
 
         End Try
     End Sub
@@ -154,6 +155,7 @@ Partial Public Class AddFilesS2
         End If
         If QFilesDataGridView.RowCount > 0 Or catSel Then
             Conn.Open()
+            Try
             '''''''''''''''''''''''''''''''''''''''''''''''''''''
             ' Insert ALL qFiles in selected Album (qCatFiles)
             ' (The Grid shows ALL qFiles)
@@ -175,6 +177,7 @@ Partial Public Class AddFilesS2
                     If DR2.HasRows = False Then
                         ' file_id does not yet exist in selected album -> Insert into qCatFiles
                         appTotalFiles = 0
+                        DR3 = Nothing
                         Try
                             ' How many qFiles does the selected Album contain? (MAX cfiles_order)
                             Sql = "SELECT MAX(cfiles_order) FROM qCatFiles WHERE cat_id=?;"
@@ -191,6 +194,8 @@ Partial Public Class AddFilesS2
                             ' Album exists, but doesn't have a cfiles_order yet?
                             If IsDBNull(appTotalFiles) Then appTotalFiles = 0
                         Catch ex As Exception
+                        Finally
+                            If DR3 IsNot Nothing Then DR3.Close()
                         End Try
                         ' Insert file_id into selected Album
                         Try
@@ -211,6 +216,7 @@ Partial Public Class AddFilesS2
                         Catch ex As Exception
                         End Try
                     End If
+                    DR2.Close()
                 End While
                 ' Album gewijzigd? (Gebruik cat_upDated als sorteerfunctie)
                 Sql = "UPDATE qCats SET qCats.cat_upDated = true WHERE cat_id=?;"
@@ -237,7 +243,9 @@ Partial Public Class AddFilesS2
             ' The grid is disposed before the form closes. Nothing after this point may read
             ' QFilesDataGridView.
             QFilesDataGridView.Dispose()
+            Finally
             Conn.Close()
+            End Try
             ' The next step opens only when no encoding is running. The ManageFiles lists are
             ' refilled in both cases.
             If Not EncodingProcess Then
