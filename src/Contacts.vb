@@ -47,12 +47,15 @@ Public Class Contacts
     Private Sub BindingNavigatorDeleteItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BindingNavigatorDeleteItem.Click
         Conn.ConnectionString = "provider=microsoft.jet.oledb.4.0;data source=/Evvofen/etc/EvvofenDb.mdb;"
         Conn.Open()
-        SQL = "DELETE FROM qContacts WHERE con_id=?;"
-        Cmd = New OleDbCommand(SQL, Conn)
-        ' OLE DB binds "?" by position, and CInt throws on an empty or non-numeric id.
-        Cmd.Parameters.AddWithValue("@con_id", CInt(Me.Con_idTextBox.Text))
-        Cmd.ExecuteNonQuery()
-        Conn.Close()
+        Try
+            SQL = "DELETE FROM qContacts WHERE con_id=?;"
+            Cmd = New OleDbCommand(SQL, Conn)
+            ' OLE DB binds "?" by position, and CInt throws on an empty or non-numeric id.
+            Cmd.Parameters.AddWithValue("@con_id", CInt(Me.Con_idTextBox.Text))
+            Cmd.ExecuteNonQuery()
+        Finally
+            Conn.Close()
+        End Try
 
         contactUpdated = True
         Close()
