@@ -161,7 +161,7 @@ Partial Public Class ManageFiles
     ''' <summary>
     ''' The order matters. Validate commits the focused control's pending edit, EndEdit pushes it
     ''' into the qCats table, and only then does Update write it to the database. Any error is
-    ''' discarded.
+    ''' shown to the user.
     ''' </summary>
     Private Sub qSaveData()
         Dim ex As Exception
@@ -170,6 +170,7 @@ Partial Public Class ManageFiles
             Me.QCatsBindingSource.EndEdit()
             Me.QCatsTableAdapter.Update(Me.EvvofenDbDataSet.qCats)
         Catch ex
+            System.Windows.Forms.MessageBox.Show(ex.Message)
         End Try
     End Sub
     ''' <summary>
@@ -247,7 +248,7 @@ Partial Public Class ManageFiles
         Try
             Dim r, rowNumber As Integer
             rowNumber = allowNumber
-            For r = rowNumber To QCatListDataGridView.Rows.Count
+            For r = rowNumber To QCatListDataGridView.Rows.Count - 1
                 QCatListDataGridView(0, r).Style.BackColor = System.Drawing.Color.LightGray
                 QCatListDataGridView(2, r).Style.BackColor = System.Drawing.Color.LightGray
             Next r
