@@ -36,6 +36,7 @@ Partial Public Class ManageFiles
             Cmd = New OleDbCommand(Sql, Conn)
             Cmd.Parameters.AddWithValue("file_id", CInt(myFileId))
             Dim reader As OleDbDataReader = Cmd.ExecuteReader
+            Try
             If reader.HasRows = True Then
                 reader.Read()
                 fileTitle.Text = reader.GetValue(0).ToString
@@ -65,7 +66,9 @@ Partial Public Class ManageFiles
             fileColumn.Text = myColumn
             fileRow.Text = myRow
             fileGrid.Text = fromGrid
-            reader.Close()
+            Finally
+                reader.Close()
+            End Try
             Try
                 Dim isBlank As Boolean = False
 
@@ -108,7 +111,7 @@ Partial Public Class ManageFiles
                 End If
                 If typeId = 3 Then
                     ' Width and height must be numeric text. Otherwise CInt raises and the Try
-                    ' swallows it, so no image is shown.
+                    ' reports it, so no image is shown.
                     Dim w As Object = CInt(fileWidth.Text.ToString)
                     Dim h As Object = CInt(fileHeight.Text.ToString)
                     Dim coef As Object
@@ -165,6 +168,7 @@ Partial Public Class ManageFiles
                     fileHeight.Visible = False
                 End If
             Catch ex As Exception
+                MsgBox("Impossible to show this file! Check and select it again.")
             End Try
 
         Catch ex As Exception
@@ -214,6 +218,7 @@ Partial Public Class ManageFiles
         Catch exp As Exception
             MsgBox("No application is associated with this file !")
         End Try
+        myProc.Dispose()
 
 
     End Sub
@@ -303,6 +308,7 @@ Partial Public Class ManageFiles
                 Else
                     insOrder = reader.GetValue(0)
                 End If
+                reader.Close()
                 '================================================
 
 
@@ -395,6 +401,7 @@ Partial Public Class ManageFiles
                             Timer1.Enabled = True
                         Else
                             Beep()
+                            reader1.Close()
                         End If
                     Next
                 End If
@@ -425,7 +432,7 @@ Partial Public Class ManageFiles
             QCatsDataGridView.SendToBack()
         Else
             e.Effect = DragDropEffects.None
-            QCatsDataGridView.Item(1, rowIndex).Style.BackColor = Color.White
+            If rowIndex > -1 Then QCatsDataGridView.Item(1, rowIndex).Style.BackColor = Color.White
         End If
 
     End Sub
