@@ -304,8 +304,8 @@ Partial Public Class ManageFiles
             Cmd.Parameters.AddWithValue("@cat_title", CStr(albumName))
             Cmd.ExecuteNonQuery()
 
-            ' The new album's id is read back by its title, and the first returned row is used.
-            Sql = "SELECT cat_id FROM qCats WHERE cat_title=?;"
+            ' The new album's id is read back by its title, and the highest matching id is used.
+            Sql = "SELECT cat_id FROM qCats WHERE cat_title=? ORDER BY cat_id DESC;"
 
 
             Cmd = New System.Data.OleDb.OleDbCommand(Sql, Conn)
@@ -375,6 +375,7 @@ Partial Public Class ManageFiles
                     Else
                         addRowIndex = maxOrderReader.GetValue(0) + 1    'Higher order than last element in list
                     End If
+                    maxOrderReader.Close()
 
                 End If
 
@@ -410,7 +411,7 @@ Partial Public Class ManageFiles
                 Beep()
                 catFileReader.Close()
                 QCatListDataGridView.Item(2, currentRowList).Style.BackColor = Color.White
-                QCatListDataGridView.Item(2, currentRowList).Style.BackColor = Color.White
+                QCatListDataGridView.Item(0, currentRowList).Style.BackColor = Color.White
             End If
         Catch ex As Exception
             ' Any database or grid error lands here, so the caller is never told whether the
