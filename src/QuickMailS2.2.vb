@@ -25,6 +25,7 @@ Partial Public Class QuickMailS2
                     ' TimerLoad_Tick reads this flag, so setting it before Close makes startup
                     ' close the form instead of finishing.
                     quitEvvofen = True
+                    m.Result = New IntPtr(1)
                     Me.Close()
                 Else
                     ' On refusal, the shutdown query itself is not passed to the base handler;
@@ -36,6 +37,7 @@ Partial Public Class QuickMailS2
             Else
                 stopQserver()
                 quitEvvofen = True
+                m.Result = New IntPtr(1)
                 Me.Close()
             End If
         Else
@@ -76,11 +78,12 @@ Partial Public Class QuickMailS2
         End Try
         Me.QSkinsTableAdapter.Fill(Me.EvvofenDbDataSet.qSkins)
         ' recuperer configuration
+        Dim lectDB As OleDb.OleDbDataReader = Nothing
         Try
 
             Sql = "SELECT admin_email, admin_key, admin_smtp, admin_name, admin_firstname, admin_ip, admin_port, admin_lastskin, admin_userEmail, admin_skype, admin_skypeName, admin_ftpUrl, admin_ftpLogin, admin_ftpPw, admin_ftpFolder, admin_ftpLink, admin_ftpPort, admin_ftpPassiveMode, admin_state FROM qAdmin WHERE admin_id=0;"
             cmd = New OleDb.OleDbCommand(Sql, Conn)
-            Dim lectDB As OleDb.OleDbDataReader = cmd.ExecuteReader
+            lectDB = cmd.ExecuteReader
             ' The ordinals below follow the column order of the SELECT, so reordering or adding
             ' columns there means updating every index.
             lectDB.Read()
@@ -113,6 +116,7 @@ Partial Public Class QuickMailS2
             End If
             lectDB.Close()
         Catch ex As Exception
+            If lectDB IsNot Nothing Then lectDB.Close()
         End Try
 
         ' Reccuperation OK
@@ -152,7 +156,9 @@ Partial Public Class QuickMailS2
                     QSkinsDataGridView.Item(1, i).Selected = True
                     Exit For
                 End If
-                QSkinsDataGridView.Item(1, lastSkin).Selected = True
+                If i = QSkinsDataGridView.Rows.Count - 1 Then
+                    QSkinsDataGridView.Item(1, 0).Selected = True
+                End If
             Next
 
         Catch ex As Exception
