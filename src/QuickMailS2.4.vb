@@ -11,13 +11,14 @@ Partial Public Class QuickMailS2
 
         'styles List Reader
         '############################################################
+        Dim readerStyle As OleDbDataReader = Nothing
         Try
             ' OLE DB binds ? parameters by position, so the "@skin_id" name is ignored and only
             ' the order of AddWithValue calls matters.
             Sql = "SELECT * FROM qSkins WHERE skin_id=?;"
             Cmd = New OleDbCommand(Sql, Conn)
             Cmd.Parameters.AddWithValue("@skin_id", skinID)
-            Dim readerStyle As OleDbDataReader = Cmd.ExecuteReader()
+            readerStyle = Cmd.ExecuteReader()
             ' If no row matches skinID, the GetString call below throws and the catch block
             ' applies the default skin.
             readerStyle.Read()
@@ -38,6 +39,7 @@ Partial Public Class QuickMailS2
             qOrder = readerStyle.GetValue(14)
             readerStyle.Close()
         Catch nod As Exception
+            If readerStyle IsNot Nothing Then readerStyle.Close()
             ' These defaults leave qStyle and qOrder with whatever values they already held.
             spBodyBackGroundColor = "#EDEDED"
             spContentBackGroundColor = "#FFFFFF"
@@ -132,7 +134,7 @@ Partial Public Class QuickMailS2
         '### OPTIONS : TOP PHOTO -------------------
         If spTopLogo And spTopLogoFile <> " " Then
             'check if link is a full pype
-            If spTopLogoFile.indexof("http://") = -1 Then
+            If spTopLogoFile.indexof("http://") = -1 AndAlso spTopLogoFile.indexof("https://") = -1 Then
                 ' A local path under htdocs becomes a URL relative to Linkviewer. For example,
                 ' /Evvofen/htdocs/img/a.jpg becomes Linkviewer & "img/a.jpg". String.Replace is
                 ' case-sensitive, so a lowercase "/evvofen/" prefix is not stripped.
@@ -151,7 +153,7 @@ Partial Public Class QuickMailS2
         '### OPTIONS : BOTTOM PHOTO ------------------
         If spBottomPhoto And spBottomPhotoFile <> " " Then
             'check if link is a full pype
-            If spBottomPhotoFile.indexof("http://") = -1 Then
+            If spBottomPhotoFile.indexof("http://") = -1 AndAlso spBottomPhotoFile.indexof("https://") = -1 Then
                 spBottomPhotoFile = spBottomPhotoFile.Replace("/Evvofen/htdocs/", "")
                 spBottomPhotoFile = spBottomPhotoFile.Replace("\", "/")
                 spBottomPhotoFile = Linkviewer & spBottomPhotoFile
