@@ -41,6 +41,7 @@ Partial Public Class QuickMailS2
                 qTitle = Lecteur.GetValue(0)
                 desc = Lecteur.GetValue(1)
             End While
+            Lecteur.Close()
             qAlbum &= "<table width='425' height='190' border='0' cellpadding='0' cellspacing='0'>"
             qAlbum &= "<tr>"
             qAlbum &= "<td valign='top' style='background:url(http://www.media-albums.example/qViewer/images/eMail/fond.jpg) no-repeat top left; padding:17px 5px 0px 9px;  '>"
@@ -95,9 +96,9 @@ Partial Public Class QuickMailS2
                 audioCount = Audio.GetValue(0)
             End If
             Audio.Close()
-            ' Only type_id=4 is counted as Other, but the listing query further down also takes
-            ' type_id=0. That listing runs only when this count is above zero.
-            Sql = "SELECT COUNT(*) FROM qCatList WHERE cat_id=? AND type_id=4;"
+            ' Both type_id=0 and type_id=4 are counted as Other, matching the listing query further
+            ' down. That listing runs only when this count is above zero.
+            Sql = "SELECT COUNT(*) FROM qCatList WHERE cat_id=? AND (type_id=0 OR type_id=4);"
             Cmd = New OleDb.OleDbCommand(Sql, Conn)
             Cmd.Parameters.AddWithValue("@cat_id", CInt(y))
             Dim Other As OleDbDataReader = Cmd.ExecuteReader
@@ -160,6 +161,7 @@ Partial Public Class QuickMailS2
 
             ' Videos
             fileNb = 0
+            largeTn = ""
             ' fileNb is shared by all four media sections. Slot 0 is the large thumbnail and slots
             ' 1 to 15 are the small grid. It keeps counting past 15, so later sections are skipped
             ' once it reaches 16.
