@@ -335,6 +335,7 @@ Partial Public Class QuickMailS2
 
                 totalSize = totalSize + qProperty2.GetValue(0) * 2  'for week 'postcard
             End If
+            qProperty2.Close()
             Sql = "SELECT COUNT(0) FROM qFiles WHERE type_id=3;"
             Cmd = New OleDb.OleDbCommand(Sql, Conn)
 
@@ -345,6 +346,7 @@ Partial Public Class QuickMailS2
 
                 totalSize = totalSize + qProperty3.GetValue(0) * 4  'for day 'mobile
             End If
+            qProperty3.Close()
 
             Sql = "SELECT COUNT(0) FROM qFiles WHERE type_id=4;"
             Cmd = New OleDb.OleDbCommand(Sql, Conn)
@@ -356,6 +358,7 @@ Partial Public Class QuickMailS2
 
                 totalSize = totalSize + qProperty4.GetValue(0) * 2  'for album 'VCard
             End If
+            qProperty4.Close()
 
             If totalSize > 0 Then
 
