@@ -33,8 +33,9 @@ Partial Public Class QuickMailS2
                 objItems = objAddress.ShowAddress( _
                 "Choose contact and distribution list", False, False, True, 3, "To:", "Cc:", "Bcc:")
             Catch ex As Exception
-                ' If the picker dialog throws, return quietly and leave all three fields
-                ' untouched.
+                ' If the picker dialog throws, release the session, return quietly and leave
+                ' all three fields untouched.
+                objAddress.Close()
                 Exit Sub
             End Try
             ' If other recipients present in the text boxes, add seperator
