@@ -16,6 +16,7 @@ Partial Public Class QuickMailS2
             fields.Read()
             skinCount = fields.GetValue(0)
         End If
+        fields.Close()
 
         Dim skin_text As Object = "My new Evvofen Skin " & skinCount + 1
 
@@ -72,14 +73,14 @@ Partial Public Class QuickMailS2
         Cmd.ExecuteNonQuery()
 
         'Grabbing current skin ID : ----------------------------
-        Sql = "SELECT skin_id FROM qSkins WHERE skiin_text=?;"
+        Sql = "SELECT skin_id FROM qSkins WHERE skiin_text=? ORDER BY skin_id DESC;"
 
         'Command performed : ----------------------------------
         Cmd = New OleDbCommand(Sql, Conn)
         Cmd.Parameters.AddWithValue("?", skin_text)
 
-        ' The new row is found again by its name, so when names repeat, skinID comes from
-        ' whichever matching row the reader returns first.
+        ' The new row is found again by its name; rows come back newest first, so when names
+        ' repeat, skinID comes from the newest matching row.
         Dim fieldsId As OleDbDataReader = Cmd.ExecuteReader()
         If fieldsId.HasRows() Then
             fieldsId.Read()
@@ -161,6 +162,7 @@ Partial Public Class QuickMailS2
             fields.Read()
             skinCount = fields.GetValue(0)
         End If
+        fields.Close()
 
         Dim skin_text As Object = "My new Evvofen Album " & skinCount + 1
 
@@ -180,7 +182,7 @@ Partial Public Class QuickMailS2
         Cmd.ExecuteNonQuery()
 
         'Grabbing current album ID : ----------------------------
-        Sql = "SELECT cat_id FROM qCats WHERE cat_title=?;"
+        Sql = "SELECT cat_id FROM qCats WHERE cat_title=? ORDER BY cat_id DESC;"
 
         'Command performed : ----------------------------------
         Cmd = New OleDbCommand(Sql, Conn)
@@ -286,6 +288,7 @@ Partial Public Class QuickMailS2
 
     Private Sub contactsView_CellClick(sender As System.Object, e As System.Windows.Forms.DataGridViewCellEventArgs) Handles contactsView.CellClick
         ' Column 0 holds the ID. The row index is kept alongside it on this form.
+        If e.RowIndex < 0 Then Exit Sub
         contactId = contactsView.Item(0, e.RowIndex).Value
         contactRow = e.RowIndex
 
