@@ -105,12 +105,14 @@ Public Class S3Controller
 
         Catch ex As System.Net.WebException
             Dim Result As S3TransactionResult
-            Result.HTTPStatusCode = ex.Status
+            Dim errResp As HttpWebResponse = TryCast(ex.Response, HttpWebResponse)
+            If errResp IsNot Nothing Then Result.HTTPStatusCode = errResp.StatusCode
             Result.Result = False
+            Result.ErrorMessage = ex.Message
+            If ex.Response Is Nothing Then Return Result
             Dim r1 As New System.IO.StreamReader(ex.Response.GetResponseStream, System.Text.Encoding.UTF8)
             Dim resText As String = r1.ReadToEnd()
             r1.Close()
-            Result.ErrorMessage = ex.Message
             Result.ResponseStream = StringToByteArray(resText)
             Result.Headers = ex.Response.Headers
             Return Result
@@ -172,8 +174,8 @@ Public Class S3Controller
         Dim contentType As String = ""
         Dim stringToSign As String = VERB & vbLf & s3md5 & vbLf & contentType & vbLf & vbLf & "x-amz-date:" & timestamp & vbLf & ResouceName
         ResouceName = ResouceName & "?"
-        If prefix <> "" Then ResouceName = ResouceName & "&prefix=" & prefix
-        If Marker <> "" Then ResouceName = ResouceName & "&marker=" & Marker
+        If prefix <> "" Then ResouceName = ResouceName & "&prefix=" & Uri.EscapeDataString(prefix)
+        If Marker <> "" Then ResouceName = ResouceName & "&marker=" & Uri.EscapeDataString(Marker)
         If NumKeys <> Nothing Then ResouceName = ResouceName & "&max-keys=" & NumKeys.ToString
         ResouceName = ResouceName.Replace("?&", "?")
         If ResouceName.LastIndexOf("?") = ResouceName.Length - 1 Then
