@@ -151,7 +151,7 @@ Public Class Options
 
                         Dim retour As Object = 0
                         Try
-                            Dim Request As System.Net.HttpWebRequest = WebRequest.Create("http://www.vendor.example/quick_admin/seturl.php?id=" & myKey & "&url=" & ftpLink)
+                            Dim Request As System.Net.HttpWebRequest = WebRequest.Create("http://www.vendor.example/quick_admin/seturl.php?id=" & myKey & "&url=" & System.Uri.EscapeDataString(ftpLink))
                             Dim Response As System.Net.HttpWebResponse = CType(Request.GetResponse(), System.Net.HttpWebResponse)
                             Dim myStream As Stream = Response.GetResponseStream()
                             Dim myStreamReader As StreamReader = New StreamReader(myStream, System.Text.Encoding.Ascii)
@@ -278,7 +278,7 @@ Public Class Options
             Exit Sub
         Else
             Try
-                If Admin_portTextBox.Text = "0" Or CInt(Admin_portTextBox.Text) > 65535 Then
+                If CInt(Admin_portTextBox.Text) <= 0 Or CInt(Admin_portTextBox.Text) > 65535 Then
                     portAlert()
                     Exit Sub
                 Else
@@ -288,6 +288,7 @@ Public Class Options
 
                     If Not CInt(Admin_portTextBox.Text) = myPort Then
 
+                        Dim oldPort As Object = myPort
                         port = CInt(Admin_portTextBox.Text)
                         stopQserver()
 
@@ -379,6 +380,12 @@ Public Class Options
                             Else
                                 MsgBox("Evvofen is not able to set port n° " & port & ". Try another one.")
                             End If
+                            myPort = oldPort
+                            Try
+                                My.Computer.FileSystem.WriteAllText("/Evvofen/etc/evvofen.conf", Replace(My.Computer.FileSystem.ReadAllText("/Evvofen/etc/evvofen.conf.txt", Encoding.Ascii), "server.port=", "server.port=" & myPort), False, Encoding.Ascii)
+                            Catch ex As Exception
+                            End Try
+                            startQserver()
                             Exit Sub
                         End If
                     End If
@@ -401,7 +408,7 @@ Public Class Options
 
                 End If
             Catch ex As Exception
-                Me.Close()
+                MsgBox(ex.Message)
             End Try
         End If
     End Sub
