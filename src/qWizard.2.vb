@@ -120,9 +120,9 @@ Partial Public Class qWizard
         Dim reader As OleDbDataReader = Cmd.ExecuteReader
 
         While reader.Read()
-            Admin_firstnameTextBox.Text = reader.GetString(0)
-            Admin_nameTextBox.Text = reader.GetValue(1)
-            Admin_companyTextBox.Text = reader.GetValue(2)
+            Admin_firstnameTextBox.Text = reader.GetValue(0).ToString()
+            Admin_nameTextBox.Text = reader.GetValue(1).ToString()
+            Admin_companyTextBox.Text = reader.GetValue(2).ToString()
         End While
 
         reader.Close()
@@ -337,6 +337,7 @@ Partial Public Class qWizard
             reader2.Read()
             totalSize += (reader2.GetValue(0)) * 2
         End If
+        reader2.Close()
 
         Sql = "SELECT COUNT(0) FROM qFiles WHERE type_id=3;"
         Cmd = New OleDbCommand(Sql, Conn)
@@ -347,6 +348,7 @@ Partial Public Class qWizard
             reader3.Read()
             totalSize += (reader3.GetValue(0)) * 4
         End If
+        reader3.Close()
 
         Sql = "SELECT COUNT(0) FROM qFiles WHERE type_id=4;"
         Cmd = New OleDbCommand(Sql, Conn)
@@ -357,6 +359,7 @@ Partial Public Class qWizard
             reader4.Read()
             totalSize += (reader4.GetValue(0)) * 2
         End If
+        reader4.Close()
 
         If totalSize > 0 Then
             PanelSynchro.Visible = True
