@@ -25,7 +25,7 @@ Partial Public Class qWizard
         Try
             ' CInt on a value beyond the Integer range throws and lands in the outer Catch, which
             ' returns False.
-            If Admin_portTextBox.Text = "0" Or CInt(Admin_portTextBox.Text) > 65535 Then
+            If CInt(Admin_portTextBox.Text) < 1 Or CInt(Admin_portTextBox.Text) > 65535 Then
                 portAlert()
                 Return False
             End If
@@ -34,6 +34,7 @@ Partial Public Class qWizard
             connPanel.Visible = True
             connPanel.Update()
             Dim tPort As Object = myPort
+            Dim oldPort As Object = myPort
             ' Router, config and server changes happen only when the port differs from the current
             ' one. The same port goes straight to the online check.
             If Not CInt(Admin_portTextBox.Text) = myPort Then
@@ -90,8 +91,8 @@ Partial Public Class qWizard
                             If myContent = newConf Then
                                 result = False
                             End If
-                            ' From here on myPort holds the new port, so a failure when adding the
-                            ' router mapping below still leaves myPort at tPort.
+                            ' From here on myPort holds the new port; a failure below restores the
+                            ' previous port before returning.
                             myPort = tPort
                             ' connexion url admin
                             Try
@@ -131,6 +132,7 @@ Partial Public Class qWizard
                 If result = True Then
                     myPort = tPort
                 Else
+                    myPort = oldPort
                     If alreadyOpen = True Then
                         MsgBox("Port n° " & tPort & " is already open by an other software installed in your computer ! Please, choose a new one.")
                     Else
@@ -284,6 +286,7 @@ Partial Public Class qWizard
         ' InputBox returns "" both for Cancel and for an empty name. In either case nothing is
         ' inserted and createAlbum is not set.
         If strValue = "" Then
+            myReader.Close()
         Else
             Sql = "INSERT INTO qCats ("
             Sql += "cat_title"
@@ -344,7 +347,7 @@ Partial Public Class qWizard
             cellRowIndex = 0
             ' Column 0 holds cat_id. The row whose id matches albumID gets its column 1 cell
             ' selected, and the loop stops there.
-            For x As Integer = 0 To QuickMailS2.QCatsDataGridView.RowCount + 1
+            For x As Integer = 0 To QuickMailS2.QCatsDataGridView.RowCount - 1
                 cellRowIndex = QuickMailS2.QCatsDataGridView.Item(0, x).Value
                 If cellRowIndex = albumID.ToString Then
                     QuickMailS2.QCatsDataGridView.Item(1, x).Selected = True
