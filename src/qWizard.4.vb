@@ -24,12 +24,12 @@ Partial Public Class qWizard
         Dim user As OleDb.OleDbDataReader = Cmd.ExecuteReader()
         While user.Read()
             Try
-                Admin_ftpUrlTextBox.Text = CType(user.GetString(0), String)
-                Admin_ftpLoginTextBox.Text = CType(user.GetString(1), String)
-                Admin_ftpPwTextBox.Text = CType(user.GetString(2), String)
-                Admin_ftpLinkTextBox.Text = CType(user.GetString(3), String)
-                Admin_ftpFolderTextBox.Text = CType(user.GetString(4), String)
-                Admin_ftpPortTextBox.Text = CType(user.GetValue(5), String)
+                Admin_ftpUrlTextBox.Text = user.GetValue(0).ToString()
+                Admin_ftpLoginTextBox.Text = user.GetValue(1).ToString()
+                Admin_ftpPwTextBox.Text = user.GetValue(2).ToString()
+                Admin_ftpLinkTextBox.Text = user.GetValue(3).ToString()
+                Admin_ftpFolderTextBox.Text = user.GetValue(4).ToString()
+                Admin_ftpPortTextBox.Text = user.GetValue(5).ToString()
                 Admin_ftpPassiveModeCheckBox.Checked = CType(user.GetValue(6), Boolean)
             Catch ex As Exception
             End Try
@@ -83,7 +83,7 @@ Partial Public Class qWizard
             Dim registerResult As Object = 0
 
             Try
-                Dim httpWReq As HttpWebRequest = WebRequest.Create("http://www.videoservice-net.example/quick_admin/seturl.php?id=" & myKey & "&url=" & Admin_ftpLinkTextBox.Text)
+                Dim httpWReq As HttpWebRequest = WebRequest.Create("http://www.videoservice-net.example/quick_admin/seturl.php?id=" & myKey & "&url=" & Uri.EscapeDataString(Admin_ftpLinkTextBox.Text))
                 Dim httpWResp As HttpWebResponse = CType(httpWReq.GetResponse(), HttpWebResponse)
                 Dim objStream As Stream = httpWResp.GetResponseStream
                 Dim objReader As New System.IO.StreamReader(objStream, System.Text.Encoding.ASCII)
@@ -97,7 +97,7 @@ Partial Public Class qWizard
             Catch ex As Exception
             End Try
 
-            If registerResult = 1 Then
+            If CStr(registerResult).Trim() = "1" Then
                 MsgBox("Test OK. Your connection by FTP is ready !")
                 B_End_5_2.Enabled = True
             Else
@@ -105,6 +105,7 @@ Partial Public Class qWizard
                 Admin_ftpLinkTextBox.Focus()
                 B_End_5_2.Enabled = False
                 Panel7.Visible = False
+                Me.Cursor = Cursors.Default
                 Exit Sub
             End If
 
