@@ -41,6 +41,7 @@ Partial Public Class test
         Dim ports, p As Object
 
         ports = CreateObject("HNetCfg.NATUPnP").StaticPortMappingCollection
+        If ports Is Nothing Then Exit Sub
 
         ports.Add(1024, "TCP", 1024, "192.168.1.101", True, "IRC")
 
@@ -79,7 +80,7 @@ Partial Public Class test
         Dim StrLen As Long
         Dim AppWindow As String
 
-        app_Title = ""
+        app_Title = Space(256)
 
         StrLen = GetWindowText(app_hWnd, app_Title, Len(app_Title))
 
@@ -98,12 +99,16 @@ Partial Public Class test
     Public Sub KillApp(ByVal App_Cherchee As String)
         ' Stored in a field because the enumeration callback reads it.
         AppCible = App_Cherchee
-        EnumWindows(1, 1)
+        Dim cb As New EnumCallbackProc(AddressOf EnumCallback)
+        EnumWindows(System.Runtime.InteropServices.Marshal.GetFunctionPointerForDelegate(cb).ToInt64(), 1)
+        GC.KeepAlive(cb)
     End Sub
+    Private Delegate Function EnumCallbackProc(ByVal app_hWnd As Long, ByVal param As Long) As Long
     Public Const WM_CLOSE As Integer = 16
 
     Private Sub imgResize(ByVal imgFile, ByVal tnImgFile)
         Dim fullImg = System.Drawing.Image.FromFile(imgFile)
+        Try
         Dim imgWidth = fullImg.Width
         Dim imgHeight = fullImg.Height
         ' Images within 120 wide and 90 high keep their size. Otherwise the longer side is scaled
@@ -119,9 +124,14 @@ Partial Public Class test
             imgHeight = Int(imgHeight / tnView)
         End If
         Dim myImg As System.Drawing.Image = fullImg.GetThumbnailImage(imgWidth, imgHeight, Nothing, Nothing)
-        myImg.Save(tnImgFile)
-        myImg.Dispose()
-        fullImg.dispose()
+        Try
+            myImg.Save(tnImgFile)
+        Finally
+            myImg.Dispose()
+        End Try
+        Finally
+            fullImg.dispose()
+        End Try
     End Sub
     Private Sub SNIPPETS()
 
@@ -134,16 +144,19 @@ Partial Public Class test
     End Sub
 
     Public Function loadAnim(ByVal file)
+        If fla IsNot Nothing Then
+            fla.Dispose()
+        End If
         fla = New AxShockwaveFlashObjects.AxShockwaveFlash
         Me.Controls.Add(fla)
         fla.Show()
-        fla.LoadMovie(0, file)
         If (myPort = 0) Then
             ' Falls back to 63980 when no port has been set.
             myPort = 63980
         End If
         ' The width and height passed here match the 320x261 control size.
         fla.FlashVars = "file=http://127.0.0.1:" & myPort & "/Video/flv/mycapture23_01_2007_18-08-40.flv&width=320&height=261&displayheight=241&autostart=false&bufferlength=1&repeat=false&showdigits=true&showfsbutton=false&shuffle=false&enablejs=false"
+        fla.LoadMovie(0, file)
         fla.Width = 320
         fla.Height = 261
         fla.Parent = panel1
