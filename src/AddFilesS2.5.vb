@@ -231,7 +231,7 @@ Partial Public Class AddFilesS2
                 ManageFiles.QCatListTableAdapter.Fill(ManageFiles.EvvofenDbDataSet.qCatList)
                 ManageFiles.QCatListDataGridView.Refresh()
                 Dim appCatId As Object = 0
-                For i = 0 To QuickMailS2.QCatsDataGridView.RowCount + 1
+                For i = 0 To QuickMailS2.QCatsDataGridView.RowCount - 1
                     appCatId = QuickMailS2.QCatsDataGridView.Item(0, i).Value
                     If appCatId = albumID Then ' is bezig
                         QuickMailS2.QCatsDataGridView.Item(1, i).Selected = True

@@ -198,7 +198,7 @@ Partial Public Class AddFilesS2
         Try
             Dim qID As Object = 0
 
-            For k = 0 To (ManageFiles.QCatsDataGridView.RowCount + 1)
+            For k = 0 To (ManageFiles.QCatsDataGridView.RowCount - 1)
 
                 qID = ManageFiles.QCatsDataGridView.Item(0, k).Value
                 If qID = albumID.ToString Then
