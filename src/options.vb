@@ -163,7 +163,7 @@ Public Class Options
                         Catch ex As Exception
                         End Try
 
-                        If retour = 1 Then
+                        If CStr(retour).Trim() = "1" Then
                             'If FTP synch will be OK
                             updateState(1)
                             EvvofenState = Admin_stateTextBox.Text
@@ -249,7 +249,7 @@ Public Class Options
 			'Check validity of the FTP public Link
             Dim retour As Object = 0
             Try
-                Dim Request As System.Net.HttpWebRequest = WebRequest.Create("http://www.vendor.example/quick_admin/seturl.php?id=" & myKey & "&url=" & Admin_ftpLinkTextBox.Text)
+                Dim Request As System.Net.HttpWebRequest = WebRequest.Create("http://www.vendor.example/quick_admin/seturl.php?id=" & myKey & "&url=" & System.Uri.EscapeDataString(Admin_ftpLinkTextBox.Text))
                 Dim Response As System.Net.HttpWebResponse = CType(Request.GetResponse(), System.Net.HttpWebResponse)
                 Dim myStream As Stream = Response.GetResponseStream()
                 Dim myStreamReader As StreamReader = New StreamReader(myStream, System.Text.Encoding.Ascii)
@@ -261,7 +261,7 @@ Public Class Options
             Catch ex As Exception
             End Try
 
-            If retour = 1 Then
+            If CStr(retour).Trim() = "1" Then
                 ftpLink = Admin_ftpLinkTextBox.Text
             Else
                 MsgBox("Impossible to valid your FTP configuration ! Your are not registred in Evvofen or you are not connectd to the Internet.")
