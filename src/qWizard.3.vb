@@ -39,8 +39,8 @@ Partial Public Class qWizard
             ' one. The same port goes straight to the online check.
             If Not CInt(Admin_portTextBox.Text) = myPort Then
                 tPort = CInt(Admin_portTextBox.Text)
-                ' The server is stopped before its port changes, and the failure paths below do
-                ' not restart it.
+                ' The server is stopped before its port changes. A failure below restarts it on
+                ' the previous port.
                 stopQserver()
                 result = True
                 resultConfig = True
@@ -138,6 +138,11 @@ Partial Public Class qWizard
                     Else
                         MsgBox("Evvofen is not able to set port n° " & tPort & ". Try another one.")
                     End If
+                    Try
+                        My.Computer.FileSystem.WriteAllText("/Evvofen/etc/evvofen.conf", Replace(My.Computer.FileSystem.ReadAllText("/Evvofen/etc/evvofen.conf.txt", System.Text.Encoding.ASCII), "server.port=", "server.port=" & myPort), False, System.Text.Encoding.ASCII)
+                    Catch ex As Exception
+                    End Try
+                    startQserver()
                     connPanel.Visible = False
                     Return False
                 End If
