@@ -65,6 +65,20 @@ Public Class AlbumTests
     End Sub
 
     <Fact>
+    Public Sub NewAlbumsNamedLikeAnOlderOneOpenThemselves()
+        Manage(Sub(main)
+                   Answer("Family")
+                   main.newAlbumBtn.PerformClick()
+               End Sub,
+               Sub(m)
+                   Assert.Equal(3, CInt(PublicModule.albumID))
+                   Answer("Family")
+                   m.newAlbumBtn.PerformClick()
+                   Assert.Equal(4, CInt(PublicModule.albumID))
+               End Sub)
+    End Sub
+
+    <Fact>
     Public Sub SettingsAreAppliedAfterAnotherAlbumIsDeleted()
         Scalar("INSERT INTO qCats (cat_title) VALUES ('Trip')")
         Manage(Sub(main) EditAlbum(main, "Family"),
