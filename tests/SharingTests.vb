@@ -133,6 +133,15 @@ Public Class SharingTests
                    Assert.True(StartDone(main))
                    InDialog(Of Options)(AddressOf main.OptionsToolStripMenuItem.PerformClick,
                        Sub(o)
+                           ' A port that other software holds is refused, and the server goes on.
+                           Dim mappings As HNetCfg.StaticPortMappingCollection = New HNetCfg.NATUPnP().StaticPortMappingCollection
+                           mappings.Add(8090, "TCP", 8090, "127.0.0.1", True, "Other")
+                           o.TabControl1.SelectTab(1)
+                           o.Admin_portTextBox.Text = "8090"
+                           o.updateAlbum.PerformClick()
+                           mappings.Remove(8090, "TCP")
+                           Assert.Contains(Seen, Function(s) s.StartsWith("Port n° 8090 is already open"))
+                           Assert.True(Process.GetProcessesByName("EvvofenServer").Length > 0)
                            o.Admin_nameTextBox.Text = "Tester"
                            o.Admin_firstnameTextBox.Text = "Ann"
                            o.lastSkin_CB.SelectedIndex = 1
