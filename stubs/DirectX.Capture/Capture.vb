@@ -1,5 +1,5 @@
 ' Stand-in for the DirectX.Capture library (DirectShow camera and microphone capture) that
-' ModCap.vb and AddFilesS2.2.vb use. There are no devices here: Filters lists one test camera
+' ModCap.vb and AddFilesS2.LoadAndCapture.vb use. There are no devices here: Filters lists one test camera
 ' and one test microphone (Debian ffmpeg's lavfi sources testsrc and sine) and one compressor
 ' of each kind. A recording between Start and Stop writes, at Stop, an AVI of the elapsed
 ' length to Filename with /usr/bin/ffmpeg. The preview shows nothing.

@@ -1,5 +1,5 @@
 ' Stand-in for the Shockwave Flash ActiveX control (AxShockwaveFlashObjects.AxShockwaveFlash)
-' that ManageFiles.3.vb and test.vb use as the file player. There is no Flash here: a plain
+' that ManageFiles.FileDetailsAndDrop.vb and test.vb use as the file player. There is no Flash here: a plain
 ' Control that shows nothing. FlashVars is kept; loading and playing the movie do nothing.
 Imports System.ComponentModel
 
