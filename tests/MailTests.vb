@@ -300,6 +300,9 @@ Public Class MailTests
                    For Each pair In {Tuple.Create(main.topFile, "top.jpg"), Tuple.Create(main.bottomFile, "bottom.jpg")}
                        Answer(Function(f) f.Text = "Open",
                               Sub(f)
+                                  ' Mono's file dialog deadlocks when it closes while it still makes thumbnails.
+                                  Dim shown As Date = Now
+                                  WaitFor(Function() Now > shown.AddSeconds(1))
                                   f.Controls.OfType(Of ComboBox)().First(Function(c) c.DropDownStyle = ComboBoxStyle.DropDown).Text = "/Evvofen/htdocs/Image/" & pair.Item2
                                   Press(f, "Open")
                               End Sub)
