@@ -108,7 +108,6 @@ Partial Public Class QuickMailS2
         fieldsId.Close()
         fieldsId = Nothing
 
-        fields.Close()
         fields = Nothing
 
         ' The editor panel opens even when the lookup found no row.
@@ -201,7 +200,6 @@ Partial Public Class QuickMailS2
         fieldsId.Close()
         fieldsId = Nothing
 
-        fields.Close()
         fields = Nothing
 
         ManageFiles.ShowDialog()

@@ -283,6 +283,7 @@ Partial Public Class qWizard
             myReader.Read()
             albumCount = myReader.GetValue(0)
         End If
+        myReader.Close()
 
         ' Suggests the next number: with 3 albums the default is "My new Evvofen Album 4".
         Dim strValue As Object = "My new Evvofen Album " & (albumCount + 1)
@@ -291,7 +292,6 @@ Partial Public Class qWizard
         ' InputBox returns "" both for Cancel and for an empty name. In either case nothing is
         ' inserted and createAlbum is not set.
         If strValue = "" Then
-            myReader.Close()
         Else
             Sql = "INSERT INTO qCats ("
             Sql += "cat_title"
@@ -318,7 +318,6 @@ Partial Public Class qWizard
             End If
             myReader1.Close()
             myReader1 = Nothing
-            myReader.Close()
             myReader = Nothing
             createAlbum = True
             addBtn.Enabled = True
