@@ -305,9 +305,9 @@ Partial Public Class qWizard
             Cmd.Parameters.AddWithValue("@cat_title", CStr(strValue))
             Cmd.ExecuteNonQuery()
 
-            ' The new id is found by title. If another album already has that title, albumID takes
-            ' whichever matching row comes first.
-            Sql = "SELECT cat_id FROM qCats WHERE cat_title=?;"
+            ' The new id is found by title, newest first, so an older album of the same title is not
+            ' taken.
+            Sql = "SELECT cat_id FROM qCats WHERE cat_title=? ORDER BY cat_id DESC;"
             Cmd = New OleDbCommand(Sql, Conn)
             Cmd.Parameters.AddWithValue("@cat_title", CStr(strValue))
             Dim myReader1 As OleDbDataReader = Cmd.ExecuteReader()
