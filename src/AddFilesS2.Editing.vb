@@ -135,11 +135,16 @@ Partial Public Class AddFilesS2
           Catch ex As Exception
 
             ' On any failure, the fallback is the generic icon named after column 0 in lower case.
-            ' An error here is not caught.
-            Dim fsDefault As New System.IO.FileStream("/Evvofen/etc/icon/icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif", IO.FileMode.Open)
+            ' A type with no icon of that name, such as an unknown extension (type 0), takes
+            ' icon_unknown.gif, as in GetIcon.
+            Try
+              Dim fsDefault As New System.IO.FileStream("/Evvofen/etc/icon/icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif", IO.FileMode.Open)
 
-            QFilesDataGridView.Item(8, e.RowIndex).Value = System.Drawing.Image.FromFile("/Evvofen/etc/icon/icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif")
-            fsDefault.Close()
+              QFilesDataGridView.Item(8, e.RowIndex).Value = System.Drawing.Image.FromFile("/Evvofen/etc/icon/icon_unknown_" & LCase(QFilesDataGridView.Item(0, e.RowIndex).FormattedValue.ToString()) & ".gif")
+              fsDefault.Close()
+            Catch
+              QFilesDataGridView.Item(8, e.RowIndex).Value = System.Drawing.Image.FromFile("/Evvofen/etc/icon/icon_unknown.gif")
+            End Try
 
           End Try
         End If
@@ -312,7 +317,7 @@ Partial Public Class AddFilesS2
             End If
 
         Catch ex As Exception
-
+            Conn.Close()
         End Try
 
     End Sub

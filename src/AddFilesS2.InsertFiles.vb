@@ -154,13 +154,14 @@ Partial Public Class AddFilesS2
                     myReader = Cmd1.ExecuteReader()
                     file_is_current = False
                     myReader.Read()
-                    ' A name with no dot gives -1, and Substring then throws, which ends the whole
-                    ' loop in the outer Catch.
+                    ' A name with no dot gives -1 and is taken as an unknown type.
                     mySlashPosition = file_selected.LastIndexOf(".")
 
                     If myReader.HasRows() Then
                         file_is_current = True
                         typeId = myReader.GetValue(1)
+                    ElseIf mySlashPosition = -1 Then
+                        typeId = 0
                     Else
                         typeId = 0
                         file_ext = file_selected.Substring(mySlashPosition)
@@ -312,9 +313,11 @@ Partial Public Class AddFilesS2
                             mySlashPosition = file_selected.LastIndexOf("/") ' file path ?
                             file_title = file_selected.Substring(mySlashPosition + 1)
                             mySlashPosition = file_title.LastIndexOf(".") ' file name without ext ?
+                            If mySlashPosition = -1 Then mySlashPosition = Len(file_title)
                             file_name = Mid(file_title, 1, mySlashPosition)
                             file_formatted_title = titleFormat(file_title)
                             mySlashPosition = file_formatted_title.LastIndexOf(".") 'file title 
+                            If mySlashPosition = -1 Then mySlashPosition = Len(file_formatted_title)
                             fileBaseName = Mid(file_formatted_title, 1, mySlashPosition) 'fileBaseName is file title
                             file_isstream = False
                             ' Video and audio always set file_istemp above, so file_download is

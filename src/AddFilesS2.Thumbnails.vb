@@ -26,6 +26,7 @@ Partial Public Class AddFilesS2
         thumbName = titleFormat(workSourceFile.Substring(posPoint + 1))
 
         posVirgule = thumbName.LastIndexOf(".")
+        If posVirgule = -1 Then posVirgule = Len(thumbName)
         ' Swaps the extension for .jpg, e.g. "clip.avi": the dot is at index 4, so Mid keeps 4
         ' characters and gives "clip.jpg".
         fileExt = Mid(thumbName, 1, posVirgule) & ".jpg"

@@ -401,7 +401,8 @@ Public Class AddFilesS4
             End With
 
         Catch ex As Exception
-            ' Do Nothing
+            ' qProcess's Catch refuses the file
+            Throw
         End Try
     End Sub
     ' Cancel button for sharing process
@@ -416,9 +417,9 @@ Public Class AddFilesS4
             ' Stop background processing
             BackgroundWorker1.CancelAsync()
             ' Kill ffmpeg process if exists
-            processTask = Process.GetProcessesByName("ffmpeg.exe")
+            processTask = Process.GetProcessesByName("ffmpeg")
             For i = 0 To processTask.Length - 1
-                If processTask(i).ProcessName = "ffmpeg.exe" Then
+                If processTask(i).ProcessName = "ffmpeg" Then
                     ' Process is launched, kill it !
                     processTask(i).Kill()
                 End If
@@ -573,6 +574,7 @@ Public Class AddFilesS4
                 qFileName = Replace(sourceReader2.GetValue(1), "`", "'")
                 targetFile = titleFormat(qFileName)
                 titleDot = targetFile.LastIndexOf(".")
+                If titleDot = -1 Then titleDot = Len(targetFile)
                 qFileSourceFlash = Mid(targetFile, 1, titleDot) & ".flv"
                 qFileSourceImg = Mid(targetFile, 1, titleDot) & ".jpg"
 
@@ -639,6 +641,7 @@ Public Class AddFilesS4
                     qFileType = qSourceReader.GetValue(4)
                     qFileName = Replace(qSourceReader.GetValue(5), "`", "'")
                     titleDot = titleFormat(qFileName).LastIndexOf(".")
+                    If titleDot = -1 Then titleDot = Len(titleFormat(qFileName))
                     qFileSourceFlash = Mid(titleFormat(qFileName), 1, titleDot) & ".flv"
                     qFileSourceImg = Mid(titleFormat(qFileName), 1, titleDot) & ".jpg"
                     qFileHeight = qSourceReader.GetValue(6)

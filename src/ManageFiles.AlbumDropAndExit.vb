@@ -139,8 +139,8 @@ Partial Public Class ManageFiles
             reader.Close()
             Dim sLastChar = file_target.LastIndexOf(".")
             ' LastIndexOf is zero-based and Mid is one-based, so the index doubles as the length
-            ' before the dot: "clip.mp4" gives 4 and "clip". With no dot the length is -1, Mid
-            ' throws, and the outer Catch ends the delete before anything is removed.
+            ' before the dot: "clip.mp4" gives 4 and "clip". With no dot the whole name is kept.
+            If sLastChar = -1 Then sLastChar = Len(file_target)
             Dim file_name = Mid(file_target, 1, sLastChar)
             'delete files from htdocs
             If type_id = 4 Then 'album

@@ -99,6 +99,8 @@ Public Class MediaTests
         Dim image As String = Make("photo.png", "-f lavfi -i testsrc=size=300x600 -frames:v 1")
         Dim other As String = Path.Combine(media, "notes.txt")
         File.WriteAllText(other, "notes")
+        Dim readme As String = Path.Combine(media, "README")
+        File.WriteAllText(readme, "read me")
         Ui.Run(Sub()
                    Dim s2 As AddFilesS2 = OpenAddFiles()
                    Pick(s2, s2.videoBtn, video, audio, image, other)
@@ -127,9 +129,18 @@ Public Class MediaTests
                    Assert.Equal(0L, Scalar("SELECT COUNT(*) FROM qFiles WHERE type_id=2"))
                    Assert.False(File.Exists("/Evvofen/htdocs/Audio/thumbnail/mini/song.jpg"))
 
-                   ' The photo again: taken again, not doubled.
-                   Pick(s2, s2.imageBtn, image)
+                   ' Remove with no row selected takes the notes out and leaves the window able to
+                   ' add again.
+                   s2.QFilesBindingSource.Position = s2.QFilesBindingSource.Find("file_name", "notes.txt")
+                   s2.QFilesDataGridView.ClearSelection()
+                   s2.deleteFileBtn.PerformClick()
+
+                   ' The photo again: taken again, not doubled. A name without a dot before it is
+                   ' an unknown type.
+                   Pick(s2, s2.imageBtn, readme, image)
                    Assert.Equal(3, s2.QFilesDataGridView.RowCount)
+                   Assert.Equal("README", Scalar("SELECT file_name FROM qFiles WHERE type_id=0"))
+                   Assert.NotNull(s2.QFilesDataGridView(8, s2.QFilesBindingSource.Find("file_name", "README")).FormattedValue)
                    Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM qFiles WHERE type_id=3"))
 
                    ' Add lies inside the window (Mono's font scaling pushed it out).
@@ -206,21 +217,24 @@ Public Class MediaTests
         Assert.Equal(False, Scalar("SELECT cat_upDated FROM qCats"))
     End Sub
 
-    ' A video that cannot be encoded is refused with a message and leaves no file; the video
-    ' encoded after it keeps its own thumbnails.
+    ' A video that cannot be encoded, and a picture whose file is gone before it is copied, are
+    ' refused with a message and leave no file; the video encoded after them keeps its own
+    ' thumbnails.
     <Fact>
     Public Sub VideoThatCannotBeEncodedIsRefusedAndTheNextKeepsItsFiles()
         Dim broken As String = Path.Combine(media, "broken.avi")
         File.WriteAllBytes(broken, New Byte(2000) {})
         Dim good As String = Make("good.avi", "-f lavfi -i testsrc=duration=3:size=320x240:rate=25 -f lavfi -i sine=duration=3")
+        Dim gone As String = Make("gone.png", "-f lavfi -i testsrc=size=64x48 -frames:v 1")
         Ui.Run(Sub()
                    Dim s2 As AddFilesS2 = OpenAddFiles()
-                   Pick(s2, s2.videoBtn, broken, good)
+                   Pick(s2, s2.videoBtn, broken, good, gone)
+                   File.Delete(gone)
                    s2.nextBtn.PerformClick()
                    Assert.True(WaitFor(AddressOf EncoderDone, 120))
                    EndMainWindow()
                End Sub)
-        Assert.Equal({"Evvofen is not able to process file: broken.avi."}, answered)
+        Assert.Equal({"Evvofen is not able to process file: broken.avi.", "Evvofen is not able to process file: gone.png."}, answered.OrderBy(Function(a) a))
         Assert.Equal("good.avi", Scalar("SELECT group_concat(file_name) FROM qFiles"))
         Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM qCatFiles"))
         Assert.Empty(Directory.GetFiles("/Evvofen/htdocs/Video", "broken*", SearchOption.AllDirectories))
