@@ -93,7 +93,7 @@ Partial Public Class ManageFiles
                 idCat = 0
             End Try
 
-            addFileCat(idFile, tmp, idCat, QFilesDataGridView(3, idCat).Value)
+            addFileCat(idFile, tmp, idCat, QFilesDataGridView(3, QFilesDataGridView.SelectedRows(s).Index).Value)
         Next s
         ' When the loop ends, s equals the selection count, so currentRowList moves by count - 1.
         ' For example, 4 added files give s = 4 and an advance of 3.
@@ -231,7 +231,7 @@ Partial Public Class ManageFiles
         Dim id As Object
         Dim s As Integer
         If TabControl2.SelectedIndex = 1 Then
-            catIndex = QCatsDataGridView.SelectedRows(0).Index
+            If QCatsDataGridView.SelectedRows.Count > 0 Then catIndex = QCatsDataGridView.SelectedRows(0).Index
             QCatsDataGridView.ClearSelection()
         End If
         If TabControl2.SelectedIndex = 0 Then
@@ -311,11 +311,11 @@ Partial Public Class ManageFiles
     End Sub
 
     ''' <summary>
-    ''' Skips reloading details when the row's title in column 2 already equals the shown title.
-    ''' Column 5 holds the file id passed to fileDetails.
+    ''' Skips reloading details when the row's file id in column 5 already equals the shown one.
+    ''' That id is the one passed to fileDetails.
     ''' </summary>
     Private Sub QCatListDataGridView_RowEnter(ByVal sender As Object, ByVal e As System.Windows.Forms.DataGridViewCellEventArgs) Handles QCatListDataGridView.RowEnter
-        If QCatListDataGridView(2, e.RowIndex).Value.ToString = fileTitle.Text Then Exit Sub
+        If QCatListDataGridView(5, e.RowIndex).Value.ToString = fileId.Text Then Exit Sub
         TabPage4.Select()
         PanelFile.BringToFront()
         fileDetails(QCatListDataGridView(5, e.RowIndex).value.ToString, 1, 2, e.RowIndex)

@@ -162,6 +162,8 @@ Public Class AlbumTests
                Sub(m)
                    m.alb_critImage.PerformClick()
                    Assert.Equal({"Sunset", "Dunes"}, Titles(m.QCatListDataGridView, 2))
+                   ' The library tab opens with no album selected too (Ctrl+click on it).
+                   m.QCatsDataGridView.ClearSelection()
                    Dim files As DataGridView = ShowLibrary(m)
                    m.critImage.PerformClick()
                    Assert.Equal({"Sunset", "Dunes"}, Titles(files, 2))
@@ -176,6 +178,7 @@ Public Class AlbumTests
 
     <Fact>
     Public Sub FileDetailsShowThePlayerOrThePicture()
+        Scalar("UPDATE qFiles SET file_title='Sunset' WHERE file_id=5")
         Manage(Sub(main) EditAlbum(main, "Holidays"),
                Sub(m)
                    Drag(m, m.QCatListDataGridView, 0, "A1", Nothing, 0)
@@ -184,6 +187,9 @@ Public Class AlbumTests
                    Drag(m, m.QCatListDataGridView, 1, "A1", Nothing, 0)
                    Assert.Equal("/Evvofen/htdocs/Image/sunset.jpg", m.PictureBox1.ImageLocation)
                    Assert.True(m.PictureBox1.Visible)
+                   ' The next row's file has the same title.
+                   m.QCatListDataGridView.CurrentCell = m.QCatListDataGridView(2, 2)
+                   Assert.Equal("/Evvofen/htdocs/Image/dunes.jpg", m.PictureBox1.ImageLocation)
                    Drag(m, ShowLibrary(m), 1, "F1", Nothing, 0)
                    Assert.Equal("Song", m.fileTitle.Text)
                    Assert.StartsWith("file=http://127.0.0.1:" & PublicModule.myPort & "/Audio/flv/song.flv&", Player(m).FlashVars)
@@ -208,17 +214,19 @@ Public Class AlbumTests
 
     <Fact>
     Public Sub FilesAreDeletedFromTheLibraryWithTheirCopies()
+        Library(4, "readme", "Readme")
         Manage(Sub(main) EditAlbum(main, "Holidays"),
                Sub(m)
                    Dim files As DataGridView = ShowLibrary(m)
                    files.Rows(0).Selected = True
                    files.Rows(1).Selected = True
+                   files.Rows(5).Selected = True
                    Answer()
                    m.delFileAll.PerformClick()
                End Sub)
         Assert.Equal("3,4,5", Scalar("SELECT group_concat(file_id) FROM qFiles"))
         Assert.Equal("3,5", Scalar("SELECT group_concat(file_id) FROM qCatFiles"))
-        For Each gone As String In {"Video/beach.avi", "Video/flv/beach.flv", "Video/thumbnail/beach.jpg", "Video/thumbnail/mini/beach.jpg", "Audio/song.mp3", "Audio/flv/song.flv"}
+        For Each gone As String In {"Video/beach.avi", "Video/flv/beach.flv", "Video/thumbnail/beach.jpg", "Video/thumbnail/mini/beach.jpg", "Audio/song.mp3", "Audio/flv/song.flv", "Other/readme"}
             Assert.False(File.Exists("/Evvofen/htdocs/" & gone), gone)
         Next
         Assert.False(File.Exists(Viewer & "v1.xml"))
