@@ -151,7 +151,7 @@ Module PublicModule
         Dim ipLocal As Object = "127.0.0.1"
         Try
             Dim localhostIP As IPHostEntry = Dns.GetHostEntry(Dns.GetHostName())
-            Dim hostIP = DirectCast(localhostIP.AddressList.GetValue(0), IPAddress).ToString()
+            Dim hostIP = Array.Find(localhostIP.AddressList, Function(a) a.AddressFamily = Sockets.AddressFamily.InterNetwork).ToString()
             ipLocal = hostIP
         Catch ex As Exception
 
