@@ -61,21 +61,21 @@ Partial Public Class test
     End Sub
     Private AppCible As String
     Public Declare Function EnumWindows Lib "user32" _
-    (ByVal wndenmprc As Long, ByVal lParam As Long) As Long
+    (ByVal wndenmprc As IntPtr, ByVal lParam As IntPtr) As Integer
 
     Public Declare Function GetWindowText Lib "user32" Alias "GetWindowTextA" _
-            (ByVal hwnd As Long, ByVal lpString As String, _
-            ByVal cch As Long) As Long
+            (ByVal hwnd As IntPtr, ByVal lpString As String, _
+            ByVal cch As Integer) As Integer
 
 
     Public Declare Function SendMessage Lib "user32" Alias "SendMessageA" _
-          (ByVal hwnd As Long, _
-           ByVal wMsg As Long, _
-           ByVal wParam As Long, _
-           ByVal lParam As Long) As Long
+          (ByVal hwnd As IntPtr, _
+           ByVal wMsg As Integer, _
+           ByVal wParam As IntPtr, _
+           ByVal lParam As IntPtr) As IntPtr
 
 
-    Public Function EnumCallback(ByVal app_hWnd As Long, ByVal param As Long) As Long
+    Public Function EnumCallback(ByVal app_hWnd As IntPtr, ByVal param As IntPtr) As Integer
         Dim app_Title As String
         Dim StrLen As Long
         Dim AppWindow As String
@@ -89,7 +89,7 @@ Partial Public Class test
         ' Any window whose title contains AppCible anywhere gets WM_CLOSE. An empty AppCible
         ' matches every non-empty title.
         If InStr(AppWindow, AppCible) > 0 Then
-            SendMessage(app_hWnd, WM_CLOSE, 0, 0)
+            SendMessage(app_hWnd, WM_CLOSE, IntPtr.Zero, IntPtr.Zero)
         End If
 
         ' A nonzero return tells EnumWindows to keep enumerating.
@@ -100,10 +100,10 @@ Partial Public Class test
         ' Stored in a field because the enumeration callback reads it.
         AppCible = App_Cherchee
         Dim cb As New EnumCallbackProc(AddressOf EnumCallback)
-        EnumWindows(System.Runtime.InteropServices.Marshal.GetFunctionPointerForDelegate(cb).ToInt64(), 1)
+        EnumWindows(System.Runtime.InteropServices.Marshal.GetFunctionPointerForDelegate(cb), New IntPtr(1))
         GC.KeepAlive(cb)
     End Sub
-    Private Delegate Function EnumCallbackProc(ByVal app_hWnd As Long, ByVal param As Long) As Long
+    Private Delegate Function EnumCallbackProc(ByVal app_hWnd As IntPtr, ByVal param As IntPtr) As Integer
     Public Const WM_CLOSE As Integer = 16
 
     Private Sub imgResize(ByVal imgFile, ByVal tnImgFile)
