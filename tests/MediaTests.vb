@@ -140,7 +140,9 @@ Public Class MediaTests
                    Pick(s2, s2.imageBtn, readme, image)
                    Assert.Equal(3, s2.QFilesDataGridView.RowCount)
                    Assert.Equal("README", Scalar("SELECT file_name FROM qFiles WHERE type_id=0"))
-                   Assert.NotNull(s2.QFilesDataGridView(8, s2.QFilesBindingSource.Find("file_name", "README")).FormattedValue)
+                   ' Its thumbnail cell gets an icon when it is formatted (on the first pass it is set as the value).
+                   Dim readmeThumb As DataGridViewCell = s2.QFilesDataGridView(8, s2.QFilesBindingSource.Find("file_name", "README"))
+                   Assert.NotNull(If(readmeThumb.FormattedValue, readmeThumb.Value))
                    Assert.Equal(1L, Scalar("SELECT COUNT(*) FROM qFiles WHERE type_id=3"))
 
                    ' Add lies inside the window (Mono's font scaling pushed it out).
